@@ -30,6 +30,16 @@ namespace LorvoRoLocLib
     [global::System.Runtime.InteropServices.ComSourceInterfacesAttribute(typeof(LorvoRoLocLib.__LorvoRoLoc))]
     public class LorvoRoLocClass : LorvoRoLocLib._LorvoRoLoc, LorvoRoLocLib.LorvoRoLoc, LorvoRoLocLib.__LorvoRoLoc_Event
     {
+        [global::System.Runtime.InteropServices.DispIdAttribute(0x68030000)]
+        public virtual extern string localeId { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(0x68030001)]
+        public virtual extern string languageName { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(0x68030002)]
+        public virtual extern string localeParam { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(0x68030003)]
+        public virtual extern string languageId { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(0x68030004)]
+        public virtual extern string localeIdAsked { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
         /// <summary>
         /// The DispIds must match the component's type library; the runtime dispatches by these
         /// ids, so changing one routes the call to a different member or fails it.
@@ -80,6 +90,16 @@ namespace LorvoRoLocLib
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute((global::System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | global::System.Runtime.InteropServices.TypeLibTypeFlags.FDual | global::System.Runtime.InteropServices.TypeLibTypeFlags.FNonExtensible | global::System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable))]
     public interface _LorvoRoLoc
     {
+        [global::System.Runtime.InteropServices.DispIdAttribute(0x68030000)]
+        string localeId { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(0x68030001)]
+        string languageName { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(0x68030002)]
+        string localeParam { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(0x68030003)]
+        string languageId { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(0x68030004)]
+        string localeIdAsked { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
         [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
         [global::System.Runtime.InteropServices.DispIdAttribute(0x60070005)]
         string LoadResString(ref int id);

@@ -7,7 +7,7 @@ Public Class RegistryLicenseProvider
     Public Overrides Function GetLicense(ByVal context As LicenseContext, _
                   ByVal type As Type, _
                   ByVal instance As Object, _
-                  ByVal allowExceptions As Boolean) As License
+                  ByVal allowExceptions As Boolean) As System.ComponentModel.License
 
         If context.UsageMode = LicenseUsageMode.Runtime Then
             Dim des As New Des3("DES_KEY_PLACEHOLDER")
@@ -90,7 +90,7 @@ End Class
 
 Public Class RuntimeRegistryLicense
 
-    Inherits License
+    Inherits System.ComponentModel.License
 
     Private type As Type = Nothing
     Private keyLic As String = ""
@@ -103,6 +103,29 @@ Public Class RuntimeRegistryLicense
     Public Overrides ReadOnly Property LicenseKey() As String
         Get
             Return type.GUID.ToString() & "|" & keyLic
+        End Get
+    End Property
+
+    Public Overrides Sub Dispose()
+
+    End Sub
+
+End Class
+
+
+Public Class DesigntimeRegistryLicense
+
+    Inherits System.ComponentModel.License
+
+    Private type As Type
+
+    Public Sub New(ByVal type As Type)
+        Me.type = type
+    End Sub
+
+    Public Overrides ReadOnly Property LicenseKey() As String
+        Get
+            Return type.GUID.ToString()
         End Get
     End Property
 

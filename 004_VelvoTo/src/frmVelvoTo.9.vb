@@ -3,7 +3,7 @@ Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Imports Microsoft.Win32
-Imports Interop.ADODB
+Imports ADODB
 Imports Microsoft.VisualBasic.Compatibility
 Imports System.Data.OleDb
 
@@ -549,8 +549,7 @@ ErrorHandler:
     End Sub
     Public Sub mnuHelpAbout_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuHelpAbout.Click
         On Error GoTo ErrorHandler
-        Dim f As New AboutBox1
-        f.ShowDialog()
+        ShowAboutBox(0)
         Exit Sub
 ErrorHandler:
         writeLog("mnuHelpAbout: " & Err.Description, False)

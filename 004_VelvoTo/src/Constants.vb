@@ -1,0 +1,3 @@
+Module Constants
+    Public Const vbSpace As String = " "
+End Module
