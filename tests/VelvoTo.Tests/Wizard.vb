@@ -1,0 +1,13 @@
+Imports System.ComponentModel
+
+''' <summary>Builds the program's main form behind the licence check, as the designer does.</summary>
+Friend Module Wizard
+    Private ReadOnly designTime As New DesigntimeLicenseContext
+
+    Public Function NewForm(Optional ByVal args As String = "") As VelvoTo.frmVelvoTo
+        LicenseManager.CurrentContext = designTime
+        Dim f As New VelvoTo.frmVelvoTo
+        f.CreateControl()
+        Return f
+    End Function
+End Module
