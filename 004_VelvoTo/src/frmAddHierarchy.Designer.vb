@@ -1,3 +1,116 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Friend Class frmAddHierarchy
     Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+        MyBase.New()
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
+        If Disposing Then
+            If Not components Is Nothing Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(Disposing)
+    End Sub
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    Public WithEvents _lbl_0 As System.Windows.Forms.Label
+    Public WithEvents _cmd_0 As System.Windows.Forms.Button
+    Public WithEvents _cmd_1 As System.Windows.Forms.Button
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me._lbl_0 = New System.Windows.Forms.Label
+        Me._cmd_0 = New System.Windows.Forms.Button
+        Me._cmd_1 = New System.Windows.Forms.Button
+        Me.lbl = New Microsoft.VisualBasic.Compatibility.VB6.LabelArray(Me.components)
+        Me.cmd = New Microsoft.VisualBasic.Compatibility.VB6.ButtonArray(Me.components)
+        CType(Me.lbl, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmd, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        '_lbl_0
+        '
+        Me._lbl_0.BackColor = System.Drawing.SystemColors.Control
+        Me._lbl_0.Cursor = System.Windows.Forms.Cursors.Default
+        Me._lbl_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._lbl_0.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lbl.SetIndex(Me._lbl_0, CType(0, Short))
+        Me._lbl_0.Location = New System.Drawing.Point(8, 12)
+        Me._lbl_0.Name = "_lbl_0"
+        Me._lbl_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._lbl_0.Size = New System.Drawing.Size(384, 50)
+        Me._lbl_0.TabIndex = 0
+        Me._lbl_0.Text = "Definición de jerarquías"
+        '
+        '_cmd_0
+        '
+        Me._cmd_0.BackColor = System.Drawing.SystemColors.Control
+        Me._cmd_0.Cursor = System.Windows.Forms.Cursors.Default
+        Me._cmd_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._cmd_0.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.cmd.SetIndex(Me._cmd_0, CType(0, Short))
+        Me._cmd_0.Location = New System.Drawing.Point(228, 75)
+        Me._cmd_0.Name = "_cmd_0"
+        Me._cmd_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._cmd_0.Size = New System.Drawing.Size(80, 25)
+        Me._cmd_0.TabIndex = 1
+        Me._cmd_0.Text = "Aceptar"
+        Me._cmd_0.UseVisualStyleBackColor = False
+        '
+        '_cmd_1
+        '
+        Me._cmd_1.BackColor = System.Drawing.SystemColors.Control
+        Me._cmd_1.Cursor = System.Windows.Forms.Cursors.Default
+        Me._cmd_1.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me._cmd_1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._cmd_1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.cmd.SetIndex(Me._cmd_1, CType(1, Short))
+        Me._cmd_1.Location = New System.Drawing.Point(312, 75)
+        Me._cmd_1.Name = "_cmd_1"
+        Me._cmd_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._cmd_1.Size = New System.Drawing.Size(80, 25)
+        Me._cmd_1.TabIndex = 2
+        Me._cmd_1.Text = "Cancelar"
+        Me._cmd_1.UseVisualStyleBackColor = False
+        '
+        'frmAddHierarchy
+        '
+        Me.AcceptButton = Me._cmd_0
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.Control
+        Me.CancelButton = Me._cmd_1
+        Me.ClientSize = New System.Drawing.Size(400, 110)
+        Me.Controls.Add(Me._cmd_1)
+        Me.Controls.Add(Me._cmd_0)
+        Me.Controls.Add(Me._lbl_0)
+        Me.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.Location = New System.Drawing.Point(3, 22)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmAddHierarchy"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ShowIcon = False
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Agregar jerarquía"
+        CType(Me.lbl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmd, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Public WithEvents cmd As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents lbl As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+#End Region
 End Class

@@ -1,3 +1,250 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Friend Class frmAddPrompt
     Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+        MyBase.New()
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
+        If Disposing Then
+            If Not components Is Nothing Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(Disposing)
+    End Sub
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    Public WithEvents _Label1_0 As System.Windows.Forms.Label
+    Public WithEvents _txt_0 As System.Windows.Forms.TextBox
+    Public WithEvents _Label1_1 As System.Windows.Forms.Label
+    Public WithEvents _txt_1 As System.Windows.Forms.TextBox
+    Public WithEvents _Label1_2 As System.Windows.Forms.Label
+    Public WithEvents _cmb_0 As System.Windows.Forms.ComboBox
+    Public WithEvents _Label1_3 As System.Windows.Forms.Label
+    Public WithEvents _txt_2 As System.Windows.Forms.TextBox
+    Public WithEvents _cmd_0 As System.Windows.Forms.Button
+    Public WithEvents _cmd_1 As System.Windows.Forms.Button
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me._Label1_0 = New System.Windows.Forms.Label
+        Me._txt_0 = New System.Windows.Forms.TextBox
+        Me._Label1_1 = New System.Windows.Forms.Label
+        Me._txt_1 = New System.Windows.Forms.TextBox
+        Me._Label1_2 = New System.Windows.Forms.Label
+        Me._cmb_0 = New System.Windows.Forms.ComboBox
+        Me._Label1_3 = New System.Windows.Forms.Label
+        Me._txt_2 = New System.Windows.Forms.TextBox
+        Me._cmd_0 = New System.Windows.Forms.Button
+        Me._cmd_1 = New System.Windows.Forms.Button
+        Me.Label1 = New Microsoft.VisualBasic.Compatibility.VB6.LabelArray(Me.components)
+        Me.txt = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(Me.components)
+        Me.cmb = New Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray(Me.components)
+        Me.cmd = New Microsoft.VisualBasic.Compatibility.VB6.ButtonArray(Me.components)
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmb, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmd, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        '_Label1_0
+        '
+        Me._Label1_0.BackColor = System.Drawing.SystemColors.Control
+        Me._Label1_0.Cursor = System.Windows.Forms.Cursors.Default
+        Me._Label1_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._Label1_0.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label1.SetIndex(Me._Label1_0, CType(0, Short))
+        Me._Label1_0.Location = New System.Drawing.Point(8, 15)
+        Me._Label1_0.Name = "_Label1_0"
+        Me._Label1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._Label1_0.Size = New System.Drawing.Size(118, 17)
+        Me._Label1_0.TabIndex = 0
+        Me._Label1_0.Text = "Label1"
+        Me._Label1_0.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        '_txt_0
+        '
+        Me._txt_0.AcceptsReturn = True
+        Me._txt_0.BackColor = System.Drawing.SystemColors.Window
+        Me._txt_0.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me._txt_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._txt_0.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txt.SetIndex(Me._txt_0, CType(0, Short))
+        Me._txt_0.Location = New System.Drawing.Point(130, 12)
+        Me._txt_0.MaxLength = 0
+        Me._txt_0.Name = "_txt_0"
+        Me._txt_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._txt_0.Size = New System.Drawing.Size(302, 20)
+        Me._txt_0.TabIndex = 1
+        '
+        '_Label1_1
+        '
+        Me._Label1_1.BackColor = System.Drawing.SystemColors.Control
+        Me._Label1_1.Cursor = System.Windows.Forms.Cursors.Default
+        Me._Label1_1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._Label1_1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label1.SetIndex(Me._Label1_1, CType(1, Short))
+        Me._Label1_1.Location = New System.Drawing.Point(8, 42)
+        Me._Label1_1.Name = "_Label1_1"
+        Me._Label1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._Label1_1.Size = New System.Drawing.Size(118, 17)
+        Me._Label1_1.TabIndex = 2
+        Me._Label1_1.Text = "Label1"
+        Me._Label1_1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        '_txt_1
+        '
+        Me._txt_1.AcceptsReturn = True
+        Me._txt_1.BackColor = System.Drawing.SystemColors.Window
+        Me._txt_1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me._txt_1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._txt_1.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txt.SetIndex(Me._txt_1, CType(1, Short))
+        Me._txt_1.Location = New System.Drawing.Point(130, 39)
+        Me._txt_1.MaxLength = 0
+        Me._txt_1.Name = "_txt_1"
+        Me._txt_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._txt_1.Size = New System.Drawing.Size(302, 20)
+        Me._txt_1.TabIndex = 3
+        '
+        '_Label1_2
+        '
+        Me._Label1_2.BackColor = System.Drawing.SystemColors.Control
+        Me._Label1_2.Cursor = System.Windows.Forms.Cursors.Default
+        Me._Label1_2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._Label1_2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label1.SetIndex(Me._Label1_2, CType(2, Short))
+        Me._Label1_2.Location = New System.Drawing.Point(8, 69)
+        Me._Label1_2.Name = "_Label1_2"
+        Me._Label1_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._Label1_2.Size = New System.Drawing.Size(118, 17)
+        Me._Label1_2.TabIndex = 4
+        Me._Label1_2.Text = "Label1"
+        Me._Label1_2.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        '_cmb_0
+        '
+        Me._cmb_0.BackColor = System.Drawing.SystemColors.Window
+        Me._cmb_0.Cursor = System.Windows.Forms.Cursors.Default
+        Me._cmb_0.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me._cmb_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._cmb_0.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.cmb.SetIndex(Me._cmb_0, CType(0, Short))
+        Me._cmb_0.Location = New System.Drawing.Point(130, 66)
+        Me._cmb_0.Name = "_cmb_0"
+        Me._cmb_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._cmb_0.Size = New System.Drawing.Size(302, 22)
+        Me._cmb_0.TabIndex = 5
+        '
+        '_Label1_3
+        '
+        Me._Label1_3.BackColor = System.Drawing.SystemColors.Control
+        Me._Label1_3.Cursor = System.Windows.Forms.Cursors.Default
+        Me._Label1_3.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._Label1_3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label1.SetIndex(Me._Label1_3, CType(3, Short))
+        Me._Label1_3.Location = New System.Drawing.Point(8, 96)
+        Me._Label1_3.Name = "_Label1_3"
+        Me._Label1_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._Label1_3.Size = New System.Drawing.Size(118, 17)
+        Me._Label1_3.TabIndex = 6
+        Me._Label1_3.Text = "Label1"
+        Me._Label1_3.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        '_txt_2
+        '
+        Me._txt_2.AcceptsReturn = True
+        Me._txt_2.BackColor = System.Drawing.SystemColors.Window
+        Me._txt_2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me._txt_2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._txt_2.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txt.SetIndex(Me._txt_2, CType(2, Short))
+        Me._txt_2.Location = New System.Drawing.Point(130, 93)
+        Me._txt_2.MaxLength = 0
+        Me._txt_2.Name = "_txt_2"
+        Me._txt_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._txt_2.Size = New System.Drawing.Size(302, 20)
+        Me._txt_2.TabIndex = 7
+        '
+        '_cmd_0
+        '
+        Me._cmd_0.BackColor = System.Drawing.SystemColors.Control
+        Me._cmd_0.Cursor = System.Windows.Forms.Cursors.Default
+        Me._cmd_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._cmd_0.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.cmd.SetIndex(Me._cmd_0, CType(0, Short))
+        Me._cmd_0.Location = New System.Drawing.Point(268, 130)
+        Me._cmd_0.Name = "_cmd_0"
+        Me._cmd_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._cmd_0.Size = New System.Drawing.Size(80, 25)
+        Me._cmd_0.TabIndex = 8
+        Me._cmd_0.Text = "Aceptar"
+        Me._cmd_0.UseVisualStyleBackColor = False
+        '
+        '_cmd_1
+        '
+        Me._cmd_1.BackColor = System.Drawing.SystemColors.Control
+        Me._cmd_1.Cursor = System.Windows.Forms.Cursors.Default
+        Me._cmd_1.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me._cmd_1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._cmd_1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.cmd.SetIndex(Me._cmd_1, CType(1, Short))
+        Me._cmd_1.Location = New System.Drawing.Point(352, 130)
+        Me._cmd_1.Name = "_cmd_1"
+        Me._cmd_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._cmd_1.Size = New System.Drawing.Size(80, 25)
+        Me._cmd_1.TabIndex = 9
+        Me._cmd_1.Text = "Cancelar"
+        Me._cmd_1.UseVisualStyleBackColor = False
+        '
+        'frmAddPrompt
+        '
+        Me.AcceptButton = Me._cmd_0
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.Control
+        Me.CancelButton = Me._cmd_1
+        Me.ClientSize = New System.Drawing.Size(440, 165)
+        Me.Controls.Add(Me._cmd_1)
+        Me.Controls.Add(Me._cmd_0)
+        Me.Controls.Add(Me._txt_2)
+        Me.Controls.Add(Me._Label1_3)
+        Me.Controls.Add(Me._cmb_0)
+        Me.Controls.Add(Me._Label1_2)
+        Me.Controls.Add(Me._txt_1)
+        Me.Controls.Add(Me._Label1_1)
+        Me.Controls.Add(Me._txt_0)
+        Me.Controls.Add(Me._Label1_0)
+        Me.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.Location = New System.Drawing.Point(3, 22)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmAddPrompt"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ShowIcon = False
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Agregar parámetro"
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmb, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmd, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Public WithEvents Label1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents cmb As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cmd As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents txt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+#End Region
 End Class
