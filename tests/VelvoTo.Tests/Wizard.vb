@@ -2,7 +2,7 @@ Imports System.ComponentModel
 
 ''' <summary>Builds the program's main form behind the licence check, as the designer does.</summary>
 Friend Module Wizard
-    Private ReadOnly designTime As New DesigntimeLicenseContext
+    Private ReadOnly designTime As New System.ComponentModel.Design.DesigntimeLicenseContext
 
     Public Function NewForm(Optional ByVal args As String = "") As VelvoTo.frmVelvoTo
         LicenseManager.CurrentContext = designTime
