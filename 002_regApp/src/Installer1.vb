@@ -14,8 +14,8 @@ Public Class Installer1
         Try
             Dim key As String = "3f2b591e-173c-44cf-9649-a48f9224ae8d"
             Dim regKey As RegistryKey
-            regKey = Registry.CurrentUser.CreateSubKey("Software\\NordaNia.com")
-            regKey = Registry.CurrentUser.CreateSubKey("Software\\NordaNia.com\\Licenses")
+            regKey = Registry.CurrentUser.CreateSubKey("Software\\LorvoRoSoftware.com")
+            regKey = Registry.CurrentUser.CreateSubKey("Software\\LorvoRoSoftware.com\\Licenses")
             Dim lickeyval As String = regKey.GetValue(key)
             ' Only a missing licence entry is seeded; an existing value is kept, so a reinstall
             ' never overwrites it.
