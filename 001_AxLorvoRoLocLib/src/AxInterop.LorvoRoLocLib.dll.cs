@@ -24,6 +24,8 @@ namespace AxLorvoRoLocLib {
 
 		/// <include file='doc\AxLorvoRoLocLib._LorvoRoLoc.uex' path='docs/doc[@for="AxLorvoRoLoc.AxLorvoRoLoc"]/*' />
 		public AxLorvoRoLoc() : base("a3794d8b-b72b-4758-8317-51f5baeca538") {
+			// Mono never creates the control nor calls AttachInterfaces: done here.
+			AttachInterfaces();
 		}
 
 		/// <summary>
@@ -170,7 +172,8 @@ namespace AxLorvoRoLocLib {
 				// If the cast fails, ocx stays null and the exception is dropped, so every
 				// property and method then throws InvalidActiveXStateException instead of a cast
 				// error.
-				ocx = (LorvoRoLocLib._LorvoRoLoc) GetOcx();
+				// Without the control (Mono), the class registered under its ProgId, as CreateObject finds it.
+				ocx = (LorvoRoLocLib._LorvoRoLoc) (GetOcx() ?? Microsoft.VisualBasic.Interaction.CreateObject("LorvoRoLocLib.LorvoRoLoc"));
 			}
 			catch (Exception) {
 			}
