@@ -912,8 +912,8 @@ l0:
 
 #Region "ComboBox"
 
-    Private Declare Function SQLDataSources Lib "ODBC32.DLL" (ByVal henv As Integer, ByVal fdir As Short, ByVal szDSN As String, ByVal cbDSNMax As Short, ByRef pcbDSN As Short, ByVal szDesc As String, ByVal cbDescMax As Short, ByRef pcbDesc As Short) As Short
-    Private Declare Function SQLAllocEnv Lib "ODBC32.DLL" (ByRef env As Integer) As Short
+    Private Declare Function SQLDataSources Lib "ODBC32.DLL" (ByVal henv As IntPtr, ByVal fdir As Short, ByVal szDSN As String, ByVal cbDSNMax As Short, ByRef pcbDSN As Short, ByVal szDesc As String, ByVal cbDescMax As Short, ByRef pcbDesc As Short) As Short
+    Private Declare Function SQLAllocEnv Lib "ODBC32.DLL" (ByRef env As IntPtr) As Short
 
     ''' <summary>
     ''' Removing from the end keeps the remaining indexes valid.
@@ -941,7 +941,7 @@ l0:
         Dim TotDescLen, TotDSNLen As Short
         Dim DSNDesc As FixedLengthString = New FixedLengthString(1024)
         Dim DSNName As FixedLengthString = New FixedLengthString(1024)
-        Dim henv As Integer
+        Dim henv As IntPtr
 
         Box.Items.Clear()
 
