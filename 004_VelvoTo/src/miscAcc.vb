@@ -1052,6 +1052,13 @@ L1:
         FileOpen(c, My.Application.Info.DirectoryPath & "\" & db & ".sch", OpenMode.Input, OpenAccess.Default)
 
         If Not Err.Number Then
+            ' The file was opened only to see that it is there; alternGetSchemaTables opens it
+            ' again, which Mono refuses while this handle is open (sharing violation).
+            Dim a(0) As Integer
+            a(0) = c
+
+            FileClose(a)
+
             getSchemaTables = alternGetSchemaTables(cnType, OleDb, Odbc, db)
             Exit Function
 
@@ -1253,6 +1260,8 @@ L1:
                 b(0) = c
 
                 FileClose(b)
+                Exit While
+
             End If
         End While
 
