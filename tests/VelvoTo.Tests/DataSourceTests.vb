@@ -1,0 +1,92 @@
+Imports System.Collections.Generic
+Imports System.Linq
+
+''' <summary>
+''' Pages 1 to 3 on the sample database (tests/sample-db.sh: DSN VelvoToSample, user and password
+''' velvoto). The program shows its refusals with MsgBox; a timer answers every message box the
+''' code opens and counts them, and the cause is read from the program's log.
+''' </summary>
+Public Class DataSourceTests
+    Private Const Dsn As String = "VelvoToSample"
+
+    Private Shared Function LogFile() As String
+        Return Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\LorvoRoSoftware.com\LorvoRoApp.log"
+    End Function
+
+    Private Shared Function LogText() As String
+        Return If(IO.File.Exists(LogFile), IO.File.ReadAllText(LogFile), "")
+    End Function
+
+    ''' <summary>Runs the action and closes each message box it opens; returns how many there were.</summary>
+    Private Shared Function Answered(ByVal f As Form, ByVal action As Action) As Integer
+        Dim n As Integer = 0
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each o As Form In Application.OpenForms.Cast(Of Form).ToList
+                                       If o IsNot f AndAlso o.Modal Then n += 1 : o.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+        Return n
+    End Function
+
+    Private Shared Function Page1(ByVal dsnName As String, ByVal user As String, ByVal password As String) As VelvoTo.frmVelvoTo
+        Dim f = NewForm()
+        f.Show()
+        ' The DSN list button of page 1 (Load fills the list the same way through tabInit01).
+        f._cmd01_0.PerformClick()
+        f._txt01_0.Text = "Sales"
+        f._cmb01_1.SelectedIndex = f._cmb01_1.Items.IndexOf(dsnName)
+        f._txt01_2.Text = user
+        f._txt01_3.Text = password
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Page1ListsTheSampleDsnAndForwardOpensIt()
+        Using f = Page1(Dsn, "velvoto", "velvoto")
+            Assert.Contains(Dsn, f._cmb01_1.Items.Cast(Of Object).Select(Function(i) i.ToString))
+            Assert.Equal(0, Answered(f, AddressOf f.cmdForward.PerformClick))
+            Assert.Equal(1, f.TabControl1.SelectedIndex)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Page1RefusesAWrongPassword()
+        Using f = Page1(Dsn, "velvoto", "wrong")
+            Dim before = LogText.Length
+            ' openConnection shows the driver's message, then tabValid01 its refusal.
+            Assert.Equal(2, Answered(f, AddressOf f.cmdForward.PerformClick))
+            Assert.Equal(0, f.TabControl1.SelectedIndex)
+            Assert.Contains("password authentication failed", LogText.Substring(before))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Page2ListsTheSampleTablesAndViewsAndPage3TheirColumns()
+        Using f = Page1(Dsn, "velvoto", "velvoto")
+            Answered(f, AddressOf f.cmdForward.PerformClick)
+            Dim found = f.dg02_0.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) r.Cells(2).Value.ToString, Function(r) r.Cells(0).Value.ToString)
+            Assert.Equal({"calendar", "product", "sales", "sales_by_store", "store"}, found.Keys.OrderBy(Function(k) k))
+            Assert.Equal("TABLE", found("sales"))
+            Assert.Equal("VIEW", found("sales_by_store"))
+
+            ' The chosen tables, as _cmd02_0 adds them from the dialog: type, schema, table, alias.
+            For Each r As DataGridViewRow In f.dg02_0.Rows
+                If r.Cells(2).Value.ToString = "sales" Or r.Cells(2).Value.ToString = "calendar" Then
+                    f.dg02_1.Rows.Add(r.Cells(0).Value, r.Cells(1).Value, r.Cells(2).Value, r.Cells(2).Value)
+                End If
+            Next
+            Answered(f, AddressOf f.cmdForward.PerformClick)
+            Assert.Equal(2, f.TabControl1.SelectedIndex)
+            Dim types = f.dg03_0.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) r.Cells(3).Value.ToString, Function(r) r.Cells(5).Value.ToString)
+            Assert.Equal(12, types.Count)
+            Assert.Equal(VelvoTo.locale.getMessage(3011), types("sales.amount"))
+            Assert.Equal(VelvoTo.locale.getMessage(3011), types("sales.quantity"))
+            Assert.Equal(VelvoTo.locale.getMessage(3010), types("calendar.cal_date"))
+            Assert.Equal(VelvoTo.locale.getMessage(3009), types("calendar.month_name"))
+        End Using
+    End Sub
+End Class
