@@ -722,7 +722,7 @@ ErrorHandler:
 				If i > dg05_0.RowCount - 1 Then Exit Do
 				tmp = LineInput(j)
 				
-				Select Case dg05_0.Rows(i).Cells(2).Value.t
+				Select Case dg05_0.Rows(i).Cells(2).Value.ToString
 					Case locale.getMessage(3010) 'Date
 						' A Date or Numeric line that does not parse is stored as empty, so the
 						' prompt dialog shows that value as missing.
@@ -793,7 +793,7 @@ ErrorHandler:
 				NewRow(0) = .Rows(i).Cells(1).Value.ToString
 				NewRow(1) = .Rows(i).Cells(2).Value.ToString
 				NewRow(2) = IIf(dg05_1.Rows(i).Cells(0).Value.ToString = "", .Rows(i).Cells(3).Value.ToString, dg05_1.Rows(i).Cells(0).Value.ToString)
-				.Rows.Add(NewRow)
+				frm.DataGridView1.Rows.Add(NewRow)
 			Next 
 			
 			Call miscAcc.dGReSizeGrid(frm.DataGridView1)

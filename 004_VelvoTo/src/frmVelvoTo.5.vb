@@ -453,7 +453,7 @@ hError:
                 ReDim gCol(.ColumnCount - 1)
                 gCol(0) = fDialog.txt(0).Text
                 gCol(1) = fDialog.txt(1).Text
-                gCol(2) = fDialog.txt(0).Text
+                gCol(2) = fDialog.cmb(0).Text
                 gCol(3) = fDialog.txt(2).Text
                 .Rows.Add(gCol)
                 ' dg05_1 gets a blank row for each new prompt, keeping it one-to-one with dg05_0.
