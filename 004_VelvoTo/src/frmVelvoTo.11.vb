@@ -808,7 +808,7 @@ ErrorHandler:
 				For i = 0 To .RowCount - 1
 					dg05_1.Rows(i).Cells(0).Value = frm.DataGridView1.Rows(i).Cells(2).Value.ToString
 				Next 
-				dg05_1.Rows(0).Cells(1).Value = frm.chkVerify.CheckState
+				dg05_1.Rows(0).Cells(1).Value = CInt(frm.chkVerify.CheckState)
 				genPrompts = True
 			Else
 				' A cancelled dialog returns False, so tabValid08 builds no SQL and g_sql stays

@@ -146,7 +146,7 @@ Partial Friend Class frmVelvoTo
                             ' dg05_0 and dg05_1 must stay row-aligned.
                             Select Case dg05_0.Rows(j).Cells(2).Value.ToString
                                 Case locale.getMessage(3009) 'String
-                                    If dg05_0.Rows(0).Cells(1).Value.ToString = 1 Then
+                                    If dg05_1.Rows(0).Cells(1).Value.ToString = 1 Then
                                         ' Single quotes inside string values are doubled before
                                         ' the optional surrounding quotes are added, so O'Brien
                                         ' becomes 'O''Brien'.
