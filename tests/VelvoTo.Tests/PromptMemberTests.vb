@@ -1,0 +1,150 @@
+Imports System.Reflection
+Imports VelvoTo
+
+''' <summary>Page 5 (prompts, frmAddPrompt, frmPrompts) and page 11 (calculated members, frmAddMember).</summary>
+Public Class PromptMemberTests
+
+    <Fact>
+    Public Sub PromptWithDefaultReachesTheWhereOfTheSql()
+        Dim sql As String = ""
+        Using f = NewForm(), d As New Dialogs
+            d.Then(Sub(p As frmAddPrompt) AddPrompt(p, "Year", 0, "2001"))
+            Click(f._cmd05_0)
+            f.dg02_1.Rows.Add("", "", "sales", "s")
+            f.dg03_0.Rows.Add("", "s", "sales", "s.year", "year", "", getMessage(3104))
+            f.dg06_0.Rows.Add(False, False, "year", getMessage(3201), "<<Year>>", "", getMessage(3034), False)
+            ' View SQL asks the prompt values first, with the default offered.
+            d.Then(Sub(p As frmPrompts)
+                       Assert.Equal("2001", p.DataGridView1.Rows(0).Cells(2).Value)
+                       p.cmd(0).PerformClick()
+                   End Sub)
+            d.Then(Sub(s As frmSql)
+                       sql = s.txtSql.Text
+                       s.cmdSQL(1).PerformClick()
+                   End Sub)
+            Click(f._cmd08_3)
+        End Using
+        Assert.Contains("WHERE (", sql)
+        Assert.Contains("s.year = '2001'", sql)
+    End Sub
+
+    <Fact>
+    Public Sub RepeatedOrInvalidPromptNameIsRefused()
+        Using f = NewForm(), d As New Dialogs
+            d.Then(Sub(p As frmAddPrompt) AddPrompt(p, "Year", 0, ""))
+            Click(f._cmd05_0)
+            ' The same dialog stays open after each refusal and takes the next name.
+            d.Then(Sub(p As frmAddPrompt) AddPrompt(p, "YEAR", 0, ""))
+            d.Then(Sub(p As frmAddPrompt) AddPrompt(p, "1st year", 0, ""))
+            d.Then(Sub(p As frmAddPrompt) AddPrompt(p, "Month", 0, ""))
+            Click(f._cmd05_0)
+            Assert.Equal(2, f.dg05_0.RowCount)
+            Assert.Equal("Month", f.dg05_0.Rows(1).Cells(0).Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReadPromptsDropsAValueThatIsNotADateOrNumber()
+        Dim file = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(file, {"not a date", "2001-02-03", "12x", "42"})
+        Using f = NewForm(), d As New Dialogs
+            For Each t In {1, 1, 2, 2}
+                d.Then(Sub(p As frmAddPrompt) AddPrompt(p, "P" & f.dg05_0.RowCount, t, ""))
+                Click(f._cmd05_0)
+            Next
+            GetType(frmVelvoTo).GetField("g_promptFile", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, file)
+            Run(f, "readPrompts")
+            Assert.Equal({"", "2001-02-03", "", "42"}, f.dg05_1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
+        End Using
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub CalculatedMemberIsACommandOfTheCube()
+        Dim mdx As String = ""
+        Using f = NewForm(), d As New Dialogs
+            f._txt01_0.Text = "Shop"
+            f.dg09_0.Rows.Add("s", "amount", "Sales", getMessage(3501), getMessage(3505), getMessage(3524), False)
+            d.Then(Sub(m As frmAddMember)
+                       m.cmb(0).SelectedIndex = 0
+                       m.txt(0).Text = "Double"
+                       m.txt(1).Text = "[Measures].[Sales]*2"
+                       m.txt(2).Text = "1"
+                       m.cmb(2).Text = "#,##0"
+                       m.cmd(0).PerformClick()
+                   End Sub)
+            Click(f._cmd11_0)
+            d.Then(Sub(x As frmMdx)
+                       mdx = x.txt(0).Text
+                       x.cmd(3).PerformClick()
+                   End Sub)
+            Click(f._cmd13_1)
+        End Using
+        Assert.Contains("COMMAND (CREATE MEMBER [Shop].[Measures].[Double] AS '[Measures].[Sales]*2', SOLVEORDER=1, FORMAT_STRING = '#,##0')", mdx)
+    End Sub
+
+    Private Shared Sub AddPrompt(p As frmAddPrompt, name As String, type As Integer, def As String)
+        p.txt(0).Text = name
+        p.txt(1).Text = name & "?"
+        p.cmb(0).SelectedIndex = type
+        p.txt(2).Text = def
+        p.cmd(0).PerformClick()
+    End Sub
+
+    ''' <summary>Clicks a button of the main form, which is built but not shown.</summary>
+    Private Shared Sub Click(b As Button)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Run(f As frmVelvoTo, name As String)
+        GetType(frmVelvoTo).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Answers what the program opens while a test runs it: closes every message box, and hands the
+    ''' dialog on top to the next step, one step a tick.
+    ''' </summary>
+    Private Class Dialogs
+        Implements IDisposable
+        Private ReadOnly steps As New Queue(Of Action(Of Form))
+        Private ReadOnly t As New Timer With {.Interval = 5}
+        Private busy As Boolean
+        Private failed As Exception
+
+        Public Sub New()
+            AddHandler t.Tick, AddressOf Tick
+            t.Start()
+        End Sub
+
+        Public Sub [Then](Of T As Form)(ByVal stp As Action(Of T))
+            steps.Enqueue(Sub(o) stp(DirectCast(o, T)))
+        End Sub
+
+        Private Sub Tick(sender As Object, e As EventArgs)
+            Dim open = Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible).ToList()
+            Dim box = open.FirstOrDefault(Function(o) o.GetType().Name = "MessageBoxForm")
+            If box IsNot Nothing Then box.Close() : Return
+            If busy Or open.Count = 0 Or steps.Count = 0 Then Return
+            ' The step runs from the message queue, not inside this tick, so that ticks go on
+            ' closing the message boxes it opens.
+            busy = True
+            open.Last().BeginInvoke(New MethodInvoker(Sub() RunStep(open.Last())))
+        End Sub
+
+        Private Sub RunStep(dialog As Form)
+            Try
+                steps.Dequeue()(dialog)
+            Catch ex As Exception
+                failed = ex
+                dialog.Close()
+            End Try
+            busy = False
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            t.Dispose()
+            If failed IsNot Nothing Then Throw New Exception("dialog step", failed)
+            Assert.Empty(steps)
+        End Sub
+    End Class
+End Class
