@@ -37,9 +37,9 @@ Partial Friend Class frmVelvoTo
 					End If
 				Next i
 				For i = 0 To dg11_0.RowCount - 1
-					If .CurrentRow.Index >= 0 Then
-						digit = .RowCount - 1
-						If .Rows(digit).Cells(0).Value.ToString <> .Rows(i).Cells(0).Value.ToString Or .Rows(digit).Cells(1).Value.ToString <> .Rows(i).Cells(1).Value.ToString Then
+					If dg11_0.CurrentRow.Index >= 0 Then
+						digit = dg11_0.CurrentRow.Index
+						If dg11_0.Rows(digit).Cells(0).Value.ToString <> dg11_0.Rows(i).Cells(0).Value.ToString Or dg11_0.Rows(digit).Cells(1).Value.ToString <> dg11_0.Rows(i).Cells(1).Value.ToString Then
 							ReDim aUsed(.ColumnCount - 1)
 							aUsed(0) = dg11_0.Rows(i).Cells(0).Value.ToString
 							aUsed(1) = dg11_0.Rows(i).Cells(1).Value.ToString
