@@ -48,6 +48,7 @@ L1:
 
     Private Sub _cmd05_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _cmd05_2.Click
         On Error GoTo L1
+        If dg05_0.RowCount > 0 Then dg05_1.Rows.RemoveAt(dg05_0.CurrentRow.Index) ' keeps dg05_1 row-aligned with dg05_0
         dGRemoveRow(dg05_0)
         Exit Sub
         Resume
