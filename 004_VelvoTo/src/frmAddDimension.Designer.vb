@@ -257,6 +257,7 @@
         Me._chk_1.Size = New System.Drawing.Size(426, 17)
         Me._chk_1.TabIndex = 5
         Me._chk_1.Text = "_chk_1"
+        Me._chk_1.Visible = False
         Me._chk_1.UseVisualStyleBackColor = False
         '
         '_chk_2
@@ -272,6 +273,7 @@
         Me._chk_2.Size = New System.Drawing.Size(426, 17)
         Me._chk_2.TabIndex = 6
         Me._chk_2.Text = "_chk_2"
+        Me._chk_2.Visible = False
         Me._chk_2.UseVisualStyleBackColor = False
         '
         '_chk_3
@@ -287,6 +289,7 @@
         Me._chk_3.Size = New System.Drawing.Size(426, 17)
         Me._chk_3.TabIndex = 7
         Me._chk_3.Text = "_chk_3"
+        Me._chk_3.Visible = False
         Me._chk_3.UseVisualStyleBackColor = False
         '
         '_chk_4
@@ -302,6 +305,7 @@
         Me._chk_4.Size = New System.Drawing.Size(426, 17)
         Me._chk_4.TabIndex = 8
         Me._chk_4.Text = "_chk_4"
+        Me._chk_4.Visible = False
         Me._chk_4.UseVisualStyleBackColor = False
         '
         '_chk_5
@@ -317,6 +321,7 @@
         Me._chk_5.Size = New System.Drawing.Size(426, 17)
         Me._chk_5.TabIndex = 9
         Me._chk_5.Text = "_chk_5"
+        Me._chk_5.Visible = False
         Me._chk_5.UseVisualStyleBackColor = False
         '
         '_chk_6
@@ -332,6 +337,7 @@
         Me._chk_6.Size = New System.Drawing.Size(426, 17)
         Me._chk_6.TabIndex = 10
         Me._chk_6.Text = "_chk_6"
+        Me._chk_6.Visible = False
         Me._chk_6.UseVisualStyleBackColor = False
         '
         'Label3

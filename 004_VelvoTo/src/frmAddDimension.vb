@@ -15,6 +15,44 @@ Friend Class frmAddDimension
     Public gDims As String   ' existing dimension names from dGCreateDimList, "" for a new one (frmVelvoTo.8.vb editDimension)
     Public gColsDate As String   ' date columns as "col3|col4|" pairs (frmVelvoTo.8.vb setDimension)
     Public goHide As Boolean   ' hidden flag, dg10_1 cell 11, via CBool2 and CInt (frmVelvoTo.7.vb/8.vb)
-    Public goOptions As String   ' four option flags such as "0000", dg10_1 cell 12 (frmVelvoTo.7.vb/8.vb)
+    Public goOptions As String = "0000"   ' four option flags, dg10_1 cell 12 (frmVelvoTo.7.vb/8.vb)
+
+    Private Sub cmd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd.Click
+        Dim Index As Short = cmd.GetIndex(eventSender)
+        Select Case Index
+            Case 0 ' aceptar
+                If txtNombre.Text = "" Then MsgBox(locale.getMessage(3545), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
+                ' gDims holds every name on page 10 as "name|"; the delimiters keep "Time" from
+                ' matching "Time2".
+                If InStr(1, "|" & gDims, "|" & txtNombre.Text & "|", CompareMethod.Text) > 0 Then MsgBox(locale.getMessage(3546), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
+                gOk = True
+            Case 1 ' cancelar
+                gOk = False
+            Case 2 ' opciones
+                Dim f As New frmAddDimensionOption
+                initDialog(f)
+                f.goHide = goHide
+                f.goOptions = goOptions
+                f.ShowDialog()
+                If f.gOk Then
+                    goHide = f.goHide
+                    goOptions = f.goOptions
+                End If
+                f.Close()
+                Exit Sub
+        End Select
+        ' Hides instead of closing so the caller can still read gOk and the controls.
+        Me.Hide()
+    End Sub
+
+    Private Sub cmdDTim_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDTim.Click
+        Dim c As String
+        c = selectField(gColsDate)
+        If c <> "" Then txtDTim(0).Text = c
+    End Sub
+
+    Private Sub txtNombre_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtNombre.Enter
+        sel(txtNombre)
+    End Sub
 
 End Class

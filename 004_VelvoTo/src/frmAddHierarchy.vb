@@ -10,4 +10,10 @@ Friend Class frmAddHierarchy
 
     Public vOk As Boolean   ' True when the dialog was accepted (frmVelvoTo.7.vb _cmd10_6_Click)
 
+    Private Sub cmd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd.Click
+        ' cmd(0) accepts, cmd(1) cancels; the caller reads vOk after the dialog hides.
+        vOk = (cmd.GetIndex(eventSender) = 0)
+        Me.Hide()
+    End Sub
+
 End Class

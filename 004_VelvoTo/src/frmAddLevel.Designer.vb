@@ -28,6 +28,8 @@
     Public WithEvents _cmd_4 As System.Windows.Forms.Button
     Public WithEvents _cmd_5 As System.Windows.Forms.Button
     Public WithEvents _cmd_6 As System.Windows.Forms.Button
+    Public WithEvents _cmd_1 As System.Windows.Forms.Button
+    Public WithEvents _cmd_2 As System.Windows.Forms.Button
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
@@ -44,6 +46,8 @@
         Me._cmd_4 = New System.Windows.Forms.Button
         Me._cmd_5 = New System.Windows.Forms.Button
         Me._cmd_6 = New System.Windows.Forms.Button
+        Me._cmd_1 = New System.Windows.Forms.Button
+        Me._cmd_2 = New System.Windows.Forms.Button
         Me.label4 = New Microsoft.VisualBasic.Compatibility.VB6.LabelArray(Me.components)
         Me.txt = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(Me.components)
         Me.cmd = New Microsoft.VisualBasic.Compatibility.VB6.ButtonArray(Me.components)
@@ -157,7 +161,7 @@
         Me._label4_2.Location = New System.Drawing.Point(8, 94)
         Me._label4_2.Name = "_label4_2"
         Me._label4_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._label4_2.Size = New System.Drawing.Size(544, 17)
+        Me._label4_2.Size = New System.Drawing.Size(460, 17)
         Me._label4_2.TabIndex = 6
         Me._label4_2.Text = "label4"
         '
@@ -206,6 +210,36 @@
         Me._cmd_6.TabIndex = 9
         Me._cmd_6.Text = "Cancelar"
         Me._cmd_6.UseVisualStyleBackColor = False
+        '
+        '_cmd_1
+        '
+        Me._cmd_1.BackColor = System.Drawing.SystemColors.Control
+        Me._cmd_1.Cursor = System.Windows.Forms.Cursors.Default
+        Me._cmd_1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._cmd_1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.cmd.SetIndex(Me._cmd_1, CType(1, Short))
+        Me._cmd_1.Location = New System.Drawing.Point(472, 88)
+        Me._cmd_1.Name = "_cmd_1"
+        Me._cmd_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._cmd_1.Size = New System.Drawing.Size(38, 22)
+        Me._cmd_1.TabIndex = 11
+        Me._cmd_1.Text = "+"
+        Me._cmd_1.UseVisualStyleBackColor = False
+        '
+        '_cmd_2
+        '
+        Me._cmd_2.BackColor = System.Drawing.SystemColors.Control
+        Me._cmd_2.Cursor = System.Windows.Forms.Cursors.Default
+        Me._cmd_2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._cmd_2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.cmd.SetIndex(Me._cmd_2, CType(2, Short))
+        Me._cmd_2.Location = New System.Drawing.Point(514, 88)
+        Me._cmd_2.Name = "_cmd_2"
+        Me._cmd_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._cmd_2.Size = New System.Drawing.Size(38, 22)
+        Me._cmd_2.TabIndex = 12
+        Me._cmd_2.Text = "-"
+        Me._cmd_2.UseVisualStyleBackColor = False
         '
         'DataGridView1
         '
@@ -267,6 +301,8 @@
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.CancelButton = Me._cmd_6
         Me.ClientSize = New System.Drawing.Size(560, 357)
+        Me.Controls.Add(Me._cmd_2)
+        Me.Controls.Add(Me._cmd_1)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me._cmd_6)
         Me.Controls.Add(Me._cmd_5)

@@ -30,6 +30,9 @@
     Public WithEvents _chk_1 As System.Windows.Forms.CheckBox
     Public WithEvents _cmd_1 As System.Windows.Forms.Button
     Public WithEvents _cmd_2 As System.Windows.Forms.Button
+    Public WithEvents _txt_0 As System.Windows.Forms.TextBox
+    Public WithEvents _txt_1 As System.Windows.Forms.TextBox
+    Public WithEvents _txt_2 As System.Windows.Forms.TextBox
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
@@ -48,14 +51,19 @@
         Me._chk_1 = New System.Windows.Forms.CheckBox
         Me._cmd_1 = New System.Windows.Forms.Button
         Me._cmd_2 = New System.Windows.Forms.Button
+        Me._txt_0 = New System.Windows.Forms.TextBox
+        Me._txt_1 = New System.Windows.Forms.TextBox
+        Me._txt_2 = New System.Windows.Forms.TextBox
         Me.Label1 = New Microsoft.VisualBasic.Compatibility.VB6.LabelArray(Me.components)
         Me.cmd = New Microsoft.VisualBasic.Compatibility.VB6.ButtonArray(Me.components)
         Me.cmb = New Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray(Me.components)
         Me.chk = New Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray(Me.components)
+        Me.txt = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(Me.components)
         CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cmd, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cmb, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.chk, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         '_Label1_0
@@ -94,7 +102,7 @@
         Me._cmd_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._cmd_0.ForeColor = System.Drawing.SystemColors.ControlText
         Me.cmd.SetIndex(Me._cmd_0, CType(0, Short))
-        Me._cmd_0.Location = New System.Drawing.Point(170, 36)
+        Me._cmd_0.Location = New System.Drawing.Point(352, 36)
         Me._cmd_0.Name = "_cmd_0"
         Me._cmd_0.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._cmd_0.Size = New System.Drawing.Size(80, 25)
@@ -156,9 +164,10 @@
         Me._Label1_4.Location = New System.Drawing.Point(8, 120)
         Me._Label1_4.Name = "_Label1_4"
         Me._Label1_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_4.Size = New System.Drawing.Size(424, 17)
+        Me._Label1_4.Size = New System.Drawing.Size(158, 17)
         Me._Label1_4.TabIndex = 6
         Me._Label1_4.Text = "Label1"
+        Me._Label1_4.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         '_Label1_5
         '
@@ -235,6 +244,51 @@
         Me._cmd_2.Text = "Cancelar"
         Me._cmd_2.UseVisualStyleBackColor = False
         '
+        '_txt_1
+        '
+        Me._txt_1.AcceptsReturn = True
+        Me._txt_1.BackColor = System.Drawing.SystemColors.Window
+        Me._txt_1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me._txt_1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._txt_1.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txt.SetIndex(Me._txt_1, CType(1, Short))
+        Me._txt_1.Location = New System.Drawing.Point(170, 38)
+        Me._txt_1.MaxLength = 0
+        Me._txt_1.Name = "_txt_1"
+        Me._txt_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._txt_1.Size = New System.Drawing.Size(178, 20)
+        Me._txt_1.TabIndex = 20
+        '
+        '_txt_0
+        '
+        Me._txt_0.AcceptsReturn = True
+        Me._txt_0.BackColor = System.Drawing.SystemColors.Window
+        Me._txt_0.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me._txt_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._txt_0.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txt.SetIndex(Me._txt_0, CType(0, Short))
+        Me._txt_0.Location = New System.Drawing.Point(170, 65)
+        Me._txt_0.MaxLength = 0
+        Me._txt_0.Name = "_txt_0"
+        Me._txt_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._txt_0.Size = New System.Drawing.Size(262, 20)
+        Me._txt_0.TabIndex = 21
+        '
+        '_txt_2
+        '
+        Me._txt_2.AcceptsReturn = True
+        Me._txt_2.BackColor = System.Drawing.SystemColors.Window
+        Me._txt_2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me._txt_2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._txt_2.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txt.SetIndex(Me._txt_2, CType(2, Short))
+        Me._txt_2.Location = New System.Drawing.Point(170, 117)
+        Me._txt_2.MaxLength = 0
+        Me._txt_2.Name = "_txt_2"
+        Me._txt_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._txt_2.Size = New System.Drawing.Size(262, 20)
+        Me._txt_2.TabIndex = 22
+        '
         'frmAddProperty
         '
         Me.AcceptButton = Me._cmd_1
@@ -243,6 +297,9 @@
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.CancelButton = Me._cmd_2
         Me.ClientSize = New System.Drawing.Size(440, 255)
+        Me.Controls.Add(Me._txt_2)
+        Me.Controls.Add(Me._txt_0)
+        Me.Controls.Add(Me._txt_1)
         Me.Controls.Add(Me._cmd_2)
         Me.Controls.Add(Me._cmd_1)
         Me.Controls.Add(Me._chk_1)
@@ -271,6 +328,7 @@
         CType(Me.cmd, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cmb, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.chk, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -279,5 +337,6 @@
     Public WithEvents chk As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
     Public WithEvents cmb As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
     Public WithEvents cmd As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents txt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
 #End Region
 End Class
