@@ -111,23 +111,23 @@ MyError:
                                 s = s & " TYPE TIME"
                             End If
                         End If
-                        If .Rows(j).Cells(4).Value.ToString <> "" Then
-                            If .Rows(j).Cells(4).Value.ToString = "-1" Then
+                        If .Rows(j).Cells(11).Value.ToString <> "" Then
+                            If .Rows(j).Cells(11).Value.ToString = "-1" Then
                                 s = s & " HIDDEN"
                             End If
                         End If
-                        ' Column 5 holds four flag characters. Position 1 is UNIQUE_NAME, 2 is
+                        ' Column 12 holds four flag characters. Position 1 is UNIQUE_NAME, 2 is
                         ' UNIQUE_KEY, 3 is NOTRELATEDTOFACTTABLE and 4 is
                         ' ALLOWSIBLINGSWITHSAMENAME. For example, "1010" gives "
                         ' OPTIONS(UNIQUE_NAME, NOTRELATEDTOFACTTABLE)". Any other length adds no
                         ' options.
-                        If Len(.Rows(j).Cells(5).Value.ToString) = 4 Then
+                        If Len(.Rows(j).Cells(12).Value.ToString) = 4 Then
                             opc = False
-                            If Mid(.Rows(j).Cells(5).Value.ToString, 1, 1) = "1" Then
+                            If Mid(.Rows(j).Cells(12).Value.ToString, 1, 1) = "1" Then
                                 s = s & " OPTIONS(UNIQUE_NAME"
                                 opc = True
                             End If
-                            If Mid(.Rows(j).Cells(5).Value.ToString, 2, 1) = "1" Then
+                            If Mid(.Rows(j).Cells(12).Value.ToString, 2, 1) = "1" Then
                                 If opc Then
                                     s = s & ", UNIQUE_KEY"
                                 Else
@@ -135,7 +135,7 @@ MyError:
                                     opc = True
                                 End If
                             End If
-                            If Mid(.Rows(j).Cells(5).Value.ToString, 3, 1) = "1" Then
+                            If Mid(.Rows(j).Cells(12).Value.ToString, 3, 1) = "1" Then
                                 If opc Then
                                     s = s & ", NOTRELATEDTOFACTTABLE"
                                 Else
@@ -143,7 +143,7 @@ MyError:
                                     opc = True
                                 End If
                             End If
-                            If Mid(.Rows(j).Cells(5).Value.ToString, 4, 1) = "1" Then
+                            If Mid(.Rows(j).Cells(12).Value.ToString, 4, 1) = "1" Then
                                 If opc Then
                                     s = s & ", ALLOWSIBLINGSWITHSAMENAME"
                                 Else

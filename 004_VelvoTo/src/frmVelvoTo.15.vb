@@ -424,7 +424,7 @@ fin:
 		Dim i As Integer
 		
 		With dg10_2
-			For i = .RowCount - 1 To 1 Step -1
+			For i = .RowCount - 1 To 0 Step -1
 				If .Rows(i).Cells(0).Value.ToString = d And .Rows(i).Cells(1).Value.ToString = l Then
 					actDimension(.Rows(i).Cells(3).Value.ToString, "A")
 					.Rows.RemoveAt(i)

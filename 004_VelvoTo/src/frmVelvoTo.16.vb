@@ -52,7 +52,7 @@ Partial Friend Class frmVelvoTo
                     ' With no sort property found, the level falls back to a standalone OPTIONS
                     ' clause, or "" when no flag is set.
                     If Len(optionLevel) = 0 Then
-                        optionLevel = options(r, 1)
+                        optionLevel = IIf(options(r, 1) = "", "", " " & options(r, 1))
                     End If
             End Select
         End With
@@ -90,6 +90,7 @@ Partial Friend Class frmVelvoTo
                     Else
                         options = ", "
                     End If
+                Else : options = options & ", "
                 End If
                 x = True
                 options = options & "UNIQUE_NAME"
@@ -101,6 +102,7 @@ Partial Friend Class frmVelvoTo
                     Else
                         options = ", "
                     End If
+                Else : options = options & ", "
                 End If
                 x = True
                 options = options & "UNIQUE_KEY"
@@ -112,6 +114,7 @@ Partial Friend Class frmVelvoTo
                     Else
                         options = ", "
                     End If
+                Else : options = options & ", "
                 End If
                 x = True
                 options = options & "NOTRELATEDTOFACTTABLE"
@@ -130,7 +133,7 @@ Partial Friend Class frmVelvoTo
             ' A null cell or a code that cannot be converted is swallowed here; whatever h held at
             ' that moment is returned.
             Try
-                If .Cells(10).Value.ToString = "1" Then
+                If .Cells(7).Value.ToString = "-1" Then
                     h = " HIDDEN"
                     ' Only the first character of cell 8 picks the HIDE_MEMBER_IF rule; other
                     ' values leave just " HIDDEN".
@@ -154,7 +157,7 @@ Partial Friend Class frmVelvoTo
     Private Function rootLevel(ByRef r As Integer) As String
         Dim h As String
         h = ""
-        Select Case dg10_1.ToString
+        Select Case Val(dg10_1.Rows(r).Cells(10).Value.ToString)
             Case 1
                 h = "ROOT_MEMBER_IF ROOT_IF_PARENT_IS_BLANK "
             Case 2
