@@ -1,0 +1,211 @@
+Imports System.Reflection
+Imports VelvoTo
+
+''' <summary>Page 10 through its own buttons; the modal dialogs they open are answered by Answers.</summary>
+Public Class Page10Tests
+
+    ''' <summary>
+    ''' Answers the modal forms the handlers open, from a timer that ticks inside their modal loops:
+    ''' the topmost dialog goes to the next step (posted, so a step may open a nested dialog), a
+    ''' message box is closed and its text kept in Messages.
+    ''' </summary>
+    Private NotInheritable Class Answers
+        Implements IDisposable
+        Private ReadOnly steps As New Queue(Of Action(Of Form))
+        Private ReadOnly t As New Timer With {.Interval = 50}
+        Private busy As Form
+        Public ReadOnly Messages As New List(Of String)
+
+        Public Sub New(ByVal ParamArray s() As Action(Of Form))
+            For Each a In s : steps.Enqueue(a) : Next
+            AddHandler t.Tick, AddressOf Tick
+            t.Start()
+        End Sub
+
+        Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+            Dim open = Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.Modal).ToArray()
+            If open.Length = 0 Then Return
+            Dim top = open(open.Length - 1)
+            If top.GetType().Namespace <> "VelvoTo" Then
+                Dim m = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Messages.Add(If(m Is Nothing, top.Text, CStr(m.GetValue(top))))
+                top.Close()
+            ElseIf steps.Count > 0 AndAlso top IsNot busy Then
+                busy = top
+                top.BeginInvoke(steps.Dequeue(), top)
+            End If
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            t.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>The form shown on page 10, with the columns page 3 would have left free.</summary>
+    Private Shared Function OpenPage10() As frmVelvoTo
+        Dim f = NewForm()
+        f.Show()
+        For Each c In {New Object() {"sales.order_date", "order_date", 3010}, New Object() {"product.category", "category", 3009},
+                       New Object() {"product.name", "product", 3009}, New Object() {"product.color", "color", 3009}}
+            f.dg03_0.Rows.Add("", "", "", c(0), c(1), locale.getMessage(c(2)), "")
+            f.dg03_1.Rows.Add("A")
+        Next
+        Run(f, "tabInit", 9, 1)
+        Return f
+    End Function
+
+    ''' <summary>A click as the user gives it; PerformClick does nothing on Mono once a modal dialog has
+    ''' run, as the forms behind it stay marked disabled.</summary>
+    Private Shared Sub Press(ByVal b As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Run(ByVal f As frmVelvoTo, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Return GetType(frmVelvoTo).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
+    End Function
+
+    Private Shared Sub Pick(ByVal f As frmVelvoTo, ByVal name As String)
+        For Each r As DataGridViewRow In f.dg10_0.Rows
+            If r.Cells(0).Value.ToString() = name Then f.dg10_0.CurrentCell = r.Cells(0)
+        Next
+    End Sub
+
+    Private Shared Sub AddDimension(ByVal f As frmVelvoTo, ByVal name As String, Optional ByVal more As Action(Of frmAddDimension) = Nothing)
+        Using New Answers(Sub(d As frmAddDimension)
+                              d.txtNombre.Text = name
+                              If more IsNot Nothing Then more(d)
+                              Press(d.cmd(0))
+                          End Sub)
+            Press(f._cmd10_0)
+        End Using
+    End Sub
+
+    Private Shared Sub AddLevel(ByVal f As frmVelvoTo, ByVal after As String, ByVal name As String, ByVal column As String, Optional ByVal more As Action(Of frmAddLevel) = Nothing)
+        Pick(f, after)
+        Using New Answers(Sub(l As frmAddLevel)
+                              l.txt(0).Text = name
+                              l.txt(1).Text = column
+                              If more IsNot Nothing Then more(l)
+                              Press(l.cmd(5))
+                          End Sub)
+            Press(f._cmd10_2)
+        End Using
+    End Sub
+
+    ''' <summary>A time dimension on order_date with year, quarter and month; a product dimension with
+    ''' category and product, the product level carrying a colour property.</summary>
+    Private Shared Sub TimeAndProduct(ByVal f As frmVelvoTo)
+        Using New Answers(Sub(d As frmAddDimension)
+                              d.txtNombre.Text = "Time"
+                              d.chk(0).Checked = True
+                              Press(d.cmdDTim)
+                              For i = 0 To 2
+                                  d.chkDTim(i).Checked = True
+                                  d.txtDTim(21 + i).Text = {"Year", "Quarter", "Month"}(i)
+                              Next
+                              Press(d.cmd(0))
+                          End Sub,
+                          Sub(s As frmSelectColumn)
+                              s.DataGridView1.CurrentCell = s.DataGridView1.Rows(0).Cells(0)
+                              Press(s.cmd(0))
+                          End Sub)
+            Press(f._cmd10_0)
+        End Using
+        AddDimension(f, "Product")
+        AddLevel(f, "Product", "Category", "category")
+        AddLevel(f, "Category", "Product", "product",
+                 Sub(l As frmAddLevel)
+                     Using New Answers(Sub(p As frmAddProperty)
+                                           p.txt(0).Text = "Color" : p.txt(1).Text = "color" : p.txt(2).Text = "Colour"
+                                           p.cmb(0).SelectedIndex = 1
+                                           Press(p.cmd(1))
+                                       End Sub)
+                         Press(l.cmd(1))
+                     End Using
+                 End Sub)
+    End Sub
+
+    Private Shared Sub AssertAligned(ByVal f As frmVelvoTo)
+        Assert.Equal(f.dg10_1.RowCount, f.dg10_0.RowCount)
+        For i = 0 To f.dg10_0.RowCount - 1
+            Dim hidden = f.dg10_1.Rows(i)
+            Assert.Equal(hidden.Cells(If(hidden.Cells(0).Value.ToString() = "D", 1, 2)).Value.ToString(), f.dg10_0.Rows(i).Cells(0).Value.ToString())
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TimeAndProductDimensionsBecomeTheDimensionsOfCreateCube()
+        Using f = OpenPage10()
+            TimeAndProduct(f)
+            Assert.Equal("CREATE CUBE [] (" & vbCrLf &
+                         "  DIMENSION [Time] TYPE TIME," & vbCrLf &
+                         "    LEVEL [Year] TYPE YEAR," & vbCrLf &
+                         "    LEVEL [Quarter] TYPE QUARTER," & vbCrLf &
+                         "    LEVEL [Month] TYPE MONTH," & vbCrLf &
+                         "  DIMENSION [Product]," & vbCrLf &
+                         "    LEVEL [Category]," & vbCrLf &
+                         "    LEVEL [Product]," & vbCrLf &
+                         "     PROPERTY [Color] TYPE " & locale.getMessage(3809) & " CAPTION ""Colour""" & vbCrLf & ")",
+                         Run(f, "genCube"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MovingAndRemovingLevelsAndDimensionsKeepsBothGridsAligned()
+        Using f = OpenPage10()
+            TimeAndProduct(f)
+            Pick(f, "Category")
+            Press(f._cmd10_4)
+            Assert.Equal("Category", f.dg10_1.Rows(6).Cells(2).Value)
+            AssertAligned(f)
+            Pick(f, "Category")
+            Press(f._cmd10_1)
+            AssertAligned(f)
+            Pick(f, "Time")
+            Press(f._cmd10_1)
+            AssertAligned(f)
+            Assert.Equal({"Product", "Product"}, f.dg10_0.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value.ToString()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADimensionWithoutLevelsIsRefused()
+        Using f = OpenPage10()
+            AddDimension(f, "Product")
+            AddLevel(f, "Product", "Category", "category")
+            AddDimension(f, "Store")
+            Using a As New Answers()
+                Press(f.cmdForward)
+                Assert.Equal({locale.getMessage(4514)}, a.Messages)
+            End Using
+            Assert.Equal(9, f.TabControl1.SelectedIndex)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OptionFlagsBecomeOptions()
+        Using f = OpenPage10()
+            AddDimension(f, "Product",
+                         Sub(d As frmAddDimension)
+                             Using New Answers(Sub(o As frmAddDimensionOption)
+                                                   o.chk(0).Checked = True : o.chk(3).Checked = True
+                                                   Press(o.cmd(0))
+                                               End Sub)
+                                 Press(d.cmd(2))
+                             End Using
+                         End Sub)
+            AddLevel(f, "Product", "Category", "category",
+                     Sub(l As frmAddLevel)
+                         Using New Answers(Sub(o As frmAddLevelOption)
+                                               o.chk(1).Checked = True : o.chk(2).Checked = True
+                                               Press(o.cmd(0))
+                                           End Sub)
+                             Press(l.cmd(4))
+                         End Using
+                     End Sub)
+            Dim cube = CStr(Run(f, "genCube"))
+            Assert.Contains("DIMENSION [Product] OPTIONS(UNIQUE_NAME, ALLOWSIBLINGSWITHSAMENAME)," & vbCrLf, cube)
+            Assert.Contains("LEVEL [Category] OPTIONS(UNIQUE_NAME, UNIQUE_KEY)" & vbCrLf, cube)
+        End Using
+    End Sub
+End Class
