@@ -44,7 +44,9 @@ Public Class Page10Tests
     ''' <summary>The form shown on page 10, with the columns page 3 would have left free.</summary>
     Private Shared Function OpenPage10() As frmVelvoTo
         Dim f = NewForm()
-        f.Show()
+        Using New Answers() ' Load reads the test host's arguments as a definition file and says it failed
+            f.Show()
+        End Using
         For Each c In {New Object() {"sales.order_date", "order_date", 3010}, New Object() {"product.category", "category", 3009},
                        New Object() {"product.name", "product", 3009}, New Object() {"product.color", "color", 3009}}
             f.dg03_0.Rows.Add("", "", "", c(0), c(1), locale.getMessage(c(2)), "")
