@@ -34,7 +34,7 @@ Public Class DataSourceTests
 
     Private Shared Function Page1(ByVal dsnName As String, ByVal user As String, ByVal password As String) As VelvoTo.frmVelvoTo
         Dim f = NewForm()
-        f.Show()
+        Answered(f, AddressOf f.Show)
         ' The DSN list button of page 1 (Load fills the list the same way through tabInit01).
         f._cmd01_0.PerformClick()
         f._txt01_0.Text = "Sales"

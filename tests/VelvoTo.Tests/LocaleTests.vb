@@ -1,7 +1,5 @@
 Imports VelvoTo
 
-' The forms and frmLocale's one component are shared by all tests: the test classes run one at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>The captions and messages that the locale component gives the program.</summary>
 Public Class LocaleTests

@@ -1,7 +1,7 @@
+Imports System.Reflection
+Imports VelvoTo
 Imports System.ComponentModel
 
-' WinForms on Mono takes one thread at a time: the tests that build forms run one after another.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>Builds the program's main form behind the licence check, as the designer does.</summary>
 Friend Module Wizard
@@ -13,4 +13,61 @@ Friend Module Wizard
         f.CreateControl()
         Return f
     End Function
+
+    ''' <summary>Clicks a button of the main form, which is built but not shown.</summary>
+    Public Sub Click(b As Button)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    End Sub
+
+    Public Sub Run(f As frmVelvoTo, name As String)
+        GetType(frmVelvoTo).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Answers what the program opens while a test runs it: closes every message box, and hands the
+    ''' dialog on top to the next step, one step a tick.
+    ''' </summary>
+    Friend Class Dialogs
+        Implements IDisposable
+        Private ReadOnly steps As New Queue(Of Action(Of Form))
+        Private ReadOnly t As New Timer With {.Interval = 5}
+        Private busy As Boolean
+        Private failed As Exception
+
+        Public Sub New()
+            AddHandler t.Tick, AddressOf Tick
+            t.Start()
+        End Sub
+
+        Public Sub [Then](Of T As Form)(ByVal stp As Action(Of T))
+            steps.Enqueue(Sub(o) stp(DirectCast(o, T)))
+        End Sub
+
+        Private Sub Tick(sender As Object, e As EventArgs)
+            Dim open = Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible).ToList()
+            Dim box = open.FirstOrDefault(Function(o) o.GetType().Name = "MessageBoxForm")
+            If box IsNot Nothing Then box.Close() : Return
+            If busy Or open.Count = 0 Or steps.Count = 0 Then Return
+            ' The step runs from the message queue, not inside this tick, so that ticks go on
+            ' closing the message boxes it opens.
+            busy = True
+            open.Last().BeginInvoke(New MethodInvoker(Sub() RunStep(open.Last())))
+        End Sub
+
+        Private Sub RunStep(dialog As Form)
+            Try
+                steps.Dequeue()(dialog)
+            Catch ex As Exception
+                failed = ex
+                dialog.Close()
+            End Try
+            busy = False
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            t.Dispose()
+            If failed IsNot Nothing Then Throw New Exception("dialog step", failed)
+            Assert.Empty(steps)
+        End Sub
+    End Class
 End Module
