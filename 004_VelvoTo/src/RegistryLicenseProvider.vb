@@ -41,7 +41,7 @@ Public Class RegistryLicenseProvider
 
     Public Function checkLicense(ByVal keyLic As String, ByVal guid As String, ByVal type As Type, ByVal instance As Object, ByVal registryKey As Microsoft.Win32.RegistryKey) As String
         Try
-            Dim toDay As Date = Today
+            Dim toDay As Date = DateAndTime.Today
             Dim des As New Des3("DES_KEY_PLACEHOLDER")
             checkLicense = keyLic
             Dim strArray() As String = keyLic.Split("|")
@@ -50,20 +50,20 @@ Public Class RegistryLicenseProvider
                 createFileLic(guid, registryKey)
                 strArray(0) = "Evaluation License"
                 strArray(1) = "E"
-                toDay = Today
+                toDay = DateAndTime.Today
                 toDay = toDay.AddDays(30)
                 strArray(2) = toDay.ToString("yyyyMMdd")
             End If
             If strArray(1) = "L" Then Return checkLicense
             If strArray(1) = "E" Then
                 toDay = New Date(strArray(2).Substring(0, 4), strArray(2).Substring(4, 2), strArray(2).Substring(6, 2))
-                If toDay < Today Then
+                If toDay < DateAndTime.Today Then
                     Throw New LicenseException(type, instance, "Evaluation license expired")
                 Else
                     '  Show spalsh screen with evaluation version (xxx days left).
                     Dim fSpalshScreen As New SplashScreen1
                     Dim ts As TimeSpan
-                    ts = toDay - Today
+                    ts = toDay - DateAndTime.Today
                     fSpalshScreen.Evaluation.Text = "Evaluation version (" & ts.Days & " days left)"
                     fSpalshScreen.guid = guid
                     fSpalshScreen.registryKey = registryKey
@@ -80,7 +80,7 @@ Public Class RegistryLicenseProvider
 
     Public Sub createFileLic(ByVal guid As String, ByVal registryKey As Microsoft.Win32.RegistryKey)
         Dim des As New Des3("DES_KEY_PLACEHOLDER")
-        Dim toDay As Date = Today
+        Dim toDay As Date = DateAndTime.Today
         toDay = toDay.AddDays(30)
         registryKey.SetValue(guid, des.EncryptData("Evaluation License|E|" & toDay.ToString("yyyyMMdd")))
     End Sub

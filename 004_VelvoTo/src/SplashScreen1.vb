@@ -40,7 +40,7 @@ Public NotInheritable Class SplashScreen1
             If strArray(1) = "E" Then
                 Dim toDay As Date
                 toDay = New Date(strArray(2).Substring(0, 4), strArray(2).Substring(4, 2), strArray(2).Substring(6, 2))
-                If toDay > Today Then
+                If toDay > DateAndTime.Today Then
                     Return True
                 Else
                     Return False
@@ -66,7 +66,7 @@ Public NotInheritable Class SplashScreen1
                 Dim toDay As New Date(strArray(2).Substring(0, 4), strArray(2).Substring(4, 2), strArray(2).Substring(6, 2))
                 Dim ts As TimeSpan
                 '  Eval or not eval...
-                ts = toDay - Today
+                ts = toDay - DateAndTime.Today
                 Me.Evaluation.Text = "Evaluation version (" & ts.Days & " days left)"
             End If
         Catch ex As Exception
