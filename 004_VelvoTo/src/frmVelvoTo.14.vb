@@ -262,7 +262,7 @@ End Sub
 740:        Case "Order"
 750:          dGAddRow(dg07_0, l)
 760:        Case "Sql"
-770:          g_sql = g_sql & fl(1)
+770:          g_sql = g_sql & IIf(g_sql = "", "", vbCrLf) & fl(1)
 780:        Case "Measure"
 790:          dGAddRow(dg09_0, l)
 800:          i = dg09_0.RowCount - 1
@@ -314,9 +314,9 @@ End Sub
 1220:       Case "Passthrough"
 1230:         _chk12_3.CheckState = CShort(fl(1))
 1240:       Case "CreateCube"
-1250:         g_cube = g_cube & fl(1)
+1250:         g_cube = g_cube & IIf(g_cube = "", "", vbCrLf) & fl(1)
 1260:       Case "InsertInto"
-1270:         g_insert = g_insert & fl(1)
+1270:         g_insert = g_insert & IIf(g_insert = "", "", vbCrLf) & fl(1)
 1280:       Case "Advanced"
 1290:         setAdvance(VB.IIf(fl(1) = 1, True, False))
 1300:       End Select

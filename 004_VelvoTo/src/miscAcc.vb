@@ -559,6 +559,7 @@ l0:
     ''' </summary>
     Public Sub dGAddRow(ByRef grd As DataGridView, ByRef v As String())
         On Error GoTo l0
+        ReDim Preserve v(grd.ColumnCount - 1) ' Mono adds a cell for each value past the last column
         grd.Rows.Add(v)
 
         Exit Sub
@@ -668,7 +669,7 @@ l0:
     ''' </summary>
     Public Function replaceField(ByRef str_Renamed As String) As String
 
-        replaceField = Replace(Replace(str_Renamed, "{{", "|"), "::", "=")
+        replaceField = Replace(Replace(str_Renamed, "{{", "|"), "::", "=") & ""
 
     End Function
 

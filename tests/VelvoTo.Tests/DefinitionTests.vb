@@ -1,0 +1,77 @@
+Imports System.Reflection
+Imports VelvoTo
+
+''' <summary>Definition files (File menu), the cube's connection string, the log and the menus.</summary>
+Public Class DefinitionTests
+
+    Private Shared Sub SetField(ByVal f As frmVelvoTo, ByVal name As String, ByVal v As Object)
+        GetType(frmVelvoTo).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, v)
+    End Sub
+
+    Private Shared Function Rows(ByVal g As DataGridView) As String()
+        Assert.All(g.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(g.ColumnCount, r.Cells.Count))
+        Return g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))).ToArray()
+    End Function
+
+    ''' <summary>A small design: two tables, two columns, a condition, a measure.</summary>
+    Private Shared Sub Fill(ByVal f As frmVelvoTo)
+        f.dg02_1.Rows.Add("", "", "sales", "s")
+        f.dg02_1.Rows.Add("", "", "product", "p")
+        f.dg03_0.Rows.Add("", "s", "sales", "s.year", "year", getMessage(3010), getMessage(3104))
+        f.dg03_0.Rows.Add("", "p", "product", "p.name", "a=b|c", getMessage(3009), getMessage(3104))
+        f.dg03_1.Rows.Add("A") : f.dg03_1.Rows.Add("A")
+        f.dg06_0.Rows.Add(False, True, "year", getMessage(3201), "2001", "", getMessage(3034), False)
+        f.dg09_0.Rows.Add("s", "amount", "Sales", getMessage(3501), getMessage(3505), getMessage(3524), False)
+        f._txt01_0.Text = "Cube=1"
+    End Sub
+
+    <Fact>
+    Public Sub SavedDefinitionOpensWithTheSameGrids()
+        Dim file = IO.Path.GetTempFileName()
+        Using f = NewForm(), d As New Dialogs
+            Fill(f)
+            Dim before = {Rows(f.dg02_1), Rows(f.dg03_0), Rows(f.dg03_1), Rows(f.dg06_0), Rows(f.dg09_0)}
+            SetField(f, "g_file", file)
+            SetField(f, "g_sql", "SELECT s.year" & vbCrLf & "FROM sales s" & vbCrLf & " WHERE s.year = 2001")
+            f.mnuFileSave_Click(Nothing, EventArgs.Empty)
+            Assert.EndsWith(" - " & file, f.Text)
+            f.dg03_0.Rows.Clear() : f._txt01_0.Text = ""
+            Run(f, "openDefinition")
+            Assert.Equal("Cube=1", f._txt01_0.Text)
+            Assert.Equal("SELECT s.year" & vbCrLf & "FROM sales s" & vbCrLf & " WHERE s.year = 2001", GetType(frmVelvoTo).GetField("g_sql", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+            Assert.Equal(before, {Rows(f.dg02_1), Rows(f.dg03_0), Rows(f.dg03_1), Rows(f.dg06_0), Rows(f.dg09_0)})
+        End Using
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub EnglishDefinitionOpensInSpanishWithItsLabelsTranslated()
+        Dim file = IO.Path.GetTempFileName()
+        Using f = NewForm(), d As New Dialogs
+            VelvoTo.My.MyProject.Forms.frmLocale.LorvoRoLoc1.setLocaleId("XX09")
+            Fill(f)
+            SetField(f, "g_file", file)
+            Run(f, "saveDefinition")
+            VelvoTo.My.MyProject.Forms.frmLocale.LorvoRoLoc1.setLocaleId("XX0a")
+            Run(f, "openDefinition")
+            Assert.Equal("XX0a", VelvoTo.My.MyProject.Forms.frmLocale.LorvoRoLoc1.localeId)
+            Assert.Equal({"Fecha", "Ninguna"}, {f.dg03_0.Rows(0).Cells(5).Value, f.dg03_0.Rows(0).Cells(6).Value})
+            Assert.Equal({"Igual (=)", "Y"}, {f.dg06_0.Rows(0).Cells(3).Value, f.dg06_0.Rows(0).Cells(6).Value})
+            Assert.Equal({"Suma", "Predeterminado"}, {f.dg09_0.Rows(0).Cells(3).Value, f.dg09_0.Rows(0).Cells(4).Value})
+            VelvoTo.My.MyProject.Forms.frmLocale.LorvoRoLoc1.setLocaleId("XX09")
+        End Using
+        IO.File.Delete(file)
+    End Sub
+
+    <Theory>
+    <InlineData("a=b|c")>
+    <InlineData("x")>
+    <InlineData("")>
+    Public Sub ChangeFieldAndSplitFieldGiveBackTheValue(ByVal v As String)
+        ' A definition line: the key, "=", the escaped value; replaceField undoes changeField.
+        Dim flds = splitField("Column=" & changeField(v) & "|")
+        Dim fl = Split(flds(0), "=")
+        Assert.Equal(2, fl.Length)
+        Assert.Equal(v, replaceField(Split(fl(1), "|")(0)))
+    End Sub
+End Class
