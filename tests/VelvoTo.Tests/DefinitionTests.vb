@@ -74,4 +74,21 @@ Public Class DefinitionTests
         Assert.Equal(2, fl.Length)
         Assert.Equal(v, replaceField(Split(fl(1), "|")(0)))
     End Sub
+    <Fact>
+    Public Sub CubeInstructionIsTheConnectionStringHandedToOleDb()
+        Using f = NewForm()
+            f._txt01_0.Text = "Sales "
+            f.lblArch.Text = "C:\out\Sales.cub"
+            SetField(f, "g_cnStr", "DSN=VelvoToSample;UID=velvoto;PWD=""velvoto"";")
+            SetField(f, "g_cube", "CREATE CUBE [Sales] (DIMENSION [Year])")
+            SetField(f, "g_insert", "INSERT INTO Sales ([Year]) SELECT year FROM sales")
+            Dim cube = GetType(frmVelvoTo).GetMethod("cubeInstruction", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Assert.Equal("Provider=MSOLAP; Initial Catalog=[Sales]; Data Source=C:\out\Sales.cub; " &
+                         "CreateCube=CREATE CUBE [Sales] (DIMENSION [Year]);InsertInto=INSERT INTO Sales ([Year]) SELECT year FROM sales;" &
+                         "Source_DSN=""DSN=VelvoToSample;UID=velvoto;PWD=velvoto;""; UseExistingFile=False;", cube.Invoke(f, {""}))
+            ' One cube file per value of the slicing field, its characters made safe for a file name.
+            f._opt12_1.Checked = True
+            Assert.Contains("Data Source=C:\out\2001_A.cub; ", CStr(cube.Invoke(f, {"2001/A"})))
+        End Using
+    End Sub
 End Class
