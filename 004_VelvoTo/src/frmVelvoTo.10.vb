@@ -152,6 +152,7 @@ L1:
                         Else
                             frmRep.gSql = g_sql
                         End If
+                        frmRep.sqlRefresh()
                         frmRep.ShowDialog()
                     End If
                     endApp()
