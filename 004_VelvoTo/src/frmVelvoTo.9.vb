@@ -560,7 +560,7 @@ ErrorHandler:
         On Error Resume Next
         ' The help file is looked for next to the executable. Under Resume Next only raised errors
         ' reach the message box.
-        r = ShellExecute(Me.Handle.ToInt32, "Open", My.Application.Info.DirectoryPath & "\VelvoTo.en.chm", "", "", 1)
+        Process.Start(My.Application.Info.DirectoryPath & "\VelvoTo.en.chm")
         If Err.Number Then MsgBox(Err.Description)
     End Sub
     Private Sub setAdvance(ByRef v As Boolean)

@@ -389,7 +389,7 @@ L0:
     Public Sub execute(ByRef arch As String)
         Dim ing As Integer
         On Error GoTo L0
-        ing = ShellExecute(1, "Open", arch, "", "", SW_NORMAL)
+        Process.Start(arch)
         Exit Sub
 L0:
         MsgBox(locale.getMessage(8) & " " & arch, 0, locale.getMessage(7))

@@ -91,4 +91,24 @@ Public Class DefinitionTests
             Assert.Contains("Data Source=C:\out\2001_A.cub; ", CStr(cube.Invoke(f, {"2001/A"})))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AdvancedShowsAndHidesItsControlsAndAboutShowsTheAboutBox()
+        Dim shown = Function(c As Control) CBool(GetType(Control).GetField("is_visible", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(c))
+        Using f = NewForm(), d As New Dialogs
+            f.mnuOpcionesAvanzado_Click(Nothing, EventArgs.Empty)
+            Dim on1 = f.mnuOpcionesAvanzado.Checked
+            Assert.Equal(on1, shown(f._chk12_0))
+            Assert.Equal(on1, shown(f._cmd12_1))
+            f.mnuOpcionesAvanzado_Click(Nothing, EventArgs.Empty)
+            Assert.Equal(Not on1, shown(f._chk12_4))
+            Dim about As String = Nothing
+            d.Then(Sub(s As frmSplash)
+                       about = s.Text
+                       s.Close()
+                   End Sub)
+            f.mnuHelpAbout_Click(Nothing, EventArgs.Empty)
+            Assert.NotNull(about)
+        End Using
+    End Sub
 End Class
