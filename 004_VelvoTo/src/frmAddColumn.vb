@@ -96,8 +96,8 @@ Friend Class frmAddColumn
             Case 1
                 gOk = False
         End Select
-        ' Hide rather than close keeps the form and its values readable after the dialog returns.
-        Me.Hide()
+        ' Closing a dialog shown with ShowDialog does not dispose it; Mono only enables the forms behind it again on close.
+        Me.Close()
     End Sub
     Public Sub addColumns(ByRef catalog As String, ByRef tipo As String, ByRef schema As String, ByRef table As String, ByRef alias_Renamed As String, ByRef db As String)
         Dim x As Integer

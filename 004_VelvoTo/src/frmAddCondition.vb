@@ -79,11 +79,11 @@ Friend Class frmAddCondition
 				Else
 					' Hidden, not closed, so gOk stays readable.
 					gOk = True
-					Me.Hide()
+					Me.Close()
 				End If
 			Case 1
 				gOk = False
-				Me.Hide()
+				Me.Close()
 				
 		End Select
 	End Sub

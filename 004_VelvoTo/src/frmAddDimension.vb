@@ -41,8 +41,8 @@ Friend Class frmAddDimension
                 f.Close()
                 Exit Sub
         End Select
-        ' Hides instead of closing so the caller can still read gOk and the controls.
-        Me.Hide()
+        ' Closing a dialog shown with ShowDialog does not dispose it; Mono only enables the forms behind it again on close.
+        Me.Close()
     End Sub
 
     Private Sub cmdDTim_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDTim.Click

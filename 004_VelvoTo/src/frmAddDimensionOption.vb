@@ -36,7 +36,7 @@ Friend Class frmAddDimensionOption
             Case 1 ' cancelar
                 gOk = False
         End Select
-        Me.Hide()
+        Me.Close()
     End Sub
 
 End Class

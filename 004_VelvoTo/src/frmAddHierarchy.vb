@@ -13,7 +13,7 @@ Friend Class frmAddHierarchy
     Private Sub cmd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd.Click
         ' cmd(0) accepts, cmd(1) cancels; the caller reads vOk after the dialog hides.
         vOk = (cmd.GetIndex(eventSender) = 0)
-        Me.Hide()
+        Me.Close()
     End Sub
 
 End Class

@@ -52,10 +52,10 @@ Friend Class frmAddLevel
                 ' gLevels lists the other levels of the dimension as "name|".
                 If InStr(1, "|" & gLevels, "|" & txt(0).Text & "|", CompareMethod.Text) > 0 Then MsgBox(locale.getMessage(3546), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
                 gOk = True
-                Me.Hide()
+                Me.Close()
             Case 6 ' cancelar
                 gOk = False
-                Me.Hide()
+                Me.Close()
         End Select
     End Sub
 

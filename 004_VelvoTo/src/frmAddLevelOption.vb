@@ -58,7 +58,7 @@ Friend Class frmAddLevelOption
                 End If
                 Exit Sub
         End Select
-        Me.Hide()
+        Me.Close()
     End Sub
 
 End Class

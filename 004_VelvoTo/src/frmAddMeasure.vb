@@ -35,8 +35,8 @@ Friend Class frmAddMeasure
             Case 1 ' cancelar
                 gOk = False
         End Select
-        ' Hides instead of closing so the caller can still read gOk and the controls.
-        Me.Hide()
+        ' Closing a dialog shown with ShowDialog does not dispose it; Mono only enables the forms behind it again on close.
+        Me.Close()
     End Sub
 
     Private Sub frmAddMeasure_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

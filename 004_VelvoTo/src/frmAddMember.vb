@@ -25,8 +25,8 @@ Friend Class frmAddMember
             Case 1 ' cancelar
                 gOk = False
         End Select
-        ' Hides instead of closing so the caller can still read gOk and the controls.
-        Me.Hide()
+        ' Closing a dialog shown with ShowDialog does not dispose it; Mono only enables the forms behind it again on close.
+        Me.Close()
     End Sub
 
     Private Sub cmb_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmb.SelectedIndexChanged

@@ -33,7 +33,7 @@ Friend Class frmAddProperty
             Case 2 ' cancelar
                 gOk = False
         End Select
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub txt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txt.Enter

@@ -40,11 +40,11 @@ Friend Class frmAddTable
 
                 gOk = True
                 ' Hiding rather than closing keeps gOk and the alias field readable by the caller.
-                Me.Hide()
+                Me.Close()
 
             Case 1
                 gOk = False
-                Me.Hide()
+                Me.Close()
 
         End Select
 

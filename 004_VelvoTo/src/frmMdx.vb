@@ -53,11 +53,11 @@ Partial Friend Class frmMdx
                     gModInsert = False
                 End If
                 gOk = True
-                ' Hide leaves the form undisposed, so its public flags stay readable.
-                Me.Hide()
+                ' Closing a dialog shown with ShowDialog does not dispose it; Mono only enables the forms behind it again on close.
+                Me.Close()
             Case 3
                 gOk = False
-                Me.Hide()
+                Me.Close()
         End Select
 	End Sub
 End Class

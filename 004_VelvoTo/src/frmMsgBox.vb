@@ -5,7 +5,7 @@ Partial Friend Class frmMsgBox
     Public msg As String
     Public cap As String
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 
     ''' <summary>

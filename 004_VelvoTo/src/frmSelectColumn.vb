@@ -40,12 +40,12 @@ Friend Class frmSelectColumn
                         Me.gCol = New String(.Cells(1).Value.ToString.ToCharArray)
                         Me.gOk = True
                         ' Hide, not Close, so gCol and gOk stay readable.
-                        Me.Hide()
+                        Me.Close()
                     End If
                 End With
             Case 1
                 Me.gOk = False
-                Me.Hide()
+                Me.Close()
         End Select
     End Sub
 

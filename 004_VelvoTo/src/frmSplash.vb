@@ -12,7 +12,7 @@ Friend Class frmSplash
 	
 	
     Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClose.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 	
     ''' <summary>
@@ -35,6 +35,6 @@ Friend Class frmSplash
     Private Sub tmrSplash_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrSplash.Tick
         ' Stopped first so this tick does not repeat.
         Me.tmrSplash.Enabled = False
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

@@ -20,14 +20,14 @@ Friend Class frmSql
 		Select Case Index
 			Case 1 'Cancel
 				gOk = False
-				Me.Hide()
+				Me.Close()
 			Case 2 'Aplicar, close and set gOk from the answer. the sql is in the text box
 				If MsgBox(locale.getMessage(4203) & vbCrLf & locale.getMessage(4205), MsgBoxStyle.YesNo, miscAcc.vProdName) = MsgBoxResult.Yes Then
 					gOk = True
 				Else
 					gOk = False
 				End If
-				Me.Hide()
+				Me.Close()
 			Case 3 'Datos
 				frmD = New frmViewData()
                 mensajes.initDialog(frmD)

@@ -13,7 +13,7 @@ Friend Class frmViewData
     Public gCn_Odbc As System.Data.Odbc.OdbcConnection
     Public gErr As Boolean 'Set to true when an error occurs while refreshing
     Private Sub cmdAceptar_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAceptar.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub cmdSave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSave.Click
