@@ -1,4 +1,6 @@
 Imports VelvoTo
+Imports System.Reflection
+Imports System.Data
 
 ''' <summary>The wizard's pages and dialogs as a user drives them, behind the licence check.</summary>
 Public Class WizardTests
@@ -19,6 +21,51 @@ Public Class WizardTests
             End Using
             Assert.True(m.gOk)
             Assert.True(f.Enabled)
+        End Using
+    End Sub
+    ''' <summary>Page 1 connected to the sample DSN; pages 2 and 3 with the given tables, each under its alias.</summary>
+    Private Shared Function Page3(ByVal ParamArray tables() As String) As frmVelvoTo
+        Dim f = NewForm()
+        Using d As New Dialogs
+            f.Show()
+        End Using
+        f._cmd01_0.PerformClick()
+        f._txt01_0.Text = "Sales"
+        f._cmb01_1.SelectedIndex = f._cmb01_1.Items.IndexOf("VelvoToSample")
+        f._txt01_2.Text = "velvoto"
+        f._txt01_3.Text = "velvoto"
+        Click(f.cmdForward)
+        For Each r As DataGridViewRow In f.dg02_0.Rows
+            If tables.Contains(r.Cells(2).Value.ToString) Then f.dg02_1.Rows.Add(r.Cells(0).Value, r.Cells(1).Value, r.Cells(2).Value, r.Cells(2).Value)
+        Next
+        Click(f.cmdForward)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ThePreviewRunsTheGeneratedSqlOfTwoJoinedTablesACalculatedColumnAndACondition()
+        Using f = Page3("sales", "product")
+            Assert.Equal(2, f.TabControl1.SelectedIndex)
+            ' As _cmd03_0 adds a calculated column, _cmd04_0 a join and _cmd06_0 a condition.
+            f.dg03_0.Rows.Add("", "", "", "sales.quantity * product.price", "gross", locale.getMessage(3011), locale.getMessage(3104))
+            f.dg03_1.Rows.Add("A")
+            f.dg04_4.Rows.Add("sales", "sales.product_id", "product", "product.product_id")
+            Dim c = f.dg06_0.Rows.Add("False", "False", "category", locale.getMessage(3201), "'Drinks'", "", "", "False")
+            f.dg06_0.Rows(c).Cells(6).Value = locale.getMessage(3034)
+
+            ' As _cmd08_1 hands the generated SQL to the preview.
+            Dim v As New frmViewData
+            v.gCn_Type = "odbc"
+            v.gCn_Odbc = DirectCast(GetType(frmVelvoTo).GetField("g_OdbcSource", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Odbc.OdbcConnection)
+            v.gSql = CStr(GetType(frmVelvoTo).GetMethod("genSQL", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {"", True}))
+            v.sqlRefresh()
+            Assert.False(v.gErr)
+            Dim rows = DirectCast(v.DataGridView1.DataSource, DataTable)
+            Assert.Equal(18, rows.Rows.Count)
+            For Each r As DataRow In rows.Rows
+                Assert.Equal("Drinks", r("category"))
+                Assert.Equal(CDec(r("amount")), CDec(r("gross")))
+            Next
         End Using
     End Sub
 End Class
