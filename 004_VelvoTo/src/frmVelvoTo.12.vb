@@ -344,8 +344,8 @@ Partial Friend Class frmVelvoTo
                 x = False
                 For i = 0 To .RowCount - 1
                     ' GROUP BY lists the expression of every row marked with message 3104 in cell
-                    ' 5. Rows with an empty cell 1 are skipped.
-                    If .Rows(i).Cells(5).Value.ToString = locale.getMessage(3104) And dg03_0.Rows(i).Cells(1).Value.ToString <> "" Then
+                    ' 6. Rows with an empty cell 1 are skipped.
+                    If .Rows(i).Cells(6).Value.ToString = locale.getMessage(3104) And dg03_0.Rows(i).Cells(1).Value.ToString <> "" Then
                         'Nagrupado
                         If x Then
                             tmp = tmp & ", "

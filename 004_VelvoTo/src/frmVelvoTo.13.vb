@@ -38,15 +38,15 @@ Partial Friend Class frmVelvoTo
                 Case locale.getMessage(3104)
                     d = campo
                 Case locale.getMessage(3105)
-                    d = "COUNT(field)"
+                    d = "COUNT(" & campo & ")"
                 Case locale.getMessage(3106)
-                    d = "SUM(field)"
+                    d = "SUM(" & campo & ")"
                 Case locale.getMessage(3107)
-                    d = "AVG(field)"
+                    d = "AVG(" & campo & ")"
                 Case locale.getMessage(3108)
-                    d = "MIN(field)"
+                    d = "MIN(" & campo & ")"
                 Case locale.getMessage(3109)
-                    d = "MAX(field)"
+                    d = "MAX(" & campo & ")"
             End Select
         End With
         paintField = d

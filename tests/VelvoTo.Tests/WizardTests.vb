@@ -68,4 +68,25 @@ Public Class WizardTests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AnAggregatedColumnGroupsTheSqlByTheOthers()
+        Using f = Page3("sales", "product")
+            For i = f.dg03_0.RowCount - 1 To 0 Step -1
+                Dim expr = f.dg03_0.Rows(i).Cells(3).Value.ToString
+                If expr = "sales.amount" Then f.dg03_0.Rows(i).Cells(6).Value = locale.getMessage(3106)
+                If expr <> "sales.amount" And expr <> "product.category" Then f.dg03_0.Rows.RemoveAt(i)
+            Next
+            f.dg04_4.Rows.Add("sales", "sales.product_id", "product", "product.product_id")
+            Dim v As New frmViewData
+            v.gCn_Type = "odbc"
+            v.gCn_Odbc = DirectCast(GetType(frmVelvoTo).GetField("g_OdbcSource", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Odbc.OdbcConnection)
+            v.gSql = CStr(GetType(frmVelvoTo).GetMethod("genSQL", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {"", True}))
+            Assert.Contains("SUM(sales.amount)", v.gSql)
+            Assert.Matches("GROUP BY\s+product\.category", v.gSql)
+            v.sqlRefresh()
+            Assert.False(v.gErr)
+            Assert.Equal(3, DirectCast(v.DataGridView1.DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
 End Class
