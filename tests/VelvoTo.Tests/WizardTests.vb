@@ -89,4 +89,26 @@ Public Class WizardTests
             Assert.Equal(3, DirectCast(v.DataGridView1.DataSource, DataTable).Rows.Count)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Page4JoinsTheTwoTablesOnTheColumnsPicked()
+        Using f = Page3("sales", "product")
+            Click(f.cmdForward)
+            Assert.Equal(3, f.TabControl1.SelectedIndex)
+            Dim row = Function(g As DataGridView, table As String) g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value.ToString = table).Index
+            f.dg04_0.CurrentCell = f.dg04_0.Rows(row(f.dg04_0, "sales")).Cells(0)
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.dg04_0, {EventArgs.Empty})
+            Dim col = f.dg04_2.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value.ToString = "product_id").Index
+            f.dg04_2.CurrentCell = f.dg04_2.Rows(col).Cells(0)
+            f.dg04_1.CurrentCell = f.dg04_1.Rows(row(f.dg04_1, "product")).Cells(0)
+            ' Nothing in the program fills dg04_3 (no dg04_1 handler); the test puts the column there.
+            f.dg04_3.Rows.Add("product_id")
+            f.dg04_3.CurrentCell = f.dg04_3.Rows(0).Cells(0)
+            Click(f._cmd04_0)
+            Assert.Equal(1, f.dg04_4.RowCount)
+            Assert.Equal({"sales", "sales.product_id", "product", "product.product_id"}, f.dg04_4.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value.ToString).ToArray())
+            Dim valid = GetType(frmVelvoTo).GetMethod("tabValid04", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Assert.True(CBool(valid.Invoke(f, Nothing)))
+        End Using
+    End Sub
 End Class
