@@ -506,7 +506,7 @@ L1:
         initDialog(dia)
 
         With dg09_0.CurrentRow
-            If .Index >= 0 Then
+            If dg09_0.CurrentRow IsNot Nothing Then
                 ' The current measure's field is passed with "A" before the dialog opens. The
                 ' chosen field is passed with "M" only when the dialog is confirmed.
                 actDimension(.Cells(1).Value.ToString, "A")

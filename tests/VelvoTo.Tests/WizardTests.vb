@@ -111,4 +111,24 @@ Public Class WizardTests
             Assert.True(CBool(valid.Invoke(f, Nothing)))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Page9AddsTwoMeasuresThroughTheDialogAndMovesOneUp()
+        Using f = Page3("sales", "product")
+            For Each m In {"amount", "quantity"}
+                Using d As New Dialogs
+                    d.Then(Of frmAddMeasure)(Sub(x)
+                                                 x.DataGridView1.CurrentCell = x.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString = "sales." & m).Cells(1)
+                                                 x.txt(0).Text = m
+                                                 Click(x.cmd(0))
+                                             End Sub)
+                    Click(f._cmd09_0)
+                End Using
+            Next
+            Assert.Equal({"amount", "quantity"}, f.dg09_0.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value.ToString).ToArray())
+            f.dg09_0.CurrentCell = f.dg09_0.Rows(1).Cells(2)
+            Click(f._cmd09_3)
+            Assert.Equal({"quantity", "amount"}, f.dg09_0.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value.ToString).ToArray())
+        End Using
+    End Sub
 End Class
