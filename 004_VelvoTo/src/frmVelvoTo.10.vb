@@ -177,21 +177,21 @@ L1:
         Err.Clear()
     End Sub
 
-    Private Sub dg04_0_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg04_0.Click
+    Private Sub dg04_0_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg04_0.Click, dg04_1.Click
         On Error GoTo L1
         ' -------------------------------------------------
         Dim dt As New DataTable
         ' -------------------------------------------------
 
-        With dg04_0
+        With CType(sender, DataGridView)
             Dim CurRow As Integer = .CurrentRow.Index
             If CurRow >= 0 Then
                 On Error Resume Next
-                With dg04_2
+                With IIf(sender Is dg04_1, dg04_3, dg04_2)
                     .Rows.Clear()
 
                     dt = getTableSchema(g_cnType, g_OleDbSource, g_OdbcSource, g_tableCatalog, _
-                    dg04_0.Rows(CurRow).Cells(0).Value.ToString, dg04_0.Rows(CurRow).Cells(1).Value.ToString, lblDatabase.Text)
+                    sender.Rows(CurRow).Cells(0).Value.ToString, sender.Rows(CurRow).Cells(1).Value.ToString, lblDatabase.Text)
                     ' The schema call ran with errors suppressed. Any error switches to reading
                     ' the column names from a SELECT * result instead.
                     If Err.Description = "" Then

@@ -101,9 +101,8 @@ Public Class WizardTests
             Dim col = f.dg04_2.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value.ToString = "product_id").Index
             f.dg04_2.CurrentCell = f.dg04_2.Rows(col).Cells(0)
             f.dg04_1.CurrentCell = f.dg04_1.Rows(row(f.dg04_1, "product")).Cells(0)
-            ' Nothing in the program fills dg04_3 (no dg04_1 handler); the test puts the column there.
-            f.dg04_3.Rows.Add("product_id")
-            f.dg04_3.CurrentCell = f.dg04_3.Rows(0).Cells(0)
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.dg04_1, {EventArgs.Empty})
+            f.dg04_3.CurrentCell = f.dg04_3.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value.ToString = "product_id").Cells(0)
             Click(f._cmd04_0)
             Assert.Equal(1, f.dg04_4.RowCount)
             Assert.Equal({"sales", "sales.product_id", "product", "product.product_id"}, f.dg04_4.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value.ToString).ToArray())
