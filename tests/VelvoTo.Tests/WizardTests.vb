@@ -130,4 +130,22 @@ Public Class WizardTests
             Assert.Equal({"quantity", "amount"}, f.dg09_0.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value.ToString).ToArray())
         End Using
     End Sub
+    <Fact>
+    Public Sub Page6AddsAConditionThroughTheDialog()
+        Using f = Page3("sales", "product")
+            f.dg04_4.Rows.Add("sales", "sales.product_id", "product", "product.product_id")
+            Using d As New Dialogs
+                d.Then(Of frmAddCondition)(Sub(x)
+                                               x.DataGridView1.CurrentCell = x.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "product.category").Cells(3)
+                                               x.cmb(0).SelectedIndex = 0
+                                               x.txt(0).Text = "'Drinks'"
+                                               Click(x.cmd(0))
+                                           End Sub)
+                Click(f._cmd06_0)
+            End Using
+            Assert.Equal(1, f.dg06_0.RowCount)
+            Dim sql = CStr(GetType(frmVelvoTo).GetMethod("genSQL", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {"", True}))
+            Assert.Matches("WHERE \(\s+sales\.product_id = product\.product_id\s+AND\s+product\.category = 'Drinks' \)", sql)
+        End Using
+    End Sub
 End Class
