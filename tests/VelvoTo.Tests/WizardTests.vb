@@ -148,4 +148,26 @@ Public Class WizardTests
             Assert.Matches("WHERE \(\s+sales\.product_id = product\.product_id\s+AND\s+product\.category = 'Drinks' \)", sql)
         End Using
     End Sub
+    <Fact>
+    Public Sub Page13KeepsTheCubeStatementEditedInViewMdx()
+        Using f = Page3("sales")
+            Dim shown = ""
+            Using d As New Dialogs
+                ' gModCube as the confirmation of cmd(0) leaves it; the helper only closes message boxes.
+                d.Then(Of frmMdx)(Sub(x)
+                                      x.gModCube = True
+                                      x.txt(0).Text = "CREATE CUBE edited"
+                                      Click(x.cmd(2))
+                                  End Sub)
+                Click(f._cmd13_1)
+                d.Then(Of frmMdx)(Sub(x)
+                                      shown = x.txt(0).Text
+                                      Click(x.cmd(3))
+                                  End Sub)
+                Click(f._cmd13_1)
+            End Using
+            Assert.Equal("CREATE CUBE edited", shown)
+            Assert.Equal("", CStr(GetType(frmVelvoTo).GetField("g_insert", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+        End Using
+    End Sub
 End Class
