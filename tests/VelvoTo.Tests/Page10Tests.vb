@@ -1,50 +1,13 @@
 Imports System.Reflection
 Imports VelvoTo
 
-''' <summary>Page 10 through its own buttons; the modal dialogs they open are answered by Answers.</summary>
+''' <summary>Page 10 through its own buttons; the modal dialogs they open are answered by Dialogs.</summary>
 Public Class Page10Tests
-
-    ''' <summary>
-    ''' Answers the modal forms the handlers open, from a timer that ticks inside their modal loops:
-    ''' the topmost dialog goes to the next step (posted, so a step may open a nested dialog), a
-    ''' message box is closed and its text kept in Messages.
-    ''' </summary>
-    Private NotInheritable Class Answers
-        Implements IDisposable
-        Private ReadOnly steps As New Queue(Of Action(Of Form))
-        Private ReadOnly t As New Timer With {.Interval = 50}
-        Private busy As Form
-        Public ReadOnly Messages As New List(Of String)
-
-        Public Sub New(ByVal ParamArray s() As Action(Of Form))
-            For Each a In s : steps.Enqueue(a) : Next
-            AddHandler t.Tick, AddressOf Tick
-            t.Start()
-        End Sub
-
-        Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
-            Dim open = Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.Modal).ToArray()
-            If open.Length = 0 Then Return
-            Dim top = open(open.Length - 1)
-            If top.GetType().Namespace <> "VelvoTo" Then
-                Dim m = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                Messages.Add(If(m Is Nothing, top.Text, CStr(m.GetValue(top))))
-                top.Close()
-            ElseIf steps.Count > 0 AndAlso top IsNot busy Then
-                busy = top
-                top.BeginInvoke(steps.Dequeue(), top)
-            End If
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            t.Dispose()
-        End Sub
-    End Class
 
     ''' <summary>The form shown on page 10, with the columns page 3 would have left free.</summary>
     Private Shared Function OpenPage10() As frmVelvoTo
         Dim f = NewForm()
-        Using New Answers() ' Load reads the test host's arguments as a definition file and says it failed
+        Using New Dialogs() ' Load reads the test host's arguments as a definition file and says it failed
             f.Show()
         End Using
         For Each c In {New Object() {"sales.order_date", "order_date", 3010}, New Object() {"product.category", "category", 3009},
@@ -73,7 +36,7 @@ Public Class Page10Tests
     End Sub
 
     Private Shared Sub AddDimension(ByVal f As frmVelvoTo, ByVal name As String, Optional ByVal more As Action(Of frmAddDimension) = Nothing)
-        Using New Answers(Sub(d As frmAddDimension)
+        Using New Dialogs(Sub(d As frmAddDimension)
                               d.txtNombre.Text = name
                               If more IsNot Nothing Then more(d)
                               Press(d.cmd(0))
@@ -84,7 +47,7 @@ Public Class Page10Tests
 
     Private Shared Sub AddLevel(ByVal f As frmVelvoTo, ByVal after As String, ByVal name As String, ByVal column As String, Optional ByVal more As Action(Of frmAddLevel) = Nothing)
         Pick(f, after)
-        Using New Answers(Sub(l As frmAddLevel)
+        Using New Dialogs(Sub(l As frmAddLevel)
                               l.txt(0).Text = name
                               l.txt(1).Text = column
                               If more IsNot Nothing Then more(l)
@@ -97,7 +60,7 @@ Public Class Page10Tests
     ''' <summary>A time dimension on order_date with year, quarter and month; a product dimension with
     ''' category and product, the product level carrying a colour property.</summary>
     Private Shared Sub TimeAndProduct(ByVal f As frmVelvoTo)
-        Using New Answers(Sub(d As frmAddDimension)
+        Using New Dialogs(Sub(d As frmAddDimension)
                               d.txtNombre.Text = "Time"
                               d.chk(0).Checked = True
                               Press(d.cmdDTim)
@@ -117,7 +80,7 @@ Public Class Page10Tests
         AddLevel(f, "Product", "Category", "category")
         AddLevel(f, "Category", "Product", "product",
                  Sub(l As frmAddLevel)
-                     Using New Answers(Sub(p As frmAddProperty)
+                     Using New Dialogs(Sub(p As frmAddProperty)
                                            p.txt(0).Text = "Color" : p.txt(1).Text = "color" : p.txt(2).Text = "Colour"
                                            p.cmb(0).SelectedIndex = 1
                                            Press(p.cmd(1))
@@ -176,7 +139,7 @@ Public Class Page10Tests
             AddDimension(f, "Product")
             AddLevel(f, "Product", "Category", "category")
             AddDimension(f, "Store")
-            Using a As New Answers()
+            Using a As New Dialogs()
                 Press(f.cmdForward)
                 Assert.Equal({locale.getMessage(4514)}, a.Messages)
             End Using
@@ -189,7 +152,7 @@ Public Class Page10Tests
         Using f = OpenPage10()
             AddDimension(f, "Product",
                          Sub(d As frmAddDimension)
-                             Using New Answers(Sub(o As frmAddDimensionOption)
+                             Using New Dialogs(Sub(o As frmAddDimensionOption)
                                                    o.chk(0).Checked = True : o.chk(3).Checked = True
                                                    Press(o.cmd(0))
                                                End Sub)
@@ -198,7 +161,7 @@ Public Class Page10Tests
                          End Sub)
             AddLevel(f, "Product", "Category", "category",
                      Sub(l As frmAddLevel)
-                         Using New Answers(Sub(o As frmAddLevelOption)
+                         Using New Dialogs(Sub(o As frmAddLevelOption)
                                                o.chk(1).Checked = True : o.chk(2).Checked = True
                                                Press(o.cmd(0))
                                            End Sub)

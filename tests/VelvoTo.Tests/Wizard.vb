@@ -24,17 +24,20 @@ Friend Module Wizard
     End Sub
 
     ''' <summary>
-    ''' Answers what the program opens while a test runs it: closes every message box, and hands the
-    ''' dialog on top to the next step, one step a tick.
+    ''' Answers what the program opens while a test runs it, from a timer that ticks inside the modal
+    ''' loops: closes every message box (its text kept in Messages), and hands the dialog on top to
+    ''' the next step, posted, so that a step may open a nested dialog that the step after answers.
     ''' </summary>
     Friend Class Dialogs
         Implements IDisposable
         Private ReadOnly steps As New Queue(Of Action(Of Form))
         Private ReadOnly t As New Timer With {.Interval = 5}
-        Private busy As Boolean
+        Private busy As Form
         Private failed As Exception
+        Public ReadOnly Messages As New List(Of String)
 
-        Public Sub New()
+        Public Sub New(ByVal ParamArray s() As Action(Of Form))
+            For Each a In s : steps.Enqueue(a) : Next
             AddHandler t.Tick, AddressOf Tick
             t.Start()
         End Sub
@@ -44,14 +47,17 @@ Friend Module Wizard
         End Sub
 
         Private Sub Tick(sender As Object, e As EventArgs)
-            Dim open = Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible).ToList()
-            Dim box = open.FirstOrDefault(Function(o) o.GetType().Name = "MessageBoxForm")
-            If box IsNot Nothing Then box.Close() : Return
-            If busy Or open.Count = 0 Or steps.Count = 0 Then Return
-            ' The step runs from the message queue, not inside this tick, so that ticks go on
-            ' closing the message boxes it opens.
-            busy = True
-            open.Last().BeginInvoke(New MethodInvoker(Sub() RunStep(open.Last())))
+            Dim open = Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible AndAlso o.Modal).ToList()
+            If open.Count = 0 Then Return
+            Dim top = open.Last()
+            If top.GetType().Namespace <> "VelvoTo" Then
+                Dim m = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Messages.Add(If(m Is Nothing, top.Text, CStr(m.GetValue(top))))
+                top.Close()
+            ElseIf steps.Count > 0 AndAlso top IsNot busy Then
+                busy = top
+                top.BeginInvoke(New MethodInvoker(Sub() RunStep(top)))
+            End If
         End Sub
 
         Private Sub RunStep(dialog As Form)
@@ -61,7 +67,7 @@ Friend Module Wizard
                 failed = ex
                 dialog.Close()
             End Try
-            busy = False
+            busy = Nothing
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
