@@ -19,17 +19,10 @@ Public Class DataSourceTests
 
     ''' <summary>Runs the action and closes each message box it opens; returns how many there were.</summary>
     Private Shared Function Answered(ByVal f As Form, ByVal action As Action) As Integer
-        Dim n As Integer = 0
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   For Each o As Form In Application.OpenForms.Cast(Of Form).ToList
-                                       If o IsNot f AndAlso o.Modal Then n += 1 : o.Close()
-                                   Next
-                               End Sub
-            t.Start()
+        Using d As New Dialogs
             action()
+            Return d.Messages.Count
         End Using
-        Return n
     End Function
 
     Private Shared Function Page1(ByVal dsnName As String, ByVal user As String, ByVal password As String) As VelvoTo.frmVelvoTo

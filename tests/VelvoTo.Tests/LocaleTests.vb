@@ -57,14 +57,8 @@ Public Class LocaleTests
 
     <Fact>
     Public Sub AnIdWithNoTextGivesErrAndItsId()
-        Using f = NewForm(), t As New Timer With {.Interval = 200}
+        Using f = NewForm(), d As New Dialogs
             ' getMessage shows the error in a message box first: it is closed as soon as it shows.
-            AddHandler t.Tick, Sub()
-                                   For Each b As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If b IsNot f AndAlso b IsNot loc Then b.Close()
-                                   Next
-                               End Sub
-            t.Start()
             Assert.Equal("Err|99999", getMessage(99999))
         End Using
     End Sub
