@@ -151,7 +151,7 @@ Partial Class frmPrompts
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3})
         Me.DataGridView1.Location = New System.Drawing.Point(6, 12)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.ReadOnly = False
         Me.DataGridView1.RowHeadersVisible = False
         Me.DataGridView1.Size = New System.Drawing.Size(408, 136)
         Me.DataGridView1.TabIndex = 7
@@ -172,7 +172,7 @@ Partial Class frmPrompts
         '
         Me.Column3.HeaderText = "Column3"
         Me.Column3.Name = "Column3"
-        Me.Column3.ReadOnly = True
+        Me.Column3.ReadOnly = False
         '
         'frmPrompts
         '

@@ -87,7 +87,7 @@ Friend Class frmPrompts
 Salir1:
                 End With
         End Select
-        Call Hide()
+        Me.Close()
     End Sub
     Private Sub DataGridView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.DoubleClick
         Dim Fila As Integer

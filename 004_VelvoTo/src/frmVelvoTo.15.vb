@@ -400,13 +400,13 @@ fin:
 	Private Sub _txt01_0_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles _txt01_0.Enter
 		miscAcc.sel(_txt01_0)
 	End Sub
-	Private Sub _txt01_1_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _txt01_1.TextChanged
+	Private Sub _txt01_1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles _txt01_1.Enter
 		miscAcc.sel(_txt01_1)
 	End Sub
 	Private Sub _txt01_2_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles _txt01_2.Enter
 		miscAcc.sel(_txt01_2)
 	End Sub
-	Private Sub _txt01_3_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _txt01_3.TextChanged
+	Private Sub _txt01_3_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles _txt01_3.Enter
 		miscAcc.sel(_txt01_3)
 	End Sub
 	Private Sub _txti13_0_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles _txti13_0.Enter

@@ -191,7 +191,8 @@ hError:
                 If i >= 0 And i < fDialog.DataGridView1.RowCount Then
                     ' Source cells 0 to 2 are copied only while the expression still equals the
                     ' picked row's "table.column", for example "ORDERS" and "AMOUNT" giving
-                    ' "ORDERS.AMOUNT". For an edited expression they stay Nothing.
+                    ' "ORDERS.AMOUNT". For an edited expression they stay empty.
+                    gdg(0) = "" : gdg(1) = "" : gdg(2) = ""
                     If (Trim(fDialog.txt(0).Text) = _
                         fDialog.DataGridView1.Rows(i).Cells(2).Value.ToString & _
                         "." & fDialog.DataGridView1.Rows(i).Cells(3).Value.ToString) Then

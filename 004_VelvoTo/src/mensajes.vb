@@ -91,8 +91,8 @@ Module mensajes
                 ' Column headers are set by index. The grid must already have at least five
                 ' columns, or Columns(4) fails.
                 .Columns(0).HeaderText = locale.getMessage(3013)
-                .Columns(1).HeaderText = locale.getMessage(3020)
-                .Columns(2).HeaderText = locale.getMessage(3015)
+                .Columns(1).HeaderText = locale.getMessage(3015)
+                .Columns(2).HeaderText = locale.getMessage(3020)
                 .Columns(3).HeaderText = locale.getMessage(3019)
                 .Columns(4).HeaderText = locale.getMessage(3016)
             End With

@@ -696,6 +696,9 @@ l0:
         Dim i As Integer
 
         With grd
+            ' Mono moves a grid back to its first cell when its handle and binding context are
+            ' made, at the dialog's Show; making both first keeps the row chosen below.
+            .BindingContext = New BindingContext : Dim h As IntPtr = .Handle
             For i = 0 To .RowCount - 1
                 If .Rows(i).Cells(c).Value.ToString = val_Renamed Then
                     .CurrentCell = .Rows(i).Cells(0)
