@@ -84,7 +84,7 @@
         Me._label4_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._label4_0.ForeColor = System.Drawing.SystemColors.ControlText
         Me.label4.SetIndex(Me._label4_0, CType(0, Short))
-        Me._label4_0.Location = New System.Drawing.Point(8, 37)
+        Me._label4_0.Location = New System.Drawing.Point(8, 63)
         Me._label4_0.Name = "_label4_0"
         Me._label4_0.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._label4_0.Size = New System.Drawing.Size(148, 17)
@@ -113,7 +113,7 @@
         Me.Label2.Cursor = System.Windows.Forms.Cursors.Default
         Me.Label2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Label2.Location = New System.Drawing.Point(8, 63)
+        Me.Label2.Location = New System.Drawing.Point(8, 37)
         Me.Label2.Name = "Label2"
         Me.Label2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Label2.Size = New System.Drawing.Size(148, 17)

@@ -73,12 +73,13 @@
         Me._Label1_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_0.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label1.SetIndex(Me._Label1_0, CType(0, Short))
-        Me._Label1_0.Location = New System.Drawing.Point(8, 12)
+        Me._Label1_0.Location = New System.Drawing.Point(8, 40)
         Me._Label1_0.Name = "_Label1_0"
         Me._Label1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_0.Size = New System.Drawing.Size(424, 17)
+        Me._Label1_0.Size = New System.Drawing.Size(158, 17)
         Me._Label1_0.TabIndex = 0
         Me._Label1_0.Text = "Label1"
+        Me._Label1_0.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         '_Label1_1
         '
@@ -87,13 +88,12 @@
         Me._Label1_1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._Label1_1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label1.SetIndex(Me._Label1_1, CType(1, Short))
-        Me._Label1_1.Location = New System.Drawing.Point(8, 40)
+        Me._Label1_1.Location = New System.Drawing.Point(8, 12)
         Me._Label1_1.Name = "_Label1_1"
         Me._Label1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Label1_1.Size = New System.Drawing.Size(158, 17)
+        Me._Label1_1.Size = New System.Drawing.Size(424, 17)
         Me._Label1_1.TabIndex = 1
         Me._Label1_1.Text = "Label1"
-        Me._Label1_1.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         '_cmd_0
         '

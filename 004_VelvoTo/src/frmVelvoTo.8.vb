@@ -305,8 +305,11 @@ fin:
                     aValues(0) = f.txtNombre.Text
                     aValues(1) = ""
                     aValues(2) = IIf(f.chk(0).CheckState = System.Windows.Forms.CheckState.Checked, locale.getMessage(3037), "")
-					' Appends when the grid is empty or r is the last row, otherwise inserts at r.
-					If .RowCount = 0 Or r = dg10_0.RowCount - 1 Then
+					' An edit rewrites row r; an add appends when the grid is empty or r is the last
+					' row, otherwise inserts at r.
+					If Not fAdd Then
+						.Rows(r).SetValues(aValues)
+					ElseIf .RowCount = 0 Or r = dg10_0.RowCount - 1 Then
 						r = .Rows.Add(aValues)
 					Else
 						.Rows.Insert(r, aValues)
@@ -327,7 +330,9 @@ fin:
                     bValues(12) = f.goOptions
 					' dg10_0 and dg10_1 are kept row for row in step, so every add, insert and
 					' removal is done on both grids at the same index.
-					If .RowCount = 0 Or r = dg10_0.RowCount - 1 Then
+					If Not fAdd Then
+						.Rows(r).SetValues(bValues)
+					ElseIf .RowCount = 0 Or r = dg10_0.RowCount - 1 Then
 						.Rows.Add(bValues)
 					Else
 						.Rows.Insert(r, bValues)

@@ -173,4 +173,22 @@ Public Class Page10Tests
             Assert.Contains("LEVEL [Category] OPTIONS(UNIQUE_NAME, UNIQUE_KEY)" & vbCrLf, cube)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub EditingADimensionRenamesItsRowAndItsLevels()
+        Using f = OpenPage10()
+            AddDimension(f, "Product")
+            AddLevel(f, "Product", "Category", "category")
+            Pick(f, "Product")
+            Using New Dialogs(Sub(d As frmAddDimension)
+                                  d.txtNombre.Text = "Products"
+                                  Press(d.cmd(0))
+                              End Sub)
+                Press(f._cmd10_5)
+            End Using
+            AssertAligned(f)
+            Assert.Equal({"Products", "Category"}, f.dg10_0.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value.ToString()))
+            Assert.Equal("Products", f.dg10_1.Rows(1).Cells(1).Value)
+        End Using
+    End Sub
 End Class
