@@ -5,7 +5,7 @@ Imports VelvoTo
 Public Class PromptMemberTests
 
     <Fact>
-    Public Sub PromptWithDefaultReachesTheWhereOfTheSql()
+    Public Sub PromptAnsweredInItsGridReachesTheWhereOfTheSql()
         Dim sql As String = ""
         Using f = NewForm(), d As New Dialogs
             d.Then(Sub(p As frmAddPrompt) AddPrompt(p, "Year", 0, "2001"))
@@ -13,9 +13,14 @@ Public Class PromptMemberTests
             f.dg02_1.Rows.Add("", "", "sales", "s")
             f.dg03_0.Rows.Add("", "s", "sales", "s.year", "year", "", getMessage(3104))
             f.dg06_0.Rows.Add(False, False, "year", getMessage(3201), "<<Year>>", "", getMessage(3034), False)
-            ' View SQL asks the prompt values first, with the default offered.
+            ' View SQL asks the prompt values first, with the default offered; the user types another.
             d.Then(Sub(p As frmPrompts)
-                       Assert.Equal("2001", p.DataGridView1.Rows(0).Cells(2).Value)
+                       Dim g = p.DataGridView1
+                       Assert.Equal("2001", g.Rows(0).Cells(2).Value)
+                       g.CurrentCell = g.Rows(0).Cells(2)
+                       Assert.True(g.BeginEdit(True))
+                       g.EditingControl.Text = "2002"
+                       g.EndEdit()
                        p.cmd(0).PerformClick()
                    End Sub)
             d.Then(Sub(s As frmSql)
@@ -25,7 +30,7 @@ Public Class PromptMemberTests
             Click(f._cmd08_3)
         End Using
         Assert.Contains("WHERE (", sql)
-        Assert.Contains("s.year = '2001'", sql)
+        Assert.Contains("s.year = '2002'", sql)
     End Sub
 
     <Fact>
@@ -66,6 +71,8 @@ Public Class PromptMemberTests
             f._txt01_0.Text = "Shop"
             f.dg09_0.Rows.Add("s", "amount", "Sales", getMessage(3501), getMessage(3505), getMessage(3524), False)
             d.Then(Sub(m As frmAddMember)
+                       ' The MDX function list comes from mdx.oxf beside the program.
+                       Assert.Contains("Sum(, )", m.cmb(1).Items.Cast(Of Object).Select(Function(i) i.ToString))
                        m.cmb(0).SelectedIndex = 0
                        m.txt(0).Text = "Double"
                        m.txt(1).Text = "[Measures].[Sales]*2"

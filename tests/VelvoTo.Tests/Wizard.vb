@@ -35,6 +35,8 @@ Friend Module Wizard
         Private busy As Form
         Private failed As Exception
         Public ReadOnly Messages As New List(Of String)
+        ''' <summary>The button that answers a Yes/No message box; None closes it.</summary>
+        Public Answer As DialogResult = DialogResult.None
 
         Public Sub New(ByVal ParamArray s() As Action(Of Form))
             For Each a In s : steps.Enqueue(a) : Next
@@ -53,7 +55,7 @@ Friend Module Wizard
             If top.GetType().Namespace <> "VelvoTo" Then
                 Dim m = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(If(m Is Nothing, top.Text, CStr(m.GetValue(top))))
-                top.Close()
+                If Answer = DialogResult.None Then top.Close() Else top.DialogResult = Answer
             ElseIf steps.Count > 0 AndAlso top IsNot busy Then
                 busy = top
                 top.BeginInvoke(New MethodInvoker(Sub() RunStep(top)))

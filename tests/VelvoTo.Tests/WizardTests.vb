@@ -23,8 +23,8 @@ Public Class WizardTests
             Assert.True(f.Enabled)
         End Using
     End Sub
-    ''' <summary>Page 1 connected to the sample DSN; pages 2 and 3 with the given tables, each under its alias.</summary>
-    Private Shared Function Page3(ByVal ParamArray tables() As String) As frmVelvoTo
+    ''' <summary>Page 1 connected to the sample DSN, then page 2.</summary>
+    Private Shared Function Page2() As frmVelvoTo
         Dim f = NewForm()
         Using d As New Dialogs
             f.Show()
@@ -35,6 +35,12 @@ Public Class WizardTests
         f._txt01_2.Text = "velvoto"
         f._txt01_3.Text = "velvoto"
         Click(f.cmdForward)
+        Return f
+    End Function
+
+    ''' <summary>Pages 2 and 3 with the given tables, each under its alias.</summary>
+    Private Shared Function Page3(ByVal ParamArray tables() As String) As frmVelvoTo
+        Dim f = Page2()
         For Each r As DataGridViewRow In f.dg02_0.Rows
             If tables.Contains(r.Cells(2).Value.ToString) Then f.dg02_1.Rows.Add(r.Cells(0).Value, r.Cells(1).Value, r.Cells(2).Value, r.Cells(2).Value)
         Next
@@ -128,6 +134,15 @@ Public Class WizardTests
             f.dg09_0.CurrentCell = f.dg09_0.Rows(1).Cells(2)
             Click(f._cmd09_3)
             Assert.Equal({"quantity", "amount"}, f.dg09_0.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value.ToString).ToArray())
+            ' Editing renames the measure and keeps its field, the row the dialog opens on.
+            Using d As New Dialogs
+                d.Then(Of frmAddMeasure)(Sub(x)
+                                             x.txt(0).Text = "qty"
+                                             Click(x.cmd(0))
+                                         End Sub)
+                Click(f._cmd09_1)
+            End Using
+            Assert.Equal({"sales.quantity", "quantity", "qty"}, f.dg09_0.Rows(0).Cells.Cast(Of DataGridViewCell).Take(3).Select(Function(c) c.Value.ToString).ToArray())
         End Using
     End Sub
     <Fact>
@@ -153,9 +168,10 @@ Public Class WizardTests
         Using f = Page3("sales")
             Dim shown = ""
             Using d As New Dialogs
-                ' gModCube as the confirmation of cmd(0) leaves it; the helper only closes message boxes.
+                ' Edit (cmd(0)) asks first; the Yes given makes the statement the user's.
+                d.Answer = DialogResult.Yes
                 d.Then(Of frmMdx)(Sub(x)
-                                      x.gModCube = True
+                                      Click(x.cmd(0))
                                       x.txt(0).Text = "CREATE CUBE edited"
                                       Click(x.cmd(2))
                                   End Sub)
@@ -168,6 +184,69 @@ Public Class WizardTests
             End Using
             Assert.Equal("CREATE CUBE edited", shown)
             Assert.Equal("", CStr(GetType(frmVelvoTo).GetField("g_insert", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub Page2AddsATableUnderItsAliasRefusesATakenAliasAndRemovesIt()
+        Using f = Page2()
+            Dim pick = Sub(x As frmAddTable, table As String, name As String)
+                           x.DataGridView1.CurrentCell = x.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value.ToString = table).Cells(2)
+                           x.txt(0).Text = name
+                           Click(x.cmd(0))
+                       End Sub
+            Using d As New Dialogs
+                d.Then(Of frmAddTable)(Sub(x) pick(x, "product", "p"))
+                Click(f._cmd02_0)
+                ' The same dialog stays open after the refusal; the user then cancels it.
+                d.Then(Of frmAddTable)(Sub(x) pick(x, "calendar", "p"))
+                d.Then(Of frmAddTable)(Sub(x) Click(x.cmd(1)))
+                Click(f._cmd02_0)
+                Assert.Equal({locale.getMessage(3904)}, d.Messages)
+            End Using
+            Assert.Equal({"TABLE", "public", "product", "p"}, f.dg02_1.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value.ToString).ToArray())
+            Assert.Equal(1, f.dg02_1.RowCount)
+            Click(f._cmd02_2)
+            Assert.Equal(0, f.dg02_1.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Page4WarnsOfTablesLeftUnjoinedAndGoesOnOnlyWhenTold()
+        Using f = Page3("sales", "product")
+            Click(f.cmdForward)
+            ' No to "no joins at all" goes on to the first unjoined table, and No there keeps page 4.
+            Using d As New Dialogs With {.Answer = DialogResult.No}
+                Click(f.cmdForward)
+                Assert.Equal(2, d.Messages.Count)
+                Assert.StartsWith(locale.getMessage(4504), d.Messages(1))
+            End Using
+            Assert.Equal(3, f.TabControl1.SelectedIndex)
+            Using d As New Dialogs With {.Answer = DialogResult.Yes}
+                Click(f.cmdForward)
+                Assert.Equal({locale.getMessage(4503) & vbCrLf & locale.getMessage(4541) & vbCrLf & locale.getMessage(4542)}, d.Messages)
+            End Using
+            Assert.Equal(4, f.TabControl1.SelectedIndex)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ACalculatedColumnFromItsDialogCanBeChosenAsAMeasure()
+        Using f = Page3("sales", "product")
+            Using d As New Dialogs
+                d.Then(Of frmAddColumn)(Sub(x)
+                                            x.txt(0).Text = "sales.quantity * product.price"
+                                            x.txt(1).Text = "gross"
+                                            Click(x.cmd(0))
+                                        End Sub)
+                Click(f._cmd03_0)
+                d.Then(Of frmAddMeasure)(Sub(x)
+                                             x.DataGridView1.CurrentCell = x.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value.ToString = "gross").Cells(1)
+                                             x.txt(0).Text = "gross"
+                                             Click(x.cmd(0))
+                                         End Sub)
+                Click(f._cmd09_0)
+            End Using
+            Assert.Equal({"sales.quantity * product.price", "gross"}, f.dg09_0.Rows(0).Cells.Cast(Of DataGridViewCell).Take(2).Select(Function(c) c.Value.ToString).ToArray())
         End Using
     End Sub
 End Class
