@@ -270,8 +270,8 @@ End Sub
 820:          actDimension(l(1), "M")
 830:        Case "DisplayStruct"
             ' Only l(1) to l(3) are copied, into the first three cells. A 0 in the third cell is
-            ' shown blank. Errors are ignored here because comparing non-numeric text with 0
-            ' raises.
+            ' shown blank; the text is compared, as an error in the condition of an If under
+            ' Resume Next runs its Then part and blanked every type.
             Dim ds As DataGridView
 840:          ds = dg10_0
 850:          Dim w() As String
@@ -285,7 +285,7 @@ End Sub
 940:          Next
 950:          On Error Resume Next
 
-960:          If ds.Rows(i).Cells(2).Value = 0 Then ds.Rows(i).Cells(2).Value = ""
+960:          If CStr(ds.Rows(i).Cells(2).Value) = "0" Then ds.Rows(i).Cells(2).Value = ""
 970:          On Error GoTo L1
 980:          ds = Nothing
 990:        Case "Structure"

@@ -367,6 +367,8 @@ fin:
                                 .Rows(elevel).Cells(7).Value = f.txtDTim(i + 11).Text
                                 dg10_0.Rows(elevel).Cells(0).Value = f.txtDTim(i + 21).Text
                                 dg10_0.Rows(elevel).Cells(1).Value = f.txtDTim(0).Text
+                            Else
+                                removeAutoLevel(r, f.txtNombre.Text, miscAcc.dimTimeType(i))
                             End If
                         Next
                         actDimension(f.txtDTim(0).Text, "L")

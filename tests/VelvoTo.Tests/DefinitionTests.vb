@@ -13,15 +13,17 @@ Public Class DefinitionTests
         Return g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))).ToArray()
     End Function
 
-    ''' <summary>A small design: two tables, two columns, a condition, a measure.</summary>
+    ''' <summary>A small design: two tables, two columns, a condition, a measure, a time dimension.</summary>
     Private Shared Sub Fill(ByVal f As frmVelvoTo)
         f.dg02_1.Rows.Add("", "", "sales", "s")
         f.dg02_1.Rows.Add("", "", "product", "p")
         f.dg03_0.Rows.Add("", "s", "sales", "s.year", "year", getMessage(3010), getMessage(3104))
         f.dg03_0.Rows.Add("", "p", "product", "p.name", "a=b|c", getMessage(3009), getMessage(3104))
-        f.dg03_1.Rows.Add("A") : f.dg03_1.Rows.Add("A")
+        f.dg03_1.Rows.Add("L") : f.dg03_1.Rows.Add("A")
         f.dg06_0.Rows.Add(False, True, "year", getMessage(3201), "2001", "", getMessage(3034), False)
         f.dg09_0.Rows.Add("s", "amount", "Sales", getMessage(3501), getMessage(3505), getMessage(3524), False)
+        f.dg10_0.Rows.Add("Time", "", getMessage(3037)) : f.dg10_1.Rows.Add("D", "Time", "year")
+        f.dg10_0.Rows.Add("Year", "year", getMessage(3042)) : f.dg10_1.Rows.Add("L", "Time", "Year", "year", "", getMessage(3042))
         f._txt01_0.Text = "Cube=1"
     End Sub
 
@@ -30,7 +32,7 @@ Public Class DefinitionTests
         Dim file = IO.Path.GetTempFileName()
         Using f = NewForm(), d As New Dialogs
             Fill(f)
-            Dim before = {Rows(f.dg02_1), Rows(f.dg03_0), Rows(f.dg03_1), Rows(f.dg06_0), Rows(f.dg09_0)}
+            Dim before = {Rows(f.dg02_1), Rows(f.dg03_0), Rows(f.dg03_1), Rows(f.dg06_0), Rows(f.dg09_0), Rows(f.dg10_0)}
             SetField(f, "g_file", file)
             SetField(f, "g_sql", "SELECT s.year" & vbCrLf & "FROM sales s" & vbCrLf & " WHERE s.year = 2001")
             f.mnuFileSave_Click(Nothing, EventArgs.Empty)
@@ -39,7 +41,7 @@ Public Class DefinitionTests
             Run(f, "openDefinition")
             Assert.Equal("Cube=1", f._txt01_0.Text)
             Assert.Equal("SELECT s.year" & vbCrLf & "FROM sales s" & vbCrLf & " WHERE s.year = 2001", GetType(frmVelvoTo).GetField("g_sql", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-            Assert.Equal(before, {Rows(f.dg02_1), Rows(f.dg03_0), Rows(f.dg03_1), Rows(f.dg06_0), Rows(f.dg09_0)})
+            Assert.Equal(before, {Rows(f.dg02_1), Rows(f.dg03_0), Rows(f.dg03_1), Rows(f.dg06_0), Rows(f.dg09_0), Rows(f.dg10_0)})
         End Using
         IO.File.Delete(file)
     End Sub

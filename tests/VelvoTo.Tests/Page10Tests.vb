@@ -191,4 +191,20 @@ Public Class Page10Tests
             Assert.Equal("Products", f.dg10_1.Rows(1).Cells(1).Value)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub EditingTheTimeDimensionDropsTheLevelUnchecked()
+        Using f = OpenPage10()
+            TimeAndProduct(f)
+            Pick(f, "Time")
+            Using New Dialogs(Sub(d As frmAddDimension)
+                                  d.chkDTim(1).Checked = False
+                                  Press(d.cmd(0))
+                              End Sub)
+                Press(f._cmd10_5)
+            End Using
+            AssertAligned(f)
+            Assert.Equal({"Time", "Year", "Month", "Product", "Category", "Product"}, f.dg10_0.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value.ToString()))
+        End Using
+    End Sub
 End Class
