@@ -396,8 +396,8 @@ fin:
                 'set current cell to selected row
                 With dg10_0
                     ' Selects the row after the dimension, which is its first level when one
-                    ' exists.
-                    .CurrentCell = .Rows(r + 1).Cells(0)
+                    ' exists; the dimension itself when it is the last row.
+                    .CurrentCell = .Rows(Math.Min(r + 1, .RowCount - 1)).Cells(0)
                     .CurrentRow.Selected = True
                 End With
 			End If

@@ -139,6 +139,8 @@ Public Class Page10Tests
             AddDimension(f, "Product")
             AddLevel(f, "Product", "Category", "category")
             AddDimension(f, "Store")
+            ' The new dimension, last and without levels, is the row selected.
+            Assert.Equal("Store", f.dg10_0.CurrentRow.Cells(0).Value)
             Using a As New Dialogs()
                 Press(f.cmdForward)
                 Assert.Equal({locale.getMessage(4514)}, a.Messages)
