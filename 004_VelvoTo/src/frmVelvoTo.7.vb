@@ -198,18 +198,18 @@ err:
             If Me.puedeMover(j, -1) = True Then
                 n = j - 1
                 ' dg10_0 and dg10_1 hold the same rows in the same order and are always swapped or
-                ' removed together. Column 0 of dg10_2 stores an index into them, so it is
-                ' remapped below.
+                ' removed together. A number in column 0 of dg10_2 is remapped below; its rows
+                ' hold the dimension name there, compared as text so that the move goes on.
                 dGSwapRow(Me.dg10_0, j, n)
                 dGSwapRow(Me.dg10_1, j, n)
                 For i = 0 To Me.dg10_2.RowCount - 1
                     ' The Else keeps a link just changed from j to n from being switched straight
                     ' back to j in the same pass. Together the two tests swap j and n: with j = 4
                     ' and n = 3, links to row 4 become 3 and links to row 3 become 4.
-                    If CDbl(Me.dg10_2.Rows(i).Cells(0).Value.ToString()) = j Then
+                    If Me.dg10_2.Rows(i).Cells(0).Value.ToString() = CStr(j) Then
                         Me.dg10_2.Rows(i).Cells(0).Value = n
                     Else
-                        If CDbl(Me.dg10_2.Rows(i).Cells(0).Value.ToString()) = n Then
+                        If Me.dg10_2.Rows(i).Cells(0).Value.ToString() = CStr(n) Then
                             Me.dg10_2.Rows(i).Cells(0).Value = j
                         End If
                     End If
@@ -244,10 +244,10 @@ err:
                 For i = 0 To Me.dg10_2.RowCount - 1
                     ' The same exchange as in the move-up handler, in the other direction: with j
                     ' = 2 and n = 3, links to 2 become 3 and links to 3 become 2.
-                    If CDbl(Me.dg10_2.Rows(i).Cells(0).Value.ToString()) = j Then
+                    If Me.dg10_2.Rows(i).Cells(0).Value.ToString() = CStr(j) Then
                         Me.dg10_2.Rows(i).Cells(0).Value = n
                     Else
-                        If CDbl(Me.dg10_2.Rows(i).Cells(0).Value.ToString()) = n Then
+                        If Me.dg10_2.Rows(i).Cells(0).Value.ToString() = CStr(n) Then
                             Me.dg10_2.Rows(i).Cells(0).Value = j
                         End If
                     End If

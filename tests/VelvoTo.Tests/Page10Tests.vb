@@ -122,6 +122,8 @@ Public Class Page10Tests
             Pick(f, "Category")
             Press(f._cmd10_4)
             Assert.Equal("Category", f.dg10_1.Rows(6).Cells(2).Value)
+            ' The moved level stays selected, with a property defined in the dimension.
+            Assert.Equal(6, f.dg10_0.CurrentRow.Index)
             AssertAligned(f)
             Pick(f, "Category")
             Press(f._cmd10_1)
