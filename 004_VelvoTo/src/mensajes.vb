@@ -900,6 +900,7 @@ Module mensajes
                     Case locale.getMessage(3034) : translate = transVar(3034, ori, dest)
                     Case locale.getMessage(3035) : translate = transVar(3035, ori, dest)
                     Case locale.getMessage(3036) : translate = transVar(3036, ori, dest)
+                    Case locale.getMessage(3037) : translate = transVar(3037, ori, dest)
 
                     Case locale.getMessage(3042) : translate = transVar(3042, ori, dest)
                     Case locale.getMessage(3043) : translate = transVar(3043, ori, dest)

@@ -60,6 +60,8 @@ Public Class DefinitionTests
             Assert.Equal({"Fecha", "Ninguna"}, {f.dg03_0.Rows(0).Cells(5).Value, f.dg03_0.Rows(0).Cells(6).Value})
             Assert.Equal({"Igual (=)", "Y"}, {f.dg06_0.Rows(0).Cells(3).Value, f.dg06_0.Rows(0).Cells(6).Value})
             Assert.Equal({"Suma", "Predeterminado"}, {f.dg09_0.Rows(0).Cells(3).Value, f.dg09_0.Rows(0).Cells(4).Value})
+            ' The time dimension stays one (dimTiempo compares its type with message 3037).
+            Assert.Equal({"Tiempo", "Año"}, {f.dg10_0.Rows(0).Cells(2).Value, f.dg10_0.Rows(1).Cells(2).Value})
             VelvoTo.My.MyProject.Forms.frmLocale.LorvoRoLoc1.setLocaleId("XX09")
         End Using
         IO.File.Delete(file)
