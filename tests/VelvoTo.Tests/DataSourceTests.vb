@@ -41,6 +41,8 @@ Public Class DataSourceTests
     Public Sub Page1ListsTheSampleDsnAndForwardOpensIt()
         Using f = Page1(Dsn, "velvoto", "velvoto")
             Assert.Contains(Dsn, f._cmb01_1.Items.Cast(Of Object).Select(Function(i) i.ToString))
+            ' A key typed in the password box leaves nothing selected, so the next key adds to it.
+            Assert.Equal(0, f._txt01_3.SelectionLength)
             Assert.Equal(0, Answered(f, AddressOf f.cmdForward.PerformClick))
             Assert.Equal(1, f.TabControl1.SelectedIndex)
         End Using
