@@ -77,7 +77,7 @@ Friend Class frmAddCondition
 				ElseIf txt(1).Text = "" And cmb(0).SelectedIndex = 8 Then 
 					MsgBox(locale.getMessage(3219), MsgBoxStyle.OkOnly, vProdName)
 				Else
-					' Hidden, not closed, so gOk stays readable.
+					' Closed: a dialog shown with ShowDialog is not disposed, so gOk stays readable.
 					gOk = True
 					Me.Close()
 				End If

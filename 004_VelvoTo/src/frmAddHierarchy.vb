@@ -11,7 +11,7 @@ Friend Class frmAddHierarchy
     Public vOk As Boolean   ' True when the dialog was accepted (frmVelvoTo.7.vb _cmd10_6_Click)
 
     Private Sub cmd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd.Click
-        ' cmd(0) accepts, cmd(1) cancels; the caller reads vOk after the dialog hides.
+        ' cmd(0) accepts, cmd(1) cancels; the caller reads vOk after the dialog closes.
         vOk = (cmd.GetIndex(eventSender) = 0)
         Me.Close()
     End Sub

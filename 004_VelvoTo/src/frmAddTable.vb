@@ -39,7 +39,7 @@ Friend Class frmAddTable
                 End If
 
                 gOk = True
-                ' Hiding rather than closing keeps gOk and the alias field readable by the caller.
+                ' Closing a dialog shown with ShowDialog keeps gOk and the alias field readable by the caller.
                 Me.Close()
 
             Case 1

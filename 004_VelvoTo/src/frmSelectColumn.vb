@@ -39,7 +39,7 @@ Friend Class frmSelectColumn
                     Else
                         Me.gCol = New String(.Cells(1).Value.ToString.ToCharArray)
                         Me.gOk = True
-                        ' Hide, not Close, so gCol and gOk stay readable.
+                        ' Closed: a dialog shown with ShowDialog is not disposed, so gCol and gOk stay readable.
                         Me.Close()
                     End If
                 End With

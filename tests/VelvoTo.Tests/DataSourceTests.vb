@@ -18,23 +18,11 @@ Public Class DataSourceTests
     End Function
 
     ''' <summary>Runs the action and closes each message box it opens; returns how many there were.</summary>
-    Private Shared Function Answered(ByVal f As Form, ByVal action As Action) As Integer
+    Private Shared Function Answered(ByVal action As Action) As Integer
         Using d As New Dialogs
             action()
             Return d.Messages.Count
         End Using
-    End Function
-
-    Private Shared Function Page1(ByVal dsnName As String, ByVal user As String, ByVal password As String) As VelvoTo.frmVelvoTo
-        Dim f = NewForm()
-        Answered(f, AddressOf f.Show)
-        ' The DSN list button of page 1 (Load fills the list the same way through tabInit01).
-        f._cmd01_0.PerformClick()
-        f._txt01_0.Text = "Sales"
-        f._cmb01_1.SelectedIndex = f._cmb01_1.Items.IndexOf(dsnName)
-        f._txt01_2.Text = user
-        f._txt01_3.Text = password
-        Return f
     End Function
 
     <Fact>
@@ -43,7 +31,7 @@ Public Class DataSourceTests
             Assert.Contains(Dsn, f._cmb01_1.Items.Cast(Of Object).Select(Function(i) i.ToString))
             ' A key typed in the password box leaves nothing selected, so the next key adds to it.
             Assert.Equal(0, f._txt01_3.SelectionLength)
-            Assert.Equal(0, Answered(f, AddressOf f.cmdForward.PerformClick))
+            Assert.Equal(0, Answered(AddressOf f.cmdForward.PerformClick))
             Assert.Equal(1, f.TabControl1.SelectedIndex)
         End Using
     End Sub
@@ -53,7 +41,7 @@ Public Class DataSourceTests
         Using f = Page1(Dsn, "velvoto", "wrong")
             Dim before = LogText.Length
             ' openConnection shows the driver's message, then tabValid01 its refusal.
-            Assert.Equal(2, Answered(f, AddressOf f.cmdForward.PerformClick))
+            Assert.Equal(2, Answered(AddressOf f.cmdForward.PerformClick))
             Assert.Equal(0, f.TabControl1.SelectedIndex)
             Assert.Contains("password authentication failed", LogText.Substring(before))
         End Using
@@ -62,7 +50,7 @@ Public Class DataSourceTests
     <Fact>
     Public Sub Page2ListsTheSampleTablesAndViewsAndPage3TheirColumns()
         Using f = Page1(Dsn, "velvoto", "velvoto")
-            Answered(f, AddressOf f.cmdForward.PerformClick)
+            Answered(AddressOf f.cmdForward.PerformClick)
             Dim found = f.dg02_0.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) r.Cells(2).Value.ToString, Function(r) r.Cells(0).Value.ToString)
             Assert.Equal({"calendar", "product", "sales", "sales_by_store", "store"}, found.Keys.OrderBy(Function(k) k))
             Assert.Equal("TABLE", found("sales"))
@@ -74,7 +62,7 @@ Public Class DataSourceTests
                     f.dg02_1.Rows.Add(r.Cells(0).Value, r.Cells(1).Value, r.Cells(2).Value, r.Cells(2).Value)
                 End If
             Next
-            Answered(f, AddressOf f.cmdForward.PerformClick)
+            Answered(AddressOf f.cmdForward.PerformClick)
             Assert.Equal(2, f.TabControl1.SelectedIndex)
             Dim types = f.dg03_0.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) r.Cells(3).Value.ToString, Function(r) r.Cells(5).Value.ToString)
             Assert.Equal(12, types.Count)

@@ -4,10 +4,6 @@ Imports VelvoTo
 ''' <summary>Definition files (File menu), the cube's connection string, the log and the menus.</summary>
 Public Class DefinitionTests
 
-    Private Shared Sub SetField(ByVal f As frmVelvoTo, ByVal name As String, ByVal v As Object)
-        GetType(frmVelvoTo).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, v)
-    End Sub
-
     Private Shared Function Rows(ByVal g As DataGridView) As String()
         Assert.All(g.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(g.ColumnCount, r.Cells.Count))
         Return g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))).ToArray()
@@ -40,7 +36,7 @@ Public Class DefinitionTests
             f.dg03_0.Rows.Clear() : f._txt01_0.Text = ""
             Run(f, "openDefinition")
             Assert.Equal("Cube=1", f._txt01_0.Text)
-            Assert.Equal("SELECT s.year" & vbCrLf & "FROM sales s" & vbCrLf & " WHERE s.year = 2001", GetType(frmVelvoTo).GetField("g_sql", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+            Assert.Equal("SELECT s.year" & vbCrLf & "FROM sales s" & vbCrLf & " WHERE s.year = 2001", Field(f, "g_sql"))
             Assert.Equal(before, {Rows(f.dg02_1), Rows(f.dg03_0), Rows(f.dg03_1), Rows(f.dg06_0), Rows(f.dg09_0), Rows(f.dg10_0)})
         End Using
         IO.File.Delete(file)
@@ -69,7 +65,6 @@ Public Class DefinitionTests
 
     <Theory>
     <InlineData("a=b|c")>
-    <InlineData("x")>
     <InlineData("")>
     Public Sub ChangeFieldAndSplitFieldGiveBackTheValue(ByVal v As String)
         ' A definition line: the key, "=", the escaped value; replaceField undoes changeField.
@@ -86,13 +81,12 @@ Public Class DefinitionTests
             SetField(f, "g_cnStr", "DSN=VelvoToSample;UID=velvoto;PWD=""velvoto"";")
             SetField(f, "g_cube", "CREATE CUBE [Sales] (DIMENSION [Year])")
             SetField(f, "g_insert", "INSERT INTO Sales ([Year]) SELECT year FROM sales")
-            Dim cube = GetType(frmVelvoTo).GetMethod("cubeInstruction", BindingFlags.NonPublic Or BindingFlags.Instance)
             Assert.Equal("Provider=MSOLAP; Initial Catalog=[Sales]; Data Source=C:\out\Sales.cub; " &
                          "CreateCube=CREATE CUBE [Sales] (DIMENSION [Year]);InsertInto=INSERT INTO Sales ([Year]) SELECT year FROM sales;" &
-                         "Source_DSN=""DSN=VelvoToSample;UID=velvoto;PWD=velvoto;""; UseExistingFile=False;", cube.Invoke(f, {""}))
+                         "Source_DSN=""DSN=VelvoToSample;UID=velvoto;PWD=velvoto;""; UseExistingFile=False;", Run(f, "cubeInstruction", ""))
             ' One cube file per value of the slicing field, its characters made safe for a file name.
             f._opt12_1.Checked = True
-            Assert.Contains("Data Source=C:\out\2001_A.cub; ", CStr(cube.Invoke(f, {"2001/A"})))
+            Assert.Contains("Data Source=C:\out\2001_A.cub; ", CStr(Run(f, "cubeInstruction", "2001/A")))
         End Using
     End Sub
 

@@ -19,16 +19,6 @@ Public Class Page10Tests
         Return f
     End Function
 
-    ''' <summary>A click as the user gives it; PerformClick does nothing on Mono once a modal dialog has
-    ''' run, as the forms behind it stay marked disabled.</summary>
-    Private Shared Sub Press(ByVal b As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Function Run(ByVal f As frmVelvoTo, ByVal name As String, ByVal ParamArray args() As Object) As Object
-        Return GetType(frmVelvoTo).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
-    End Function
-
     Private Shared Sub Pick(ByVal f As frmVelvoTo, ByVal name As String)
         For Each r As DataGridViewRow In f.dg10_0.Rows
             If r.Cells(0).Value.ToString() = name Then f.dg10_0.CurrentCell = r.Cells(0)
@@ -39,9 +29,9 @@ Public Class Page10Tests
         Using New Dialogs(Sub(d As frmAddDimension)
                               d.txtNombre.Text = name
                               If more IsNot Nothing Then more(d)
-                              Press(d.cmd(0))
+                              Click(d.cmd(0))
                           End Sub)
-            Press(f._cmd10_0)
+            Click(f._cmd10_0)
         End Using
     End Sub
 
@@ -51,9 +41,9 @@ Public Class Page10Tests
                               l.txt(0).Text = name
                               l.txt(1).Text = column
                               If more IsNot Nothing Then more(l)
-                              Press(l.cmd(5))
+                              Click(l.cmd(5))
                           End Sub)
-            Press(f._cmd10_2)
+            Click(f._cmd10_2)
         End Using
     End Sub
 
@@ -63,18 +53,18 @@ Public Class Page10Tests
         Using New Dialogs(Sub(d As frmAddDimension)
                               d.txtNombre.Text = "Time"
                               d.chk(0).Checked = True
-                              Press(d.cmdDTim)
+                              Click(d.cmdDTim)
                               For i = 0 To 2
                                   d.chkDTim(i).Checked = True
                                   d.txtDTim(21 + i).Text = {"Year", "Quarter", "Month"}(i)
                               Next
-                              Press(d.cmd(0))
+                              Click(d.cmd(0))
                           End Sub,
                           Sub(s As frmSelectColumn)
                               s.DataGridView1.CurrentCell = s.DataGridView1.Rows(0).Cells(0)
-                              Press(s.cmd(0))
+                              Click(s.cmd(0))
                           End Sub)
-            Press(f._cmd10_0)
+            Click(f._cmd10_0)
         End Using
         AddDimension(f, "Product")
         AddLevel(f, "Product", "Category", "category")
@@ -83,9 +73,9 @@ Public Class Page10Tests
                      Using New Dialogs(Sub(p As frmAddProperty)
                                            p.txt(0).Text = "Color" : p.txt(1).Text = "color" : p.txt(2).Text = "Colour"
                                            p.cmb(0).SelectedIndex = 1
-                                           Press(p.cmd(1))
+                                           Click(p.cmd(1))
                                        End Sub)
-                         Press(l.cmd(1))
+                         Click(l.cmd(1))
                      End Using
                  End Sub)
     End Sub
@@ -120,16 +110,16 @@ Public Class Page10Tests
         Using f = OpenPage10()
             TimeAndProduct(f)
             Pick(f, "Category")
-            Press(f._cmd10_4)
+            Click(f._cmd10_4)
             Assert.Equal("Category", f.dg10_1.Rows(6).Cells(2).Value)
             ' The moved level stays selected, with a property defined in the dimension.
             Assert.Equal(6, f.dg10_0.CurrentRow.Index)
             AssertAligned(f)
             Pick(f, "Category")
-            Press(f._cmd10_1)
+            Click(f._cmd10_1)
             AssertAligned(f)
             Pick(f, "Time")
-            Press(f._cmd10_1)
+            Click(f._cmd10_1)
             AssertAligned(f)
             Assert.Equal({"Product", "Product"}, f.dg10_0.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value.ToString()))
         End Using
@@ -144,7 +134,7 @@ Public Class Page10Tests
             ' The new dimension, last and without levels, is the row selected.
             Assert.Equal("Store", f.dg10_0.CurrentRow.Cells(0).Value)
             Using a As New Dialogs()
-                Press(f.cmdForward)
+                Click(f.cmdForward)
                 Assert.Equal({locale.getMessage(4514)}, a.Messages)
             End Using
             Assert.Equal(9, f.TabControl1.SelectedIndex)
@@ -158,18 +148,18 @@ Public Class Page10Tests
                          Sub(d As frmAddDimension)
                              Using New Dialogs(Sub(o As frmAddDimensionOption)
                                                    o.chk(0).Checked = True : o.chk(3).Checked = True
-                                                   Press(o.cmd(0))
+                                                   Click(o.cmd(0))
                                                End Sub)
-                                 Press(d.cmd(2))
+                                 Click(d.cmd(2))
                              End Using
                          End Sub)
             AddLevel(f, "Product", "Category", "category",
                      Sub(l As frmAddLevel)
                          Using New Dialogs(Sub(o As frmAddLevelOption)
                                                o.chk(1).Checked = True : o.chk(2).Checked = True
-                                               Press(o.cmd(0))
+                                               Click(o.cmd(0))
                                            End Sub)
-                             Press(l.cmd(4))
+                             Click(l.cmd(4))
                          End Using
                      End Sub)
             Dim cube = CStr(Run(f, "genCube"))
@@ -186,9 +176,9 @@ Public Class Page10Tests
             Pick(f, "Product")
             Using New Dialogs(Sub(d As frmAddDimension)
                                   d.txtNombre.Text = "Products"
-                                  Press(d.cmd(0))
+                                  Click(d.cmd(0))
                               End Sub)
-                Press(f._cmd10_5)
+                Click(f._cmd10_5)
             End Using
             AssertAligned(f)
             Assert.Equal({"Products", "Category"}, f.dg10_0.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value.ToString()))
@@ -203,9 +193,9 @@ Public Class Page10Tests
             Pick(f, "Time")
             Using New Dialogs(Sub(d As frmAddDimension)
                                   d.chkDTim(1).Checked = False
-                                  Press(d.cmd(0))
+                                  Click(d.cmd(0))
                               End Sub)
-                Press(f._cmd10_5)
+                Click(f._cmd10_5)
             End Using
             AssertAligned(f)
             Assert.Equal({"Time", "Year", "Month", "Product", "Category", "Product"}, f.dg10_0.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value.ToString()))

@@ -57,7 +57,7 @@ Public Class PromptMemberTests
                 d.Then(Sub(p As frmAddPrompt) AddPrompt(p, "P" & f.dg05_0.RowCount, t, ""))
                 Click(f._cmd05_0)
             Next
-            GetType(frmVelvoTo).GetField("g_promptFile", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, file)
+            SetField(f, "g_promptFile", file)
             Run(f, "readPrompts")
             Assert.Equal({"", "2001-02-03", "", "42"}, f.dg05_1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
         End Using

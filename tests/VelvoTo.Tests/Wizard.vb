@@ -7,20 +7,46 @@ Imports System.ComponentModel
 Friend Module Wizard
     Private ReadOnly designTime As New System.ComponentModel.Design.DesigntimeLicenseContext
 
-    Public Function NewForm(Optional ByVal args As String = "") As VelvoTo.frmVelvoTo
+    Public Function NewForm() As VelvoTo.frmVelvoTo
         LicenseManager.CurrentContext = designTime
         Dim f As New VelvoTo.frmVelvoTo
         f.CreateControl()
         Return f
     End Function
 
-    ''' <summary>Clicks a button of the main form, which is built but not shown.</summary>
-    Public Sub Click(b As Button)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    ''' <summary>The form shown on page 1, filled with cube "Sales", a DSN, a user and a password.</summary>
+    Public Function Page1(ByVal dsnName As String, ByVal user As String, ByVal password As String) As VelvoTo.frmVelvoTo
+        Dim f = NewForm()
+        Using New Dialogs() ' Load reads the test host's arguments as a definition file and says it failed
+            f.Show()
+        End Using
+        ' The DSN list button of page 1 (Load fills the list the same way through tabInit01).
+        f._cmd01_0.PerformClick()
+        f._txt01_0.Text = "Sales"
+        f._cmb01_1.SelectedIndex = f._cmb01_1.Items.IndexOf(dsnName)
+        f._txt01_2.Text = user
+        f._txt01_3.Text = password
+        Return f
+    End Function
+
+    ''' <summary>A click as the user gives it, also on a form built but not shown; PerformClick does
+    ''' nothing on Mono once a modal dialog has run, as the forms behind it stay marked disabled.</summary>
+    Public Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    Public Sub Run(f As frmVelvoTo, name As String)
-        GetType(frmVelvoTo).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+    ''' <summary>Calls a private method of the main form.</summary>
+    Public Function Run(f As frmVelvoTo, name As String, ParamArray args() As Object) As Object
+        Return GetType(frmVelvoTo).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
+    End Function
+
+    ''' <summary>Reads and sets a private field of the main form.</summary>
+    Public Function Field(f As frmVelvoTo, name As String) As Object
+        Return GetType(frmVelvoTo).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+    End Function
+
+    Public Sub SetField(f As frmVelvoTo, name As String, v As Object)
+        GetType(frmVelvoTo).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, v)
     End Sub
 
     ''' <summary>

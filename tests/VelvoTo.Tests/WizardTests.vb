@@ -25,15 +25,7 @@ Public Class WizardTests
     End Sub
     ''' <summary>Page 1 connected to the sample DSN, then page 2.</summary>
     Private Shared Function Page2() As frmVelvoTo
-        Dim f = NewForm()
-        Using d As New Dialogs
-            f.Show()
-        End Using
-        f._cmd01_0.PerformClick()
-        f._txt01_0.Text = "Sales"
-        f._cmb01_1.SelectedIndex = f._cmb01_1.Items.IndexOf("VelvoToSample")
-        f._txt01_2.Text = "velvoto"
-        f._txt01_3.Text = "velvoto"
+        Dim f = Page1("VelvoToSample", "velvoto", "velvoto")
         Click(f.cmdForward)
         Return f
     End Function
@@ -62,8 +54,8 @@ Public Class WizardTests
             ' As _cmd08_1 hands the generated SQL to the preview.
             Dim v As New frmViewData
             v.gCn_Type = "odbc"
-            v.gCn_Odbc = DirectCast(GetType(frmVelvoTo).GetField("g_OdbcSource", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Odbc.OdbcConnection)
-            v.gSql = CStr(GetType(frmVelvoTo).GetMethod("genSQL", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {"", True}))
+            v.gCn_Odbc = DirectCast(Field(f, "g_OdbcSource"), Odbc.OdbcConnection)
+            v.gSql = CStr(Run(f, "genSQL", "", True))
             v.sqlRefresh()
             Assert.False(v.gErr)
             Dim rows = DirectCast(v.DataGridView1.DataSource, DataTable)
@@ -86,8 +78,8 @@ Public Class WizardTests
             f.dg04_4.Rows.Add("sales", "sales.product_id", "product", "product.product_id")
             Dim v As New frmViewData
             v.gCn_Type = "odbc"
-            v.gCn_Odbc = DirectCast(GetType(frmVelvoTo).GetField("g_OdbcSource", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Odbc.OdbcConnection)
-            v.gSql = CStr(GetType(frmVelvoTo).GetMethod("genSQL", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {"", True}))
+            v.gCn_Odbc = DirectCast(Field(f, "g_OdbcSource"), Odbc.OdbcConnection)
+            v.gSql = CStr(Run(f, "genSQL", "", True))
             Assert.Contains("SUM(sales.amount)", v.gSql)
             Assert.Matches("GROUP BY\s+product\.category", v.gSql)
             v.sqlRefresh()
@@ -103,17 +95,16 @@ Public Class WizardTests
             Assert.Equal(3, f.TabControl1.SelectedIndex)
             Dim row = Function(g As DataGridView, table As String) g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value.ToString = table).Index
             f.dg04_0.CurrentCell = f.dg04_0.Rows(row(f.dg04_0, "sales")).Cells(0)
-            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.dg04_0, {EventArgs.Empty})
+            Click(f.dg04_0)
             Dim col = f.dg04_2.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value.ToString = "product_id").Index
             f.dg04_2.CurrentCell = f.dg04_2.Rows(col).Cells(0)
             f.dg04_1.CurrentCell = f.dg04_1.Rows(row(f.dg04_1, "product")).Cells(0)
-            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.dg04_1, {EventArgs.Empty})
+            Click(f.dg04_1)
             f.dg04_3.CurrentCell = f.dg04_3.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value.ToString = "product_id").Cells(0)
             Click(f._cmd04_0)
             Assert.Equal(1, f.dg04_4.RowCount)
             Assert.Equal({"sales", "sales.product_id", "product", "product.product_id"}, f.dg04_4.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value.ToString).ToArray())
-            Dim valid = GetType(frmVelvoTo).GetMethod("tabValid04", BindingFlags.NonPublic Or BindingFlags.Instance)
-            Assert.True(CBool(valid.Invoke(f, Nothing)))
+            Assert.True(CBool(Run(f, "tabValid04")))
         End Using
     End Sub
 
@@ -159,7 +150,7 @@ Public Class WizardTests
                 Click(f._cmd06_0)
             End Using
             Assert.Equal(1, f.dg06_0.RowCount)
-            Dim sql = CStr(GetType(frmVelvoTo).GetMethod("genSQL", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {"", True}))
+            Dim sql = CStr(Run(f, "genSQL", "", True))
             Assert.Matches("WHERE \(\s+sales\.product_id = product\.product_id\s+AND\s+product\.category = 'Drinks' \)", sql)
         End Using
     End Sub
@@ -183,7 +174,7 @@ Public Class WizardTests
                 Click(f._cmd13_1)
             End Using
             Assert.Equal("CREATE CUBE edited", shown)
-            Assert.Equal("", CStr(GetType(frmVelvoTo).GetField("g_insert", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            Assert.Equal("", CStr(Field(f, "g_insert")))
         End Using
     End Sub
     <Fact>
