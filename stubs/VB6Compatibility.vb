@@ -16,9 +16,6 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
         Public Event SelectedIndexChanged As EventHandler
         Public Event CheckStateChanged As EventHandler
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
         End Sub
