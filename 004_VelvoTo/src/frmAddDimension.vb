@@ -21,10 +21,10 @@ Friend Class frmAddDimension
         Dim Index As Short = cmd.GetIndex(eventSender)
         Select Case Index
             Case 0 ' aceptar
-                If txtNombre.Text = "" Then MsgBox(locale.getMessage(3545), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
+                If txtNombre.Text = "" Then MsgBox(locale.getMessage(3301), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
                 ' gDims holds every name on page 10 as "name|"; the delimiters keep "Time" from
                 ' matching "Time2".
-                If InStr(1, "|" & gDims, "|" & txtNombre.Text & "|", CompareMethod.Text) > 0 Then MsgBox(locale.getMessage(3546), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
+                If InStr(1, "|" & gDims, "|" & txtNombre.Text & "|", CompareMethod.Text) > 0 Then MsgBox(locale.getMessage(3302), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
                 gOk = True
             Case 1 ' cancelar
                 gOk = False

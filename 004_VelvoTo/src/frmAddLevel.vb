@@ -48,9 +48,9 @@ Friend Class frmAddLevel
                 End If
                 f.Close()
             Case 5 ' aceptar
-                If txt(0).Text = "" Then MsgBox(locale.getMessage(3545), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
+                If txt(0).Text = "" Then MsgBox(locale.getMessage(3401), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
                 ' gLevels lists the other levels of the dimension as "name|".
-                If InStr(1, "|" & gLevels, "|" & txt(0).Text & "|", CompareMethod.Text) > 0 Then MsgBox(locale.getMessage(3546), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
+                If InStr(1, "|" & gLevels, "|" & txt(0).Text & "|", CompareMethod.Text) > 0 Then MsgBox(locale.getMessage(3402), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
                 gOk = True
                 Me.Close()
             Case 6 ' cancelar

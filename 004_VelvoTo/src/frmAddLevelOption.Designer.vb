@@ -134,14 +134,13 @@
         '
         Me._lbl_3.BackColor = System.Drawing.SystemColors.Control
         Me._lbl_3.Cursor = System.Windows.Forms.Cursors.Default
-        Me._lbl_3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me._lbl_3.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._lbl_3.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl.SetIndex(Me._lbl_3, CType(3, Short))
-        Me._lbl_3.Location = New System.Drawing.Point(190, 64)
+        Me._lbl_3.Location = New System.Drawing.Point(8, 98)
         Me._lbl_3.Name = "_lbl_3"
         Me._lbl_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._lbl_3.Size = New System.Drawing.Size(262, 20)
+        Me._lbl_3.Size = New System.Drawing.Size(444, 17)
         Me._lbl_3.TabIndex = 4
         Me._lbl_3.Text = ""
         '
@@ -152,10 +151,10 @@
         Me._lbl_4.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._lbl_4.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl.SetIndex(Me._lbl_4, CType(4, Short))
-        Me._lbl_4.Location = New System.Drawing.Point(8, 98)
+        Me._lbl_4.Location = New System.Drawing.Point(8, 287)
         Me._lbl_4.Name = "_lbl_4"
         Me._lbl_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._lbl_4.Size = New System.Drawing.Size(444, 17)
+        Me._lbl_4.Size = New System.Drawing.Size(178, 17)
         Me._lbl_4.TabIndex = 5
         Me._lbl_4.Text = "lbl"
         '
@@ -226,7 +225,7 @@
         Me._chk_4.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._chk_4.ForeColor = System.Drawing.SystemColors.ControlText
         Me.chk.SetIndex(Me._chk_4, CType(4, Short))
-        Me._chk_4.Location = New System.Drawing.Point(16, 208)
+        Me._chk_4.Location = New System.Drawing.Point(16, 232)
         Me._chk_4.Name = "_chk_4"
         Me._chk_4.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._chk_4.Size = New System.Drawing.Size(428, 17)
@@ -241,7 +240,7 @@
         Me._lbl_5.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._lbl_5.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl.SetIndex(Me._lbl_5, CType(5, Short))
-        Me._lbl_5.Location = New System.Drawing.Point(8, 243)
+        Me._lbl_5.Location = New System.Drawing.Point(8, 313)
         Me._lbl_5.Name = "_lbl_5"
         Me._lbl_5.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._lbl_5.Size = New System.Drawing.Size(178, 17)
@@ -257,7 +256,7 @@
         Me._cmb_1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._cmb_1.ForeColor = System.Drawing.SystemColors.WindowText
         Me.cmb.SetIndex(Me._cmb_1, CType(1, Short))
-        Me._cmb_1.Location = New System.Drawing.Point(190, 240)
+        Me._cmb_1.Location = New System.Drawing.Point(190, 284)
         Me._cmb_1.Name = "_cmb_1"
         Me._cmb_1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._cmb_1.Size = New System.Drawing.Size(262, 22)
@@ -270,10 +269,10 @@
         Me._lbl_6.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._lbl_6.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl.SetIndex(Me._lbl_6, CType(6, Short))
-        Me._lbl_6.Location = New System.Drawing.Point(8, 269)
+        Me._lbl_6.Location = New System.Drawing.Point(8, 212)
         Me._lbl_6.Name = "_lbl_6"
         Me._lbl_6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._lbl_6.Size = New System.Drawing.Size(178, 17)
+        Me._lbl_6.Size = New System.Drawing.Size(444, 17)
         Me._lbl_6.TabIndex = 13
         Me._lbl_6.Text = "lbl"
         Me._lbl_6.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -286,7 +285,7 @@
         Me._cmb_2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._cmb_2.ForeColor = System.Drawing.SystemColors.WindowText
         Me.cmb.SetIndex(Me._cmb_2, CType(2, Short))
-        Me._cmb_2.Location = New System.Drawing.Point(190, 266)
+        Me._cmb_2.Location = New System.Drawing.Point(190, 310)
         Me._cmb_2.Name = "_cmb_2"
         Me._cmb_2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._cmb_2.Size = New System.Drawing.Size(262, 22)
@@ -299,10 +298,10 @@
         Me._lbl_7.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._lbl_7.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl.SetIndex(Me._lbl_7, CType(7, Short))
-        Me._lbl_7.Location = New System.Drawing.Point(8, 302)
+        Me._lbl_7.Location = New System.Drawing.Point(8, 262)
         Me._lbl_7.Name = "_lbl_7"
         Me._lbl_7.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._lbl_7.Size = New System.Drawing.Size(350, 30)
+        Me._lbl_7.Size = New System.Drawing.Size(444, 17)
         Me._lbl_7.TabIndex = 15
         Me._lbl_7.Text = "lbl"
         '
@@ -313,10 +312,10 @@
         Me._cmd_2.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._cmd_2.ForeColor = System.Drawing.SystemColors.ControlText
         Me.cmd.SetIndex(Me._cmd_2, CType(2, Short))
-        Me._cmd_2.Location = New System.Drawing.Point(372, 300)
+        Me._cmd_2.Location = New System.Drawing.Point(190, 61)
         Me._cmd_2.Name = "_cmd_2"
         Me._cmd_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._cmd_2.Size = New System.Drawing.Size(80, 25)
+        Me._cmd_2.Size = New System.Drawing.Size(262, 25)
         Me._cmd_2.TabIndex = 16
         Me._cmd_2.Text = "cmd"
         Me._cmd_2.UseVisualStyleBackColor = False
@@ -328,7 +327,7 @@
         Me._cmd_0.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._cmd_0.ForeColor = System.Drawing.SystemColors.ControlText
         Me.cmd.SetIndex(Me._cmd_0, CType(0, Short))
-        Me._cmd_0.Location = New System.Drawing.Point(288, 340)
+        Me._cmd_0.Location = New System.Drawing.Point(288, 350)
         Me._cmd_0.Name = "_cmd_0"
         Me._cmd_0.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._cmd_0.Size = New System.Drawing.Size(80, 25)
@@ -344,7 +343,7 @@
         Me._cmd_1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me._cmd_1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.cmd.SetIndex(Me._cmd_1, CType(1, Short))
-        Me._cmd_1.Location = New System.Drawing.Point(372, 340)
+        Me._cmd_1.Location = New System.Drawing.Point(372, 350)
         Me._cmd_1.Name = "_cmd_1"
         Me._cmd_1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._cmd_1.Size = New System.Drawing.Size(80, 25)
@@ -359,7 +358,7 @@
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.CancelButton = Me._cmd_1
-        Me.ClientSize = New System.Drawing.Size(460, 375)
+        Me.ClientSize = New System.Drawing.Size(460, 385)
         Me.Controls.Add(Me._cmd_1)
         Me.Controls.Add(Me._cmd_0)
         Me.Controls.Add(Me._cmd_2)

@@ -4,8 +4,9 @@ Option Explicit On
 
 ''' <summary>
 ''' Options of a level, opened by frmAddLevel cmd(4) with its go* values, which editLevel writes to
-''' dg10_1 cells 5 to 10: cmb(0) the sort (0 none, 1 SORTBYNAME, 2 SORTBYKEY) with cmd(2) picking its
-''' field from gCols into lbl(3); chk(0) to chk(3) the four flag characters UNIQUE, UNIQUE_NAME,
+''' dg10_1 cells 5 to 10: cmb(0) the sort (Name, Key, Property), stored as optionLevel reads it (1
+''' SORTBYNAME, 2 SORTBYKEY, 3 the sort property, 0 none chosen) with cmd(2) picking its field from
+''' gCols and showing it; chk(0) to chk(3) the four flag characters UNIQUE, UNIQUE_NAME,
 ''' UNIQUE_KEY, NOTRELATEDTOFACTTABLE; chk(4) hidden; cmb(1) the HIDE_MEMBER_IF rule and cmb(2) the
 ''' ROOT_MEMBER_IF rule, 0 for none.
 ''' </summary>
@@ -23,8 +24,8 @@ Friend Class frmAddLevelOption
 
     Private Sub frmAddLevelOption_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
-        cmb(0).SelectedIndex = goOrder
-        If goOrderField <> "" Then lbl(3).Text = goOrderField
+        cmb(0).SelectedIndex = goOrder - 1
+        If goOrderField <> "" Then cmd(2).Text = goOrderField
         For i = 0 To 3
             chk(i).Checked = (Mid(goOptions, i + 1, 1) = "1")
         Next
@@ -38,7 +39,7 @@ Friend Class frmAddLevelOption
         Dim i As Integer
         Select Case Index
             Case 0 ' aceptar
-                goOrder = cmb(0).SelectedIndex
+                goOrder = cmb(0).SelectedIndex + 1
                 goOptions = ""
                 For i = 0 To 3
                     goOptions = goOptions & IIf(chk(i).Checked, "1", "0")
@@ -54,7 +55,7 @@ Friend Class frmAddLevelOption
                 c = selectField(gCols)
                 If c <> "" Then
                     goOrderField = c
-                    lbl(3).Text = c
+                    cmd(2).Text = c
                 End If
                 Exit Sub
         End Select

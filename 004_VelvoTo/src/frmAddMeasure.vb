@@ -40,9 +40,10 @@ Friend Class frmAddMeasure
     End Sub
 
     Private Sub frmAddMeasure_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        cmb(0).SelectedIndex = 0
-        cmb(1).SelectedIndex = 0 ' default
-        cmb(2).SelectedIndex = 0 ' ignorar campo
+        ' An edit has chosen the measure's own entries before Show; a new measure starts at the first.
+        If cmb(0).SelectedIndex = -1 Then cmb(0).SelectedIndex = 0
+        If cmb(1).SelectedIndex = -1 Then cmb(1).SelectedIndex = 0 ' default
+        If cmb(2).SelectedIndex = -1 Then cmb(2).SelectedIndex = 0 ' ignorar campo
     End Sub
 
     Private Sub DataGridView1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.Click

@@ -26,8 +26,8 @@ Friend Class frmAddProperty
                 End If
                 Exit Sub
             Case 1 ' aceptar
-                If txt(0).Text = "" Then MsgBox(locale.getMessage(3545), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
-                If InStr(1, "|" & gProps, "|" & txt(0).Text & "|", CompareMethod.Text) > 0 Then MsgBox(locale.getMessage(3546), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
+                If txt(0).Text = "" Then MsgBox(locale.getMessage(3807), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
+                If InStr(1, "|" & gProps, "|" & txt(0).Text & "|", CompareMethod.Text) > 0 Then MsgBox(locale.getMessage(3873), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
                 If cmb(0).SelectedIndex = -1 Then cmb(0).SelectedIndex = 0
                 gOk = True
             Case 2 ' cancelar

@@ -62,7 +62,7 @@ Friend Class frmAddTable
 
 
         vRowInx = DataGridView1.CurrentRow
-        If vRowInx IsNot Nothing AndAlso vRowInx.Index > 0 Then
+        If vRowInx IsNot Nothing AndAlso vRowInx.Index >= 0 Then
             ' Column 2 supplies a default alias only when the field is empty.
             If txt(0).Text = "" Then txt(0).Text = vRowInx.Cells(2).Value.ToString
             txt(0).Text = traeAlias(txt(0).Text, gAlias)

@@ -683,7 +683,7 @@ ErrorHandler:
 		With dg03_0
 			
 			For i = 0 To .RowCount - 1
-				If dg02_1.Rows(i).Cells(3).Value.ToString = .Rows(i).Cells(2).Value.ToString Then
+				If dg02_1.Rows(row).Cells(3).Value.ToString = .Rows(i).Cells(2).Value.ToString Then
 					bValid = False
 					Exit For
 				End If

@@ -159,13 +159,13 @@ Partial Friend Class frmVelvoTo
         h = ""
         Select Case Val(dg10_1.Rows(r).Cells(10).Value.ToString)
             Case 1
-                h = "ROOT_MEMBER_IF ROOT_IF_PARENT_IS_BLANK "
+                h = " ROOT_MEMBER_IF ROOT_IF_PARENT_IS_BLANK"
             Case 2
-                h = "ROOT_IF_PARENT_IS_MISSING"
+                h = " ROOT_MEMBER_IF ROOT_IF_PARENT_IS_MISSING"
             Case 3
-                h = "ROOT_IF_PARENT_IS_SELF"
+                h = " ROOT_MEMBER_IF ROOT_IF_PARENT_IS_SELF"
             Case 4
-                h = "ROOT_IF_PARENT_IS_BLANK_OR_SELF_OR_MISSING"
+                h = " ROOT_MEMBER_IF ROOT_IF_PARENT_IS_BLANK_OR_SELF_OR_MISSING"
         End Select
         Return h
     End Function

@@ -312,6 +312,7 @@ Partial Friend Class frmVelvoTo
         Me._cmd09_2.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me._cmd09_2.UseVisualStyleBackColor = True
         Me.dg09_0.AllowUserToAddRows = False
+        Me.dg09_0.AllowUserToDeleteRows = False
         Me.dg09_0.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dg09_0.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column49, Me.Column50, Me.Column51, Me.Column52, Me.Column53, Me.Column54, Me.Column55})
         Me.TableLayoutPanel9.SetColumnSpan(Me.dg09_0, 4)
@@ -613,6 +614,7 @@ Partial Friend Class frmVelvoTo
         Me._cmd07_3.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me._cmd07_3.UseVisualStyleBackColor = True
         Me.dg07_0.AllowUserToAddRows = False
+        Me.dg07_0.AllowUserToDeleteRows = False
         Me.dg07_0.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dg07_0.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column42, Me.Column43, Me.Column44, Me.Column45, Me.Column46, Me.Column47, Me.Column48})
         Me.TableLayoutPanel7.SetColumnSpan(Me.dg07_0, 3)
@@ -674,6 +676,7 @@ Partial Friend Class frmVelvoTo
         Me.TableLayoutPanel6.Size = New System.Drawing.Size(836, 485)
         Me.TableLayoutPanel6.TabIndex = 147
         Me.dg06_0.AllowUserToAddRows = False
+        Me.dg06_0.AllowUserToDeleteRows = False
         Me.dg06_0.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dg06_0.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column34, Me.Column41, Me.Column35, Me.Column36, Me.Column37, Me.Column38, Me.Column39, Me.Column40})
         Me.TableLayoutPanel6.SetColumnSpan(Me.dg06_0, 4)

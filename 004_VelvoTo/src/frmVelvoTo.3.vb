@@ -114,6 +114,7 @@ Me._cmd05_2.TabIndex = 149
 Me._cmd05_2.TextAlign = System.Drawing.ContentAlignment.BottomCenter
 Me._cmd05_2.UseVisualStyleBackColor = true
 Me.dg05_0.AllowUserToAddRows = false
+Me.dg05_0.AllowUserToDeleteRows = false
 Me.dg05_0.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
 Me.dg05_0.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column28, Me.Column29, Me.Column30, Me.Column31})
 Me.TableLayoutPanel5.SetColumnSpan(Me.dg05_0, 4)
@@ -456,6 +457,7 @@ Me._chk03_0.TabIndex = 142
 Me._chk03_0.Text = "t"
 Me._chk03_0.UseVisualStyleBackColor = false
 Me.dg03_0.AllowUserToAddRows = false
+Me.dg03_0.AllowUserToDeleteRows = false
 Me.dg03_0.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
 Me.dg03_0.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12, Me.Column13, Me.Column14})
 Me.TableLayoutPanel3.SetColumnSpan(Me.dg03_0, 4)
@@ -602,6 +604,7 @@ Me._cmd02_0.TabIndex = 135
 Me._cmd02_0.TextAlign = System.Drawing.ContentAlignment.BottomCenter
 Me._cmd02_0.UseVisualStyleBackColor = true
 Me.dg02_1.AllowUserToAddRows = false
+Me.dg02_1.AllowUserToDeleteRows = false
 Me.dg02_1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
 Me.dg02_1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4})
 Me.TableLayoutPanel2.SetColumnSpan(Me.dg02_1, 3)

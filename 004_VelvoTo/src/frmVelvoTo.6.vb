@@ -543,9 +543,8 @@ L1:
                 datos(3) = dia.cmb(0).Text
                 datos(4) = dia.cmb(1).Text
                 datos(5) = dia.cmb(2).Text
-                ' With Option Strict Off, the CheckState is converted to text here, whereas edits
-                ' store True or False.
-                datos(6) = dia.chk(0).CheckState
+                ' Stored as True or False, as an edit stores it and the grid and the edit read it.
+                datos(6) = (dia.chk(0).CheckState = CheckState.Checked)
                 .Rows.Add(datos)
                 actDimension(datos(1), "M")
             End With

@@ -331,7 +331,7 @@ ErrorHandler:
     Private Sub frmVelvoTo_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         finish()
     End Sub
-    Private Sub dg02_1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dg02_1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg02_1.KeyDown
         On Error GoTo ErrorHandler
         ' Shift is Boolean, so Shift = 0 means Delete pressed without Shift.
         If (e.KeyCode = System.Windows.Forms.Keys.Delete) And (e.Shift = 0) Then
@@ -348,7 +348,7 @@ ErrorHandler:
         writeLog("dg02_1_KeyDown: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg03_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dg03_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dg03_0.DoubleClick
         On Error GoTo ErrorHandler
         _cmd03_1_Click(_cmd03_1, New System.EventArgs())
         Exit Sub
@@ -356,7 +356,7 @@ ErrorHandler:
         writeLog("dg03_0_DblClick: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg03_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dg03_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg03_0.KeyDown
         Dim r As Integer
         On Error GoTo ErrorHandler
         If (e.KeyCode = System.Windows.Forms.Keys.Delete) And (e.Shift = 0) Then
@@ -397,7 +397,7 @@ ErrorHandler:
         writeLog("dg04_4_KeyDown: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg05_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dg05_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dg05_0.DoubleClick
         On Error GoTo ErrorHandler
         _cmd05_1_Click(_cmd05_1, New System.EventArgs())
         Exit Sub
@@ -405,7 +405,7 @@ ErrorHandler:
         writeLog("dg05_0_DoubleClick: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg05_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dg05_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg05_0.KeyDown
         Dim r As Integer
         On Error GoTo ErrorHandler
         If (e.KeyCode = System.Windows.Forms.Keys.Delete) And (e.Shift = 0) Then
@@ -423,7 +423,7 @@ ErrorHandler:
         writeLog("dg05_0_KeyDown: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg06_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dg06_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dg06_0.DoubleClick
         On Error GoTo ErrorHandler
         _cmd06_1_Click(_cmd06_1, New System.EventArgs())
         Exit Sub
@@ -431,7 +431,7 @@ ErrorHandler:
         writeLog("dg06_0_DoubleClick: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg06_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dg06_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg06_0.KeyDown
         On Error GoTo ErrorHandler
         If (e.KeyCode = System.Windows.Forms.Keys.Delete) And (e.Shift = 0) Then
             With dg06_0
@@ -447,7 +447,7 @@ ErrorHandler:
         writeLog("dg06_0_KeyDown: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg07_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dg07_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg07_0.KeyDown
         Dim r As Integer
         On Error GoTo ErrorHandler
         If (e.KeyCode = System.Windows.Forms.Keys.Delete) And (e.Shift = 0) Then
@@ -466,7 +466,7 @@ ErrorHandler:
         writeLog("dg07_0_KeyDown: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg09_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dg09_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dg09_0.DoubleClick
         On Error GoTo ErrorHandler
         _cmd09_1_Click(_cmd09_1, New System.EventArgs())
         Exit Sub
@@ -474,7 +474,7 @@ ErrorHandler:
         writeLog("dg09_0_DoubleClick: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg09_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dg09_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg09_0.KeyDown
         Dim r As Integer
         On Error GoTo ErrorHandler
         If (e.KeyCode = System.Windows.Forms.Keys.Delete) And (e.Shift = 0) Then
@@ -493,7 +493,7 @@ ErrorHandler:
         writeLog("dg09_0_KeyDown: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg10_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dg10_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dg10_0.DoubleClick
         On Error GoTo ErrorHandler
         _cmd10_5_Click(_cmd10_5, New System.EventArgs())
         Exit Sub
@@ -501,7 +501,7 @@ ErrorHandler:
         writeLog("dg10_0_DoubleClick: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg10_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dg10_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg10_0.KeyDown
         Dim r As Integer
         On Error GoTo ErrorHandler
         If (e.KeyCode = System.Windows.Forms.Keys.Delete) And (e.Shift = 0) Then
@@ -520,7 +520,7 @@ ErrorHandler:
         writeLog("dg10_0_KeyDown: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg11_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dg11_0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dg11_0.DoubleClick
         On Error GoTo ErrorHandler
         _cmd11_1_Click(_cmd11_1, New System.EventArgs())
         Exit Sub
@@ -528,7 +528,7 @@ ErrorHandler:
         writeLog("dg11_0_DoubleClick: " & Err.Description, False)
         Err.Clear()
     End Sub
-    Private Sub dg11_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dg11_0_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg11_0.KeyDown
         Dim r As Integer
         On Error GoTo ErrorHandler
         If (e.KeyCode = System.Windows.Forms.Keys.Delete) And (e.Shift = 0) Then

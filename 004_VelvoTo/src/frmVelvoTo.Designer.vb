@@ -752,6 +752,7 @@ Partial Class frmVelvoTo
         'dg11_0
         '
         Me.dg11_0.AllowUserToAddRows = False
+        Me.dg11_0.AllowUserToDeleteRows = False
         Me.dg11_0.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dg11_0.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column86, Me.Column87, Me.Column88, Me.Column89, Me.Column90})
         Me.TableLayoutPanel10.SetColumnSpan(Me.dg11_0, 4)

@@ -156,7 +156,13 @@ Public Class Page10Tests
             AddLevel(f, "Product", "Category", "category",
                      Sub(l As frmAddLevel)
                          Using New Dialogs(Sub(o As frmAddLevelOption)
+                                               ' Each list and the sort-property button sit beside the caption that names them.
+                                               Dim beside = Function(c As Control) o.Controls.OfType(Of Label).Single(Function(x) Math.Abs(x.Top - c.Top) < 8).Text
+                                               Assert.Equal({locale.getMessage(4556), locale.getMessage(4558), locale.getMessage(4565), locale.getMessage(4566)},
+                                                            {beside(o.cmb(0)), beside(o.cmd(2)), beside(o.cmb(1)), beside(o.cmb(2))})
                                                o.chk(1).Checked = True : o.chk(2).Checked = True
+                                               o.cmb(0).SelectedItem = locale.getMessage(4561)
+                                               o.chk(4).Checked = True : o.cmb(1).SelectedIndex = 3 : o.cmb(2).SelectedIndex = 2
                                                Click(o.cmd(0))
                                            End Sub)
                              Click(l.cmd(4))
@@ -164,7 +170,47 @@ Public Class Page10Tests
                      End Sub)
             Dim cube = CStr(Run(f, "genCube"))
             Assert.Contains("DIMENSION [Product] OPTIONS(UNIQUE_NAME, ALLOWSIBLINGSWITHSAMENAME)," & vbCrLf, cube)
-            Assert.Contains("LEVEL [Category] OPTIONS(UNIQUE_NAME, UNIQUE_KEY)" & vbCrLf, cube)
+            ' Key sorts by key; the hide and root rules each come with their keyword.
+            Assert.Contains("LEVEL [Category] OPTIONS(SORTBYKEY, UNIQUE_NAME, UNIQUE_KEY) HIDDEN HIDE_MEMBER_IF BLANK_NAME ROOT_MEMBER_IF ROOT_IF_PARENT_IS_MISSING" & vbCrLf, cube)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DimensionLevelAndPropertyDialogsRefuseAnEmptyOrTakenNameInTheirOwnWords()
+        Using f = OpenPage10()
+            AddDimension(f, "Product")
+            AddLevel(f, "Product", "Category", "category")
+            ' Each dialog stays open after a refusal and takes the next step.
+            Using d As New Dialogs
+                For Each n In {"", "product"}
+                    d.Then(Sub(x As frmAddDimension)
+                               x.txtNombre.Text = n
+                               Click(x.cmd(0))
+                           End Sub)
+                Next
+                d.Then(Sub(x As frmAddDimension) Click(x.cmd(1)))
+                Click(f._cmd10_0)
+                Pick(f, "Category")
+                For Each n In {"", "category"}
+                    d.Then(Sub(x As frmAddLevel)
+                               x.txt(0).Text = n
+                               Click(x.cmd(5))
+                           End Sub)
+                Next
+                ' The property dialog, opened twice from the level dialog: Color is taken the second time.
+                For Each n In {"", "Color", "color"}
+                    If n <> "Color" Then d.Then(Sub(x As frmAddLevel) Click(x.cmd(1)))
+                    d.Then(Sub(x As frmAddProperty)
+                               x.txt(0).Text = n : x.txt(1).Text = "color"
+                               Click(x.cmd(1))
+                           End Sub)
+                Next
+                d.Then(Sub(x As frmAddProperty) Click(x.cmd(2)))
+                d.Then(Sub(x As frmAddLevel) Click(x.cmd(6)))
+                Click(f._cmd10_2)
+                Assert.Equal({"Give the dimension a name.", "There is already a dimension with that name.", "Give the level a name.",
+                              "There is already a level with that name.", "Give the property a name.", "There is already a property with that name."}, d.Messages)
+            End Using
         End Using
     End Sub
 

@@ -36,6 +36,7 @@ Public Class PromptMemberTests
     <Fact>
     Public Sub RepeatedOrInvalidPromptNameIsRefused()
         Using f = NewForm(), d As New Dialogs
+            VelvoTo.My.MyProject.Forms.frmLocale.LorvoRoLoc1.setLocaleId("XX09") ' the refusals are read in English
             d.Then(Sub(p As frmAddPrompt) AddPrompt(p, "Year", 0, ""))
             Click(f._cmd05_0)
             ' The same dialog stays open after each refusal and takes the next name.
@@ -43,6 +44,7 @@ Public Class PromptMemberTests
             d.Then(Sub(p As frmAddPrompt) AddPrompt(p, "1st year", 0, ""))
             d.Then(Sub(p As frmAddPrompt) AddPrompt(p, "Month", 0, ""))
             Click(f._cmd05_0)
+            Assert.Equal({"There is already a prompt with that name.", "The name of the prompt is not a valid identifier." & vbCrLf & vbCrLf & getMessage(3028)}, d.Messages)
             Assert.Equal(2, f.dg05_0.RowCount)
             Assert.Equal("Month", f.dg05_0.Rows(1).Cells(0).Value)
         End Using
@@ -68,8 +70,10 @@ Public Class PromptMemberTests
     Public Sub CalculatedMemberIsACommandOfTheCube()
         Dim mdx As String = ""
         Using f = NewForm(), d As New Dialogs
+            VelvoTo.My.MyProject.Forms.frmLocale.LorvoRoLoc1.setLocaleId("XX09") ' the refusals are read in English
             f._txt01_0.Text = "Shop"
             f.dg09_0.Rows.Add("s", "amount", "Sales", getMessage(3501), getMessage(3505), getMessage(3524), False)
+            d.Then(Sub(m As frmAddMember) m.cmd(0).PerformClick())
             d.Then(Sub(m As frmAddMember)
                        ' The MDX function list comes from mdx.oxf beside the program.
                        Assert.Contains("Sum(, )", m.cmb(1).Items.Cast(Of Object).Select(Function(i) i.ToString))
@@ -81,6 +85,7 @@ Public Class PromptMemberTests
                        m.cmd(0).PerformClick()
                    End Sub)
             Click(f._cmd11_0)
+            Assert.Equal({"Give the calculated member a name."}, d.Messages)
             d.Then(Sub(x As frmMdx)
                        mdx = x.txt(0).Text
                        x.cmd(3).PerformClick()

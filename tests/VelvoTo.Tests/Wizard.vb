@@ -32,7 +32,12 @@ Friend Module Wizard
     ''' <summary>A click as the user gives it, also on a form built but not shown; PerformClick does
     ''' nothing on Mono once a modal dialog has run, as the forms behind it stay marked disabled.</summary>
     Public Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>An event as the user gives it (OnDoubleClick, OnKeyDown...), the same way as Click.</summary>
+    Public Sub Raise(c As Control, method As String, e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
     ''' <summary>Calls a private method of the main form.</summary>

@@ -137,6 +137,34 @@ Public Class WizardTests
         End Using
     End Sub
     <Fact>
+    Public Sub Page9EditOpenedByDoubleClickShowsAndKeepsTheMeasuresChoices()
+        Using f = Page3("sales")
+            Dim chosen As String() = Nothing, shown As String() = Nothing
+            Dim choices = Function(x As frmAddMeasure) {x.cmb(0).Text, x.cmb(1).Text, x.cmb(2).Text, x.chk(0).CheckState.ToString()}
+            ' The Yes answers "hide this measure?".
+            Using d As New Dialogs With {.Answer = DialogResult.Yes}
+                d.Then(Of frmAddMeasure)(Sub(x)
+                                             x.DataGridView1.CurrentCell = x.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString = "sales.amount").Cells(1)
+                                             x.txt(0).Text = "n"
+                                             x.cmb(0).SelectedIndex = 1 : x.cmb(1).SelectedIndex = 1 : x.cmb(2).SelectedIndex = 2
+                                             x.chk(0).CheckState = CheckState.Checked
+                                             chosen = choices(x)
+                                             Click(x.cmd(0))
+                                         End Sub)
+                Click(f._cmd09_0)
+                Assert.Equal(True, f.dg09_0.Rows(0).Cells(6).FormattedValue)
+                d.Then(Of frmAddMeasure)(Sub(x)
+                                             shown = choices(x)
+                                             Click(x.cmd(0))
+                                         End Sub)
+                f.dg09_0.CurrentCell = f.dg09_0.Rows(0).Cells(2)
+                Raise(f.dg09_0, "OnDoubleClick", EventArgs.Empty)
+            End Using
+            Assert.Equal(chosen, shown)
+            Assert.Equal({chosen(0), chosen(1), chosen(2), "True"}, f.dg09_0.Rows(0).Cells.Cast(Of DataGridViewCell).Skip(3).Select(Function(c) c.Value.ToString).ToArray())
+        End Using
+    End Sub
+    <Fact>
     Public Sub Page6AddsAConditionThroughTheDialog()
         Using f = Page3("sales", "product")
             f.dg04_4.Rows.Add("sales", "sales.product_id", "product", "product.product_id")
@@ -198,6 +226,31 @@ Public Class WizardTests
             Assert.Equal(1, f.dg02_1.RowCount)
             Click(f._cmd02_2)
             Assert.Equal(0, f.dg02_1.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Page2AddsTheFirstListedTableByDoubleClickAndDeleteRemovesOnlyATableNoColumnUses()
+        Using f = Page3("sales", "product")
+            Click(f.cmdBack)
+            Using d As New Dialogs
+                d.Then(Of frmAddTable)(Sub(x)
+                                           x.DataGridView1.CurrentCell = x.DataGridView1.Rows(0).Cells(2)
+                                           Raise(x.DataGridView1, "OnDoubleClick", EventArgs.Empty)
+                                           If x.Visible Then Click(x.cmd(1))
+                                       End Sub)
+                Click(f._cmd02_0)
+                Dim aliases = Function() f.dg02_1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(3).Value.ToString).ToArray()
+                Assert.Equal(f.dg02_0.Rows(0).Cells(2).Value, aliases()(2))
+                Dim before = aliases().Take(2).ToArray()
+                ' Delete on the new, unused table removes it; on sales, whose columns page 3 took, it is refused.
+                For Each r In {2, Array.IndexOf(before, "sales")}
+                    f.dg02_1.CurrentCell = f.dg02_1.Rows(r).Cells(2)
+                    Raise(f.dg02_1, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                Next
+                Assert.Equal({locale.getMessage(3905)}, d.Messages)
+                Assert.Equal(before, aliases())
+            End Using
         End Using
     End Sub
 
