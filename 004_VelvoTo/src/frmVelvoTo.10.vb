@@ -83,7 +83,7 @@ L1:
         tabInit(0)
 
         Call initDialog(Me)
-        Call showAdvance(g_advance)
+        Call setAdvance(g_advance) ' the Options > Advanced check mark follows
         ' ---------------------------------------------
         If cmdArgs <> "" Then
             g_file = ""

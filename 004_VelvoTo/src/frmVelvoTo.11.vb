@@ -394,7 +394,8 @@ ErrorHandler:
 		' The cursor is restored on the error path as well as the normal path.
 		myCursor = setPointer(myCursor)
 		tabValid08 = CStr(False)
-		Call misc.writeLog("tabValid08: " & locale.getMessage(4507) & ": " & Err.Description, True)
+		Dim reason As String = Err.Description ' read before getMessage, whose On Error clears Err
+		Call misc.writeLog("tabValid08: " & locale.getMessage(4507) & ": " & reason, True)
 		Err.Clear()
 		Exit Function
 		

@@ -153,7 +153,7 @@ End Sub
 60:         .Title = getMessage(4520)
 70:         .FileName = _txt01_0.Text
 80:         .Filter = getMessage(4519)
-90:         .ShowDialog()
+90:         If .ShowDialog() <> DialogResult.OK Then .FileName = ""
 100:        If .FileName <> "" Then
 110:          prompt = True
 120:          g_file = .FileName
@@ -348,9 +348,9 @@ End Sub
 ' the grids.
 L1:
 1480:   frmLocale.LorvoRoLoc1.setLocaleId(lclCur)
-1490:   initFile(True)
-1500:   writeLog("openDefinition: " & Err.Description & " (" & g_file & ")", False)
-1510:   MsgBox(getMessage(4524) & g_file & ".", MsgBoxStyle.OkOnly, vProdName)
+1490:   writeLog("openDefinition: " & Err.Description & " (" & g_file & ")", False)
+1500:   MsgBox(getMessage(4524) & g_file & ".", MsgBoxStyle.OkOnly, vProdName)
+1510:   initFile(True)
 1520:   Err.Clear()
 End Sub
 End Class

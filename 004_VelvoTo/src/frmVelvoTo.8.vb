@@ -153,7 +153,8 @@ fin:
 		End With
 		Exit Sub
 fin: 
-		Call misc.writeLog("_cmd12_0_Click: " & locale.getMessage(4492) & ": " & VB.Err.Description, False)
+		Dim reason As String = VB.Err.Description ' read before getMessage, whose On Error clears Err
+		Call misc.writeLog("_cmd12_0_Click: " & locale.getMessage(4492) & ": " & reason, False)
 		MsgBox(locale.getMessage(4492), MsgBoxStyle.OkOnly, miscAcc.vProdName)
 		VB.Err.Clear()
 	End Sub
@@ -173,7 +174,8 @@ fin:
 		_lbl12Loc_1.Text = miscAcc.selectField(sTexto)
 		Exit Sub
 fin: 
-		Call misc.writeLog("_cmd12_1_Click: " & locale.getMessage(4492) & ": " & VB.Err.Description, False)
+		Dim reason As String = VB.Err.Description ' read before getMessage, whose On Error clears Err
+		Call misc.writeLog("_cmd12_1_Click: " & locale.getMessage(4492) & ": " & reason, False)
 		MsgBox(locale.getMessage(4492), MsgBoxStyle.OkOnly, miscAcc.vProdName)
 		VB.Err.Clear()
 	End Sub

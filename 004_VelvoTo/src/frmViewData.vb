@@ -89,7 +89,8 @@ ErrHandler:
         miscAcc.dGReSizeGrid(Me.DataGridView1)
         Exit Sub
 ErrHandler:
-        MsgBox(locale.getMessage(4313) & Err.Description, MsgBoxStyle.OkOnly, miscAcc.vProdName)
+        Dim reason As String = Err.Description ' read before getMessage, whose On Error clears Err
+        MsgBox(locale.getMessage(4313) & reason, MsgBoxStyle.OkOnly, miscAcc.vProdName)
         Call Err.Clear()
         ' gErr is only ever set to True in this form.
         gErr = True

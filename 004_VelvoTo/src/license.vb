@@ -716,7 +716,7 @@ local:  LicenseDays = 0
         On Error GoTo Coder
         With frmSplash
             .cmdClose.Text = locale.getMessage(155)
-            .lblIssuerProduct.Text = vLicense.prodName
+            .lblIssuerProduct.Text = vProdName
             .lblweb.Text = vLicense.issuerWeb
             .lblCopyright.Text = locale.getMessage(158) & vLicense.issuer & locale.getMessage(159)
             .lblVersion.Text = locale.getMessage(156) & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Revision

@@ -9,14 +9,6 @@ Imports System.Linq
 Public Class DataSourceTests
     Private Const Dsn As String = "VelvoToSample"
 
-    Private Shared Function LogFile() As String
-        Return Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\LorvoRoSoftware.com\LorvoRoApp.log"
-    End Function
-
-    Private Shared Function LogText() As String
-        Return If(IO.File.Exists(LogFile), IO.File.ReadAllText(LogFile), "")
-    End Function
-
     ''' <summary>Runs the action and closes each message box it opens; returns how many there were.</summary>
     Private Shared Function Answered(ByVal action As Action) As Integer
         Using d As New Dialogs

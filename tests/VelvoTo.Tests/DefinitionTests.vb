@@ -63,6 +63,26 @@ Public Class DefinitionTests
         IO.File.Delete(file)
     End Sub
 
+    <Fact>
+    Public Sub SaveAsCancelledWritesNothingAndAFailedOpenSaysWhichFileAndWhy()
+        Dim name = "velvoto-" & Guid.NewGuid().ToString("N")
+        Dim missing = IO.Path.Combine(IO.Path.GetTempPath(), name)
+        Using f = NewForm(), d As New Dialogs
+            VelvoTo.My.MyProject.Forms.frmLocale.LorvoRoLoc1.setLocaleId("XX09")
+            ' The cube name is offered as the file name; the save dialog is cancelled.
+            f._txt01_0.Text = name
+            f.mnuFileSaveAs_Click(Nothing, EventArgs.Empty)
+            Assert.False(IO.File.Exists(name))
+            Assert.Equal(getMessage(4523), d.Messages.Last())
+            SetField(f, "g_file", missing)
+            Dim before = LogText().Length
+            Run(f, "openDefinition")
+            Assert.Equal(getMessage(4524) & missing & ".", d.Messages.Last())
+            Assert.Matches("openDefinition: \S.* \(" & Text.RegularExpressions.Regex.Escape(missing) & "\)", LogText().Substring(before))
+            Assert.Equal("", Field(f, "g_file"))
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("a=b|c")>
     <InlineData("")>
@@ -94,19 +114,21 @@ Public Class DefinitionTests
     Public Sub AdvancedShowsAndHidesItsControlsAndAboutShowsTheAboutBox()
         Dim shown = Function(c As Control) CBool(GetType(Control).GetField("is_visible", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(c))
         Using f = NewForm(), d As New Dialogs
+            f.Show() ' Load shows the advanced controls and names the product (vProdName)
+            Assert.Equal({True, True}, {f.mnuOpcionesAvanzado.Checked, shown(f._chk12_0)})
+            ' As openDefinition does for Advanced=0, then the menu item.
+            Run(f, "setAdvance", False)
+            Assert.Equal({False, False}, {f.mnuOpcionesAvanzado.Checked, shown(f._cmd12_1)})
             f.mnuOpcionesAvanzado_Click(Nothing, EventArgs.Empty)
-            Dim on1 = f.mnuOpcionesAvanzado.Checked
-            Assert.Equal(on1, shown(f._chk12_0))
-            Assert.Equal(on1, shown(f._cmd12_1))
-            f.mnuOpcionesAvanzado_Click(Nothing, EventArgs.Empty)
-            Assert.Equal(Not on1, shown(f._chk12_4))
+            Assert.Equal({True, True}, {f.mnuOpcionesAvanzado.Checked, shown(f._chk12_4)})
             Dim about As String = Nothing
             d.Then(Sub(s As frmSplash)
-                       about = s.Text
+                       about = s.lblIssuerProduct.Text
                        s.Close()
                    End Sub)
             f.mnuHelpAbout_Click(Nothing, EventArgs.Empty)
-            Assert.NotNull(about)
+            ' An empty product label, sized to nothing, left Mono's About box blank.
+            Assert.Equal(getMessage(3000), about)
         End Using
     End Sub
 End Class

@@ -45,6 +45,12 @@ Friend Module Wizard
         Return GetType(frmVelvoTo).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
     End Function
 
+    ''' <summary>The program's log (misc.writeLog), all of it so far.</summary>
+    Public Function LogText() As String
+        Dim file = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\LorvoRoSoftware.com\LorvoRoApp.log"
+        Return If(IO.File.Exists(file), IO.File.ReadAllText(file), "")
+    End Function
+
     ''' <summary>Reads and sets a private field of the main form.</summary>
     Public Function Field(f As frmVelvoTo, name As String) As Object
         Return GetType(frmVelvoTo).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)

@@ -165,6 +165,20 @@ Public Class WizardTests
         End Using
     End Sub
     <Fact>
+    Public Sub Page8ViewDataOnSqlThatFailsSaysWhy()
+        Using f = Page2(), d As New Dialogs
+            Dim v As New frmViewData
+            v.gCn_Type = "odbc"
+            v.gCn_Odbc = DirectCast(Field(f, "g_OdbcSource"), Odbc.OdbcConnection)
+            v.gSql = "SELECT x FROM nowhere"
+            v.sqlRefresh()
+            Assert.True(v.gErr)
+            ' The database's own reason follows the program's text.
+            Assert.Matches("^" & Text.RegularExpressions.Regex.Escape(locale.getMessage(4313)) & ".*nowhere", d.Messages.Single())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Page6AddsAConditionThroughTheDialog()
         Using f = Page3("sales", "product")
             f.dg04_4.Rows.Add("sales", "sales.product_id", "product", "product.product_id")
