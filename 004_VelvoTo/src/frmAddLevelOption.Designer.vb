@@ -157,6 +157,7 @@
         Me._lbl_4.Size = New System.Drawing.Size(178, 17)
         Me._lbl_4.TabIndex = 5
         Me._lbl_4.Text = "lbl"
+        Me._lbl_4.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         '_chk_0
         '
@@ -275,7 +276,6 @@
         Me._lbl_6.Size = New System.Drawing.Size(444, 17)
         Me._lbl_6.TabIndex = 13
         Me._lbl_6.Text = "lbl"
-        Me._lbl_6.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         '_cmb_2
         '
