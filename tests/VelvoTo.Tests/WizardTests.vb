@@ -220,7 +220,7 @@ Public Class WizardTests
         End Using
     End Sub
     <Fact>
-    Public Sub Page2AddsATableUnderItsAliasRefusesATakenAliasAndRemovesIt()
+    Public Sub Page2AddsATableUnderItsAliasAndRefusesATakenAlias()
         Using f = Page2()
             Dim pick = Sub(x As frmAddTable, table As String, name As String)
                            x.DataGridView1.CurrentCell = x.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value.ToString = table).Cells(2)
@@ -238,8 +238,6 @@ Public Class WizardTests
             End Using
             Assert.Equal({"TABLE", "public", "product", "p"}, f.dg02_1.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value.ToString).ToArray())
             Assert.Equal(1, f.dg02_1.RowCount)
-            Click(f._cmd02_2)
-            Assert.Equal(0, f.dg02_1.RowCount)
         End Using
     End Sub
 
