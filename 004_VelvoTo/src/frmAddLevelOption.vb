@@ -39,6 +39,8 @@ Friend Class frmAddLevelOption
         Dim i As Integer
         Select Case Index
             Case 0 ' aceptar
+                ' A sort by name or key reads its own column (sortField), picked with cmd(2).
+                If (cmb(0).SelectedIndex = 0 Or cmb(0).SelectedIndex = 1) And goOrderField = "" Then MsgBox(locale.getMessage(4586), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
                 goOrder = cmb(0).SelectedIndex + 1
                 goOptions = ""
                 For i = 0 To 3

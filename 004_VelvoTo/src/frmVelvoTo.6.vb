@@ -543,9 +543,8 @@ L1:
                 datos(3) = dia.cmb(0).Text
                 datos(4) = dia.cmb(1).Text
                 datos(5) = dia.cmb(2).Text
-                ' Stored as True or False, as an edit stores it and the grid and the edit read it.
-                datos(6) = (dia.chk(0).CheckState = CheckState.Checked)
-                .Rows.Add(datos)
+                ' Hidden is stored as a Boolean, as an edit and an opened definition store it.
+                .Rows(.Rows.Add(datos)).Cells(6).Value = (dia.chk(0).CheckState = CheckState.Checked)
                 actDimension(datos(1), "M")
             End With
         End If

@@ -162,6 +162,7 @@ Public Class Page10Tests
                                                             {beside(o.cmb(0)), beside(o.cmd(2)), beside(o.cmb(1)), beside(o.cmb(2))})
                                                o.chk(1).Checked = True : o.chk(2).Checked = True
                                                o.cmb(0).SelectedItem = locale.getMessage(4561)
+                                               o.goOrderField = "category" ' as cmd(2) picks it, or an edited level hands it in
                                                o.chk(4).Checked = True : o.cmb(1).SelectedIndex = 3 : o.cmb(2).SelectedIndex = 2
                                                Click(o.cmd(0))
                                            End Sub)
@@ -172,6 +173,34 @@ Public Class Page10Tests
             Assert.Contains("DIMENSION [Product] OPTIONS(UNIQUE_NAME, ALLOWSIBLINGSWITHSAMENAME)," & vbCrLf, cube)
             ' Key sorts by key; the hide and root rules each come with their keyword.
             Assert.Contains("LEVEL [Category] OPTIONS(SORTBYKEY, UNIQUE_NAME, UNIQUE_KEY) HIDDEN HIDE_MEMBER_IF BLANK_NAME ROOT_MEMBER_IF ROOT_IF_PARENT_IS_MISSING" & vbCrLf, cube)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ASortByNameOrKeyIsRefusedUntilItsColumnIsPicked()
+        Using f = OpenPage10()
+            AddDimension(f, "Product")
+            Using d As New Dialogs
+                d.Then(Sub(l As frmAddLevel)
+                           l.txt(0).Text = "Category" : l.txt(1).Text = "category"
+                           Click(l.cmd(4))
+                       End Sub)
+                d.Then(Sub(o As frmAddLevelOption)
+                           o.cmb(0).SelectedItem = locale.getMessage(4560)
+                           Click(o.cmd(0))
+                       End Sub)
+                d.Then(Sub(o As frmAddLevelOption) Click(o.cmd(2)))
+                d.Then(Sub(s As frmSelectColumn)
+                           s.DataGridView1.CurrentCell = s.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString = "category").Cells(0)
+                           Click(s.cmd(0))
+                       End Sub)
+                d.Then(Sub(o As frmAddLevelOption) Click(o.cmd(0)))
+                d.Then(Sub(l As frmAddLevel) Click(l.cmd(5)))
+                Click(f._cmd10_2)
+                Assert.Equal({locale.getMessage(4586)}, d.Messages)
+            End Using
+            ' Name is sort code 1, and its column is the one genAccCube and genInsert select.
+            Assert.Equal({"1", "category"}, {f.dg10_1.Rows(1).Cells(5).Value.ToString, f.dg10_1.Rows(1).Cells(6).Value.ToString})
         End Using
     End Sub
 

@@ -152,7 +152,9 @@ Public Class WizardTests
                                              Click(x.cmd(0))
                                          End Sub)
                 Click(f._cmd09_0)
-                Assert.Equal(True, f.dg09_0.Rows(0).Cells(6).FormattedValue)
+                ' The new row holds Hidden as a Boolean, which Mono's check box paints ticked.
+                Dim hidden = f.dg09_0.Rows(0).Cells(6)
+                Assert.Equal(New Object() {True, True}, {hidden.Value, hidden.FormattedValue})
                 d.Then(Of frmAddMeasure)(Sub(x)
                                              shown = choices(x)
                                              Click(x.cmd(0))
