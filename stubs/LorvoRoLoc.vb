@@ -71,7 +71,7 @@ Public Class LorvoRoLoc
     Public Function setLocaleId(ByRef pLocaleId As String) As String Implements LorvoRoLocLib._LorvoRoLoc.setLocaleId
         Dim n As Integer
         Dim s As String = LCase(Trim(pLocaleId))
-        ' An empty id (openDefinition's when the file fails before it reads the locale) changes nothing.
+        ' An empty id changes nothing.
         If s = "" Then Return cur
         asked = pLocaleId
         If s.StartsWith("xx") Then

@@ -85,8 +85,8 @@ Friend Class frmAddColumn
                     MsgBox(locale.getMessage(3121) & vbCrLf & vbCrLf & locale.getMessage(3028), , vProdName)
                     Exit Sub
                 End If
-                ' The check looks for the alias as text anywhere in gAliases, ignoring case.
-                If InStr(1, gAliases, txt(1).Text, vbTextCompare) > 0 Then
+                ' The check looks for the alias as a whole entry of gAliases ("a|b|"), ignoring case.
+                If InStr(1, "|" & gAliases, "|" & txt(1).Text & "|", vbTextCompare) > 0 Then
                     MsgBox(locale.getMessage(3122), , vProdName)
                     Exit Sub
                 End If
@@ -135,6 +135,7 @@ Friend Class frmAddColumn
                 ' When the schema lookup fails, the column names and types come from the result of
                 ' a SELECT on the table.
                 Err.Clear()
+                rs = New DataTable
                 If gCn_Type = "oledb" Then
                     If schema = "" Then
                         strSQL = "SELECT * FROM " & table
@@ -158,7 +159,7 @@ Friend Class frmAddColumn
                     Row(1) = table
                     Row(2) = alias_Renamed
                     Row(3) = getField(Nvl(rs.Columns(x).ToString, ""))
-                    j = rs.Columns(x).DataType.ToString
+                    j = oleDbTypeOf(rs.Columns(x).DataType)
                     Row(4) = elTipo(j)
                     .Rows.Add(Row)
                 Next

@@ -34,6 +34,7 @@ Friend Class frmAddCondition
 			
 			Case 0
 				' Item 9 (is null) takes no value; only item 8 (between) uses the second box.
+				txt(0).Enabled = True
 				If cmb(0).SelectedIndex = 9 Then
 					txt(0).Enabled = False
 					txt(1).Enabled = False
@@ -68,7 +69,7 @@ Friend Class frmAddCondition
 		Select Case Index
 			
 			Case 0
-				If DataGridView1.RowCount < 0 Then
+				If DataGridView1.RowCount < 1 Then
 					MsgBox(locale.getMessage(3216), MsgBoxStyle.OkOnly, vProdName)
 				ElseIf cmb(0).SelectedIndex < 0 Then 
 					MsgBox(locale.getMessage(3217), MsgBoxStyle.OkOnly, vProdName)

@@ -24,7 +24,7 @@ Friend Class frmAddMeasure
         Dim Index As Short = cmd.GetIndex(eventSender)
         Select Case Index
             Case 0 ' aceptar
-                If DataGridView1.RowCount < 0 Then MsgBox(locale.getMessage(3544), MsgBoxStyle.OkOnly, miscAcc.vProdName)
+                If DataGridView1.RowCount < 1 Then MsgBox(locale.getMessage(3544), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
                 If txt(0).Text = "" Then MsgBox(locale.getMessage(3545), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub
                 ' ver si la medida ya existe
                 If InStr(1, gMss, txt(0).Text, CompareMethod.Text) > 0 Then MsgBox(locale.getMessage(3546), MsgBoxStyle.OkOnly, miscAcc.vProdName) : Exit Sub

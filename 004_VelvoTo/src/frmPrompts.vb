@@ -52,8 +52,8 @@ Friend Class frmPrompts
                 vOk = False
             Case 2 'Escoger
                 With dlgSave
-                    ' Any error in the save path jumps to Salir1 and falls through to Hide,
-                    ' closing the dialog without changing vOk.
+                    ' Any error in the save path jumps to Salir1, which closes the file and says
+                    ' why, leaving the dialog open as after a save.
                     On Error GoTo Salir1
                     .Title = locale.getMessage(4809)
                     If lblArch.Item(1).Text = "" Then
@@ -62,7 +62,7 @@ Friend Class frmPrompts
                         .FileName = lblArch.Item(1).Text
                     End If
                     .Filter = locale.getMessage(4810)
-                    .ShowDialog()
+                    If .ShowDialog() <> DialogResult.OK Then Exit Sub
                     If .FileName <> "" Then
                         lblArch.Item(1).Text = .FileName
                     End If
@@ -85,6 +85,10 @@ Friend Class frmPrompts
                     ' Leaves the dialog open after saving, so the user can still accept or cancel.
                     Exit Sub
 Salir1:
+                    Dim reason As String = Err.Description ' read before getMessage, whose On Error clears Err
+                    FileClose(a)
+                    MsgBox(locale.getMessage(4813) & reason, MsgBoxStyle.OkOnly, miscAcc.vProdName)
+                    Exit Sub
                 End With
         End Select
         Me.Close()
@@ -94,7 +98,7 @@ Salir1:
         Dim Columna As Integer
         Fila = DataGridView1.CurrentRow.Index
         Columna = DataGridView1.CurrentCell.ColumnIndex
-        If Columna < 0 Or Fila <= 0 Then
+        If Columna < 0 Or Fila < 0 Then
             Exit Sub
         Else
             Select Case DataGridView1.Rows(Fila).Cells(1).Value.ToString

@@ -43,6 +43,7 @@ Friend Class frmSql
 				frmD.sqlRefresh()
                 oldC = misc.setPointer(oldC)
                 frmD.ShowDialog()
+                frmD.Dispose()
                 frmD = Nothing
 
 		End Select

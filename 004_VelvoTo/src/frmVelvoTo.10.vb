@@ -337,6 +337,8 @@ L0:
                 Exit Sub
             End If
             Err.Clear()
+            On Error GoTo -1 ' leaves the handler, so that the next error comes back to L0
+            On Error GoTo L0
 
 Dados:
             dt = getSchemaTables(g_cnType, g_OleDbSource, g_OdbcSource, lblDatabase.Text)
@@ -469,7 +471,7 @@ L2:
                                 Telems(2) = dg02_1.Rows(Row2).Cells(3).Value.ToString
                                 Telems(3) = dg02_1.Rows(Row2).Cells(3).Value.ToString & "." & getField(Nvl(dt.Columns(Col).ToString, ""))
                                 Telems(4) = traeAlias(dt.Columns(Col).ToString, dGCreateList(dg03_0, 4, ""))
-                                dataType = dt.Columns(Col).DataType.ToString
+                                dataType = oleDbTypeOf(dt.Columns(Col).DataType)
                                 Telems(5) = elTipo(dataType)
                                 Telems(6) = getMessage(3104)
                                 .Rows.Add(Telems)
@@ -491,6 +493,7 @@ L2:
 L1:
         misc.writeLog("tabInit03: " & Err.Description, False)
         Err.Clear()
+        dg03_0.ResumeLayout()
     End Sub
 #End Region
 

@@ -481,7 +481,8 @@ ErrorHandler:
 					' For a dimension whose column 4 is 1, the key name in column 15 is read from
 					' the next row. If that row's column 5 is not empty, it is read from the row
 					' after it instead.
-					If Val(.Rows(i).Cells(4).Value.ToString) = 1 Then
+					' The last dimension without levels is left to the check after the loop.
+					If Val(.Rows(i).Cells(4).Value.ToString) = 1 And i < .RowCount - 1 Then
 						j = i + 1
 						If (.Rows(j).Cells(5).Value.ToString) <> "" Then
 							j = j + 1
@@ -744,6 +745,7 @@ ErrorHandler:
 		
 		Call misc.writeLog("readPrompts: " & Err.Description, False)
 		Err.Clear()
+		FileClose(j)
 		
 	End Sub
 	
@@ -817,6 +819,7 @@ ErrorHandler:
 				genPrompts = False
 			End If
 		End With
+		frm.Dispose()
 		
 		System.Windows.Forms.Cursor.Current = oldCursor
 		

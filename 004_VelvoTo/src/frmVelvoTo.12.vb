@@ -105,11 +105,11 @@ Partial Friend Class frmVelvoTo
                     tmp = tmp & vbCrLf & " WHERE ("
                     x2 = True
                 Else
-                    ' The first filter after join conditions is joined with AND. It stays inside
-                    ' the same "WHERE (" group, which is closed only once, after the slicing
-                    ' condition.
+                    ' The first filter after join conditions closes their group and opens its
+                    ' own, so that an OR between filters does not reach the joins. The last group
+                    ' is closed only once, after the slicing condition.
                     If Not x Then
-                        tmp = tmp & vbCrLf & "AND "
+                        tmp = tmp & vbCrLf & ") AND ("
                         x2 = True
                     Else
                         ' Each row's cell 6 says how it joins to the next row, so the connector is
@@ -136,6 +136,7 @@ Partial Friend Class frmVelvoTo
 
                     ti1 = InStr(1, .Rows(i).Cells(4).Value.ToString, "<<", CompareMethod.Text)
                     ti2 = InStr(1, .Rows(i).Cells(4).Value.ToString, ">>", CompareMethod.Text)
+                    val1 = .Rows(i).Cells(4).Value.ToString ' a prompt that is not defined stays as written
 
                     For j = 0 To dg05_0.RowCount - 1
                         ' The parameter name sits between the first "<<" and ">>". For "<<Year>>",
@@ -197,6 +198,7 @@ Partial Friend Class frmVelvoTo
 
                     ti1 = InStr(1, .Rows(i).Cells(5).Value.ToString, "<<", CompareMethod.Text)
                     ti2 = InStr(1, .Rows(i).Cells(5).Value.ToString, ">>", CompareMethod.Text)
+                    val2 = .Rows(i).Cells(5).Value.ToString
 
                     For j = 0 To dg05_0.RowCount - 1
                         If dg05_0.Rows(j).Cells(0).Value.ToString = Mid(.Rows(i).Cells(5).Value.ToString, ti1 + 2, ti2 - (ti1 + 2)) Then
@@ -307,13 +309,14 @@ Partial Friend Class frmVelvoTo
             Next i
         End With
 
-        ' The slicing value is compared with the column whose name equals _lbl12Loc_1.Text. The
-        ' column name from cell 4 is written, not its expression. Quotes in the value are doubled.
+        ' The slicing value is compared with the column whose name equals _lbl12Loc_1.Text. Its
+        ' expression from cell 3 is written, as for the conditions, since the name in cell 4 is an
+        ' alias that the WHERE clause cannot use. Quotes in the value are doubled.
         If corte <> "" Then            ''corte de informaci¢n 5
             If hw Then
                 tmp = tmp & vbCrLf
                 If x2 Then
-                    tmp = tmp & " AND "
+                    tmp = tmp & ") AND ("
                 Else
                     tmp = tmp & vbCrLf & "AND "
                     x2 = True
@@ -325,7 +328,7 @@ Partial Friend Class frmVelvoTo
             With dg03_0
                 For i = 0 To .RowCount - 1
                     If .Rows(i).Cells(4).Value.ToString = _lbl12Loc_1.Text Then
-                        tmp = tmp & .Rows(i).Cells(4).Value.ToString & " = '" & Replace(corte, "'", "''") & "'"
+                        tmp = tmp & .Rows(i).Cells(3).Value.ToString & " = '" & Replace(corte, "'", "''") & "'"
                         Exit For
                     End If
                 Next i
@@ -441,16 +444,15 @@ genAccColumns_err:
         With dg10_1
             For i = 0 To .RowCount - 1
                 ' A "D" row sets the distinct mode for the member rows that follow it, until the
-                ' next "D" row. A non-numeric cell 3 makes CDbl throw, which goes to the error
-                ' handler.
+                ' next "D" row. Val reads an empty cell 3, which genCube accepts, as 0.
                 If .Rows(i).Cells(0).Value.ToString = "D" Then
                     'distinct brought
-                    printDistinct = IIf(CDbl(.Rows(i).Cells(3).Value.ToString) = 1, True, False)
+                    printDistinct = IIf(Val(.Rows(i).Cells(3).Value.ToString) = 1, True, False)
 
                     unprintedDProperties = Not printDistinct
                 End If
                 'If not property of member brought
-                If Not .Rows(i).Cells(0).Value.ToString = "D" And (.Rows(i).Cells(5).Value <> locale.getMessage(3036)) Then
+                If Not .Rows(i).Cells(0).Value.ToString = "D" And (.Rows(i).Cells(5).Value.ToString <> locale.getMessage(3036)) Then
                     ' Sort types 1 and 2 put the sort field in front of the member's field. Any
                     ' other type adds nothing here.
                     Select Case sortType(i)

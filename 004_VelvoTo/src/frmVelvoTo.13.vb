@@ -158,7 +158,7 @@ MyError:
                             End If
                         End If
                     Case "H"
-                        s = s & "  HIERARCHY " & .Rows(j).Cells(1).Value.ToString & ","
+                        s = s & "  HIERARCHY [" & .Rows(j).Cells(1).Value.ToString & "]"
                         If .Rows(j).Cells(2).Value.ToString = "-1" Then
                             s = s & " HIDDEN"
                         End If
@@ -266,14 +266,14 @@ MyError:
         With dg10_1
             For h = 0 To .RowCount - 1
                 If .Rows(h).Cells(0).Value.ToString = "D" Then
-                    ' CDbl raises an error on an empty column 3, which sends control to MyError.
+                    ' Val reads an empty column 3, which genCube accepts, as an ordinary dimension.
                     ' nivelOk is reset at each dimension row, so it applies to the levels that
                     ' follow.
-                    esTiempo = IIf(CDbl(.Rows(h).Cells(3).Value.ToString) = 1, True, False)
+                    esTiempo = IIf(Val(.Rows(h).Cells(3).Value.ToString) = 1, True, False)
                     nivelOk = Not esTiempo
                 End If
                 ' Rows marked with message 3036 in column 5 produce no columns at all.
-                If (.Rows(h).Cells(0).Value.ToString <> "D") And .Rows(h).Cells(5).Value <> locale.getMessage(3036) Then
+                If (.Rows(h).Cells(0).Value.ToString <> "D") And .Rows(h).Cells(5).Value.ToString <> locale.getMessage(3036) Then
                     nombre = .Rows(h).Cells(3).Value.ToString
                     For g = 0 To dg03_0.RowCount - 1
                         If dg03_0.Rows(g).Cells(4).Value.ToString = nombre Then
@@ -455,15 +455,20 @@ MyError:
 
             If genPrompts(False) Then
 
-                If g_cnType = "oledb" Then
-                    'Genera el SQL
-                    Da = New OleDbDataAdapter(genCorte(), g_OleDbSource)
-                    Da.Fill(dt)
-                Else
-                    'Genera el SQL
-                    Db = New OdbcDataAdapter(genCorte(), g_OdbcSource)
-                    Db.Fill(dt)
-                End If
+                Try
+                    If g_cnType = "oledb" Then
+                        'Genera el SQL
+                        Da = New OleDbDataAdapter(genCorte(), g_OleDbSource)
+                        Da.Fill(dt)
+                    Else
+                        'Genera el SQL
+                        Db = New OdbcDataAdapter(genCorte(), g_OdbcSource)
+                        Db.Fill(dt)
+                    End If
+                Catch ex As Exception
+                    ' No values, no cubes: the progress window and cursor below are still reset.
+                    Call writeLog(ex.Message, withMsg)
+                End Try
 
                 For Each dr In dt.Rows
                     cn_str = Me.cubeInstruction(dr.Item(0).ToString)
@@ -491,6 +496,7 @@ MyError:
         End If
 
         If withMsg Then l_fCubo.Hide()
+        l_fCubo.Dispose()
 
         Cursor.Current = Cursors.Default
 

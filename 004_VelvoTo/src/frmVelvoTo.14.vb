@@ -347,7 +347,8 @@ End Sub
 ' Any failure clears the whole form, including g_file, so a partly read definition never stays in
 ' the grids.
 L1:
-1480:   frmLocale.LorvoRoLoc1.setLocaleId(lclCur)
+        FileClose(arc)
+1480:   If lclCur <> "" Then frmLocale.LorvoRoLoc1.setLocaleId(lclCur) ' not read yet when the file failed first
 1490:   writeLog("openDefinition: " & Err.Description & " (" & g_file & ")", False)
 1500:   MsgBox(getMessage(4524) & g_file & ".", MsgBoxStyle.OkOnly, vProdName)
 1510:   initFile(True)

@@ -18,7 +18,7 @@ Partial Friend Class frmVelvoTo
         Dim dia As New frmAddPrompt
         initDialog(dia)
         With dg05_0
-            If Not ((.RowCount) >= 0) Then Exit Sub
+            If Not ((.RowCount) > 0) Then Exit Sub
 
             With .CurrentRow
                 dia.txt(0).Text = .Cells(0).Value.ToString
@@ -147,6 +147,8 @@ L1:
                 dia.cmb(2).Enabled = False
                 dia.Label2(2).Enabled = False
             Else
+                dia.cmb(2).Enabled = True ' the default instance keeps a state set when no prompt was defined
+                dia.Label2(2).Enabled = True
                 dia.cmb(2).Items.Clear()
                 For idx = 0 To .RowCount - 1
                     ' Each item is the prompt name, three spaces, then its description in
@@ -219,6 +221,8 @@ L1:
                 dia.cmb(2).Enabled = False
                 dia.Label2(2).Enabled = False
             Else
+                dia.cmb(2).Enabled = True ' the default instance keeps a state set when no prompt was defined
+                dia.Label2(2).Enabled = True
                 dia.cmb(2).Items.Clear()
                 For idx = 0 To .RowCount - 1
                     dia.cmb(2).Items.Add(.Rows(idx).Cells(0).Value.ToString + "   " _

@@ -316,7 +316,7 @@ err:
                         ' Reads the rows after the dimension until column 5 is empty or the grid
                         ' ends. Each recognised name fills one of txtDTim(21) to txtDTim(30) and
                         ' ticks the matching chkDTim(0) to chkDTim(9).
-                        While .Rows(j).Cells(5).Value.ToString() <> ""
+                        While j < .RowCount AndAlso .Rows(j).Cells(5).Value.ToString() <> ""
                             ' The cases compare against the current locale's text,
                             ' case-insensitively under Option Compare Text. A column 5 value in
                             ' another language matches no case, and its time field stays blank.

@@ -410,7 +410,7 @@ ErrorHandler:
         On Error GoTo ErrorHandler
         If (e.KeyCode = System.Windows.Forms.Keys.Delete) And (e.Shift = 0) Then
             With dg05_0
-                r = .RowCount
+                r = .CurrentRow.Index
                 _cmd05_2_Click(_cmd05_2, New System.EventArgs())
                 If r = .RowCount - 1 Then
                     .ClearSelection()

@@ -17,7 +17,7 @@ Friend Class frmViewData
     End Sub
 
     Private Sub cmdSave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSave.Click
-        Dim i, j As Integer
+        Dim i, j, fil As Integer
         Dim l As String
         With Me.dlgSave
             ' Cleared first so that a cancelled dialog leaves the name empty.
@@ -26,8 +26,8 @@ Friend Class frmViewData
             .Filter = locale.getMessage(4306) 'files
             Call .ShowDialog()
             If Len(.FileName) > 0 Then
-                Dim fil As Integer = FreeFile()
-                ' Any error from here on ends the method with no message.
+                fil = FreeFile()
+                ' Any error from here on closes the file and says why.
                 On Error GoTo ErrHandler
                 Err.Clear()
                 FileOpen(fil, .FileName, OpenMode.Output)
@@ -50,6 +50,9 @@ Friend Class frmViewData
         End With
         Exit Sub
 ErrHandler:
+        Dim reason As String = Err.Description ' read before getMessage, whose On Error clears Err
+        FileClose(fil)
+        MsgBox(locale.getMessage(4314) & reason, MsgBoxStyle.OkOnly, miscAcc.vProdName)
     End Sub
 
     Private Sub cmdRefresh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
@@ -61,6 +64,7 @@ ErrHandler:
 
     Private Sub DataGridView1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.Click
         Dim indice As Integer
+        If Me.DataGridView1.CurrentCell Is Nothing Then Exit Sub ' no rows
         ' Clicking a cell selects its whole column and turns on header sorting for it.
         indice = Me.DataGridView1.CurrentCell.ColumnIndex
         Dim c As DataGridViewColumn

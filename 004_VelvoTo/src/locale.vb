@@ -28,9 +28,9 @@ Module locale
     Declare Function GetLocaleInfo Lib "kernel32" Alias "GetLocaleInfoA" (ByVal locale As Integer, ByVal LCType As Integer, ByVal lpLCData As String, ByVal cchData As Integer) As Integer
     Declare Function SetThreadLocale Lib "kernel32" (ByVal locale As Integer) As Integer
     'retrieves information about currency formatting for a specified locale;
-    Declare Function GetCurrencyFormat Lib "kernel32" Alias "GetCurrencyFormatA" (ByVal locale As Integer, ByVal dwFlags As Integer, ByVal lpValue As String, ByRef lpFormat As Object, ByVal lpdxCurrencyStr As String, ByVal cchdxCurrency As Integer) As Integer
+    Declare Function GetCurrencyFormat Lib "kernel32" Alias "GetCurrencyFormatA" (ByVal locale As Integer, ByVal dwFlags As Integer, ByVal lpValue As String, ByVal lpFormat As IntPtr, ByVal lpdxCurrencyStr As String, ByVal cchdxCurrency As Integer) As Integer
     'formats a number string as a number string customized for a locale.
-    Declare Function GetNumberFormat Lib "kernel32" Alias "GetNumberFormatA" (ByVal locale As Integer, ByVal dwFlags As Integer, ByVal lpValue As String, ByRef lpFormat As Object, ByVal lpNumberStr As String, ByVal cchNumber As Integer) As Integer
+    Declare Function GetNumberFormat Lib "kernel32" Alias "GetNumberFormatA" (ByVal locale As Integer, ByVal dwFlags As Integer, ByVal lpValue As String, ByVal lpFormat As IntPtr, ByVal lpNumberStr As String, ByVal cchNumber As Integer) As Integer
 
     ''' <summary>
     ''' Formats the fixed sample 300243.24, not a caller's value. The result shows which separators
@@ -48,7 +48,7 @@ Module locale
         ' The input must use a period as the decimal separator whatever the regional settings are.
         ' The separator in the output comes from the locale.
         Dim number As String = "300243.24"
-        Dim lpFormat As Object = 0
+        Dim lpFormat As IntPtr = IntPtr.Zero
 
         ' The 255-character buffer length is passed so the API never writes past it.
         GetNumberFormat(lLocale, lFlags, number, lpFormat, tempNumFor, Len(tempNumFor))
@@ -70,7 +70,7 @@ Module locale
         Dim lFlags As Integer = 0
         Dim tempNumStr As String
         Dim number As String = "300243.32"
-        Dim lpFormat As Object = 0
+        Dim lpFormat As IntPtr = IntPtr.Zero
 
         GetCurrencyFormat(lLocale, lFlags, number, lpFormat, tempNumFor, Len(tempNumFor))
         tempNumStr = Left(tempNumFor, InStr(1, tempNumFor, Chr(0)) - 1)

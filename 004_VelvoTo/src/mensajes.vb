@@ -358,9 +358,9 @@ Module mensajes
                 .Columns(0).HeaderText = locale.getMessage(3027)
                 .Columns(1).HeaderText = locale.getMessage(3019)
             End With
-            removeCmb(.cmb(0))
-            ' Items are appended to cmb(2) without clearing it here. Filling the dialog again adds
-            ' the thirteen choices a second time.
+            ' The caller fills cmb(0) after this; cmb(2) is cleared so that filling the dialog
+            ' again does not add the thirteen choices a second time.
+            removeCmb(.cmb(2))
             With .cmb(2).Items
                 .Add(locale.getMessage(3611))
                 .Add(locale.getMessage(3612))

@@ -5,8 +5,8 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 
 Module misc
     ' Function for the application
-    Public Declare Function GetCurrencyFormat Lib "kernel32" Alias "GetCurrencyFormatA" (ByVal locale As Integer, ByVal dwFlags As Integer, ByVal lpValue As String, ByRef lpFormat As Object, ByVal lpCurrencyStr As String, ByVal cchCurrency As Integer) As Integer
-    Public Declare Function GetNumberFormat Lib "kernel32" Alias "GetNumberFormatA" (ByVal locale As Integer, ByVal dwFlags As Integer, ByVal lpValue As String, ByRef lpFormat As Object, ByVal lpNumberStr As String, ByVal cchNumber As Integer) As Integer
+    Public Declare Function GetCurrencyFormat Lib "kernel32" Alias "GetCurrencyFormatA" (ByVal locale As Integer, ByVal dwFlags As Integer, ByVal lpValue As String, ByVal lpFormat As IntPtr, ByVal lpCurrencyStr As String, ByVal cchCurrency As Integer) As Integer
+    Public Declare Function GetNumberFormat Lib "kernel32" Alias "GetNumberFormatA" (ByVal locale As Integer, ByVal dwFlags As Integer, ByVal lpValue As String, ByVal lpFormat As IntPtr, ByVal lpNumberStr As String, ByVal cchNumber As Integer) As Integer
     Public Declare Function GetTempFileName Lib "kernel32" Alias "GetTempFileNameA" (ByVal lpszPath As String, ByVal lpPrefixString As String, ByVal wUnique As Integer, ByVal lpTempFileName As String) As Integer
     Public Declare Function GetTempPath Lib "kernel32" Alias "GetTempPathA" (ByVal nBufferLength As Integer, ByVal lpBuffer As String) As Integer
     Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
@@ -113,7 +113,7 @@ L0:
     ''' </summary>
     Public Function valX(ByRef v As Object, Optional ByRef fmt As String = "") As String
         On Error GoTo L1
-        If v = "" Then
+        If CStr(v) = "" Then
             valX = ""
             Exit Function
         End If
@@ -334,8 +334,8 @@ L0:
         s = New String(Chr(0), 255)
         lo = 0
         sd = 0
-        Dim objd As Object
-        objd = 0
+        Dim objd As IntPtr
+        objd = IntPtr.Zero
         ' Returns the fixed sample 300243.24 as Windows formats it, cut at the first null of the
         ' 255-character buffer.
         GetNumberFormat(lo, sd, "300243.24", objd, s, Len(s))
@@ -348,8 +348,8 @@ L0:
         s = New String(Chr(0), 255)
         lo = 0
         sd = 0
-        Dim objd As Object
-        objd = 0
+        Dim objd As IntPtr
+        objd = IntPtr.Zero
         ' Same as numberFormat, using the sample 300243.32 with currency formatting.
         GetCurrencyFormat(lo, sd, "300243.32", objd, s, Len(s))
         CurrencyFormat = Left(s, InStr(1, s, Chr(0), CompareMethod.Text) - 1)
@@ -397,7 +397,7 @@ L0:
 
     Public Function baseFileName(ByRef dir_Renamed As String) As String
         Dim f, g As Integer
-        f = 1
+        f = 0
         g = InStr(1, dir_Renamed, "\", CompareMethod.Text)
         While g > 0
             f = g
@@ -411,7 +411,7 @@ L0:
     ''' </summary>
     Public Function baseDirName(ByRef dir_Renamed As String) As String
         Dim f, g As Integer
-        f = 1
+        f = 0
         g = InStr(1, dir_Renamed, "\", CompareMethod.Text)
         While g > 0
             f = g
@@ -520,7 +520,7 @@ L0:
         Dim i As Integer
         i = FreeFile()
         FileOpen(i, fil, OpenMode.Input)
-        s = LineInput(i)
+        If Not EOF(i) Then s = LineInput(i)
         FileClose(i)
         getFileContent = s
     End Function

@@ -234,6 +234,7 @@ Module miscAcc
 
         End If
 
+        x.Dispose()
         x = Nothing
 
     End Function
@@ -474,6 +475,7 @@ Module miscAcc
 
         Exit Sub
 l0:
+        FileClose(c)
         lbl.Enabled = False
         cmb.Enabled = False
         Cursor.Current = Cursors.Default
@@ -822,6 +824,23 @@ l0:
     End Function
 
     ''' <summary>
+    ''' The OLE DB type that stands for a column type of a query result, for elTipo: numbers,
+    ''' dates and text; anything else is Variant.
+    ''' </summary>
+    Public Function oleDbTypeOf(ByVal t As Type) As OleDb.OleDbType
+        Select Case Type.GetTypeCode(t)
+            Case TypeCode.Byte, TypeCode.SByte, TypeCode.Int16, TypeCode.UInt16, TypeCode.Int32, TypeCode.UInt32, TypeCode.Int64, TypeCode.UInt64, TypeCode.Single, TypeCode.Double, TypeCode.Decimal
+                Return OleDb.OleDbType.Numeric
+            Case TypeCode.DateTime
+                Return OleDb.OleDbType.DBTimeStamp
+            Case TypeCode.String, TypeCode.Char
+                Return OleDb.OleDbType.VarWChar
+            Case Else
+                Return OleDb.OleDbType.Variant
+        End Select
+    End Function
+
+    ''' <summary>
     ''' Levels 0 to 9 map to messages 3042 to 3051 (3042 + i); any other value gives "".
     ''' </summary>
     Public Function dimTimeType(ByRef i As Integer) As String
@@ -918,6 +937,7 @@ l0:
 
     Private Declare Function SQLDataSources Lib "ODBC32.DLL" (ByVal henv As IntPtr, ByVal fdir As Short, ByVal szDSN As String, ByVal cbDSNMax As Short, ByRef pcbDSN As Short, ByVal szDesc As String, ByVal cbDescMax As Short, ByRef pcbDesc As Short) As Short
     Private Declare Function SQLAllocEnv Lib "ODBC32.DLL" (ByRef env As IntPtr) As Short
+    Private Declare Function SQLFreeEnv Lib "ODBC32.DLL" (ByVal env As IntPtr) As Short
 
     ''' <summary>
     ''' Removing from the end keeps the remaining indexes valid.
@@ -966,6 +986,7 @@ l0:
                 End If
 
             Loop
+            SQLFreeEnv(henv)
 
             If Box.Items.Count > 0 Then
                 Box.SelectedIndex = 0
@@ -1055,7 +1076,7 @@ L1:
 
         FileOpen(c, My.Application.Info.DirectoryPath & "\" & db & ".sch", OpenMode.Input, OpenAccess.Default)
 
-        If Not Err.Number Then
+        If Err.Number = 0 Then
             ' The file was opened only to see that it is there; alternGetSchemaTables opens it
             ' again, which Mono refuses while this handle is open (sharing violation).
             Dim a(0) As Integer
@@ -1068,11 +1089,10 @@ L1:
 
         End If
 
-        Exit Function
-        Resume
-
         writeLog("getSchemaTables: " & Err.Description, True)
         Call Err.Clear()
+        Exit Function
+        Resume
 
     End Function
 
@@ -1082,10 +1102,10 @@ L1:
     Public Function getTableSchemaAll(ByVal cnType As String, ByRef OleDb As System.Data.OleDb.OleDbConnection, ByRef Odbc As System.Data.Odbc.OdbcConnection) As DataTable
         On Error GoTo L1
         If cnType = "oledb" Then
-            getTableSchemaAll = OleDb.GetSchema(System.Data.OleDb.OleDbSchemaGuid.Columns.ToString)
+            getTableSchemaAll = OleDb.GetSchema("columns")
 
         Else
-            getTableSchemaAll = Odbc.GetSchema(System.Data.OleDb.OleDbSchemaGuid.Columns.ToString)
+            getTableSchemaAll = Odbc.GetSchema("columns")
 
         End If
 
@@ -1135,7 +1155,7 @@ L1:
 
         FileOpen(c, My.Application.Info.DirectoryPath & "\" & db & ".sch", OpenMode.Input, OpenAccess.Default)
 
-        If Not Err.Number Then
+        If Err.Number = 0 Then
             While Not EOF(c)
                 f = LineInput(c)
 
@@ -1220,6 +1240,7 @@ L1:
 
             End If
         End While
+        FileClose(c) ' also when no line matched
 
         alternGetSchemaTables = d
 
@@ -1268,6 +1289,7 @@ L1:
 
             End If
         End While
+        FileClose(c) ' also when no line matched
 
         alternGetTableSchema = d
 

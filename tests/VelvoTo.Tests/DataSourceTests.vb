@@ -62,6 +62,16 @@ Public Class DataSourceTests
             Assert.Equal(VelvoTo.locale.getMessage(3011), types("sales.quantity"))
             Assert.Equal(VelvoTo.locale.getMessage(3010), types("calendar.cal_date"))
             Assert.Equal(VelvoTo.locale.getMessage(3009), types("calendar.month_name"))
+
+            ' With no .sch file for the database, page 3 and the column dialog read the columns and
+            ' their types from a SELECT on each table.
+            f.lblDatabase.Text = "nosch"
+            f.dg03_0.Rows.Clear() : f.dg03_1.Rows.Clear()
+            Run(f, "tabInit03")
+            Assert.Equal(types.OrderBy(Function(t) t.Key), f.dg03_0.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) r.Cells(3).Value.ToString, Function(r) r.Cells(5).Value.ToString).OrderBy(Function(t) t.Key))
+            Dim c As New VelvoTo.frmAddColumn With {.gCn_Type = "odbc", .gCn_Odbc = DirectCast(Field(f, "g_OdbcSource"), Data.Odbc.OdbcConnection)}
+            c.addColumns("", "TABLE", "public", "calendar", "calendar", "nosch")
+            Assert.Equal(VelvoTo.locale.getMessage(3010), c.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(3).Value.ToString = "cal_date").Cells(4).Value)
         End Using
     End Sub
 End Class

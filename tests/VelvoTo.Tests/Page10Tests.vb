@@ -262,6 +262,35 @@ Public Class Page10Tests
     End Sub
 
     <Fact>
+    Public Sub ATimeDimensionWithoutLevelsAsTheLastRowOpensForEdit()
+        Using f = OpenPage10()
+            AddDimension(f, "Time", Sub(d As frmAddDimension) d.chk(0).Checked = True)
+            Pick(f, "Time")
+            Dim opened = False
+            Using New Dialogs(Sub(d As frmAddDimension)
+                                  opened = d.chk(0).Checked
+                                  Click(d.cmd(1))
+                              End Sub)
+                Click(f._cmd10_5)
+            End Using
+            Assert.True(opened)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AHierarchyAndADimensionSavedWithoutItsTypeGiveWellFormedStatements()
+        Using f = OpenPage10()
+            AddDimension(f, "Product")
+            AddLevel(f, "Product", "Category", "category")
+            f.dg10_1.Rows(0).Cells(3).Value = ""
+            Assert.Contains("[Product].[Category]", f.genInsert(""))
+            Assert.NotNull(Run(f, "genAccCube")) ' Nothing when it fails
+            f.dg10_1.Rows.Insert(1, "H", "ByCategory", "")
+            Assert.Contains("  DIMENSION [Product]," & vbCrLf & "   HIERARCHY [ByCategory]," & vbCrLf & "    LEVEL [Category]", CStr(Run(f, "genCube")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EditingTheTimeDimensionDropsTheLevelUnchecked()
         Using f = OpenPage10()
             TimeAndProduct(f)

@@ -12,6 +12,7 @@ Public Class WizardTests
                 f.Show()
             End Using
             Dim m As New frmAddMeasure
+            m.DataGridView1.Rows.Add("") ' a column to measure
             Using d As New Dialogs
                 d.Then(Of frmAddMeasure)(Sub(x)
                                              x.txt(0).Text = "amount"
@@ -177,6 +178,7 @@ Public Class WizardTests
             Assert.True(v.gErr)
             ' The database's own reason follows the program's text.
             Assert.Matches("^" & Text.RegularExpressions.Regex.Escape(locale.getMessage(4313)) & ".*nowhere", d.Messages.Single())
+            Click(v.DataGridView1) ' on a grid with no cell
         End Using
     End Sub
 
@@ -185,7 +187,18 @@ Public Class WizardTests
         Using f = Page3("sales", "product")
             f.dg04_4.Rows.Add("sales", "sales.product_id", "product", "product.product_id")
             Using d As New Dialogs
+                ' "is null" takes no value; another operator takes one again. No prompt is defined yet.
                 d.Then(Of frmAddCondition)(Sub(x)
+                                               Assert.False(x.cmb(2).Enabled)
+                                               x.cmb(0).SelectedIndex = 9
+                                               x.cmb(0).SelectedIndex = 0
+                                               Assert.True(x.txt(0).Enabled)
+                                               Click(x.cmd(1))
+                                           End Sub)
+                Click(f._cmd06_0)
+                f.dg05_0.Rows.Add("cat", "Category", locale.getMessage(3009), "Drinks")
+                d.Then(Of frmAddCondition)(Sub(x)
+                                               Assert.True(x.cmb(2).Enabled)
                                                x.DataGridView1.CurrentCell = x.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "product.category").Cells(3)
                                                x.cmb(0).SelectedIndex = 0
                                                x.txt(0).Text = "'Drinks'"
@@ -195,7 +208,44 @@ Public Class WizardTests
             End Using
             Assert.Equal(1, f.dg06_0.RowCount)
             Dim sql = CStr(Run(f, "genSQL", "", True))
-            Assert.Matches("WHERE \(\s+sales\.product_id = product\.product_id\s+AND\s+product\.category = 'Drinks' \)", sql)
+            Assert.Matches("WHERE \(\s+sales\.product_id = product\.product_id\s+\) AND \(\s+product\.category = 'Drinks' \)", sql)
+        End Using
+        ' With no column to compare, the dialog refuses OK.
+        Using d As New Dialogs
+            Dim x As New frmAddCondition
+            d.Then(Of frmAddCondition)(Sub(c)
+                                           c.cmb(0).SelectedIndex = 0
+                                           c.txt(0).Text = "1"
+                                           Click(c.cmd(0))
+                                           Click(c.cmd(1))
+                                       End Sub)
+            x.ShowDialog()
+            Assert.Equal({locale.getMessage(3216)}, d.Messages)
+            Assert.False(x.gOk)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConditionsJoinedByOrKeepTheJoinAndTheSliceOfAnAliasedColumn()
+        Using f = Page3("sales", "product"), d As New Dialogs
+            f.dg04_4.Rows.Add("sales", "sales.product_id", "product", "product.product_id")
+            For Each c In {"'Drinks'", "'Bakery'"}
+                f.dg06_0.Rows(f.dg06_0.Rows.Add("False", "False", "category", locale.getMessage(3201), c, "", "", "False")).Cells(6).Value = locale.getMessage(3035)
+            Next
+            f.dg03_0.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "product.name").Cells(4).Value = "pname"
+            f._lbl12Loc_1.Text = "pname"
+            Dim v As New frmViewData
+            v.gCn_Type = "odbc"
+            v.gCn_Odbc = DirectCast(Field(f, "g_OdbcSource"), Odbc.OdbcConnection)
+            v.gSql = CStr(Run(f, "genSQL", "Coffee", True))
+            v.sqlRefresh()
+            Assert.False(v.gErr)
+            Dim rows = DirectCast(v.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow)
+            Assert.Equal(6, rows.Count)
+            Assert.All(rows, Sub(r) Assert.Equal("Coffee", r("pname")))
+            ' A prompt that is not defined stays as written, not the value of the condition before.
+            f.dg06_0.Rows(1).Cells(4).Value = "<<nosuch>>"
+            Assert.Contains("product.category = <<nosuch>>", CStr(Run(f, "genSQL", "", True)))
         End Using
     End Sub
     <Fact>
