@@ -138,6 +138,7 @@ L1:
         ' the combos are cleared before refilling and the text boxes are blanked.
         Dim dia As frmAddCondition = frmAddCondition
         initDialog(dia)
+        dia.DataGridView1.Rows.Clear() ' the default instance keeps the columns of the last time
         dGCopyGrid(dg03_0, dia.DataGridView1)
         addFormulas(lblDatabase.Text, dia.cmb(1), dia.Label2(1), "")
         With dg05_0
@@ -214,6 +215,7 @@ L1:
         On Error GoTo L1
         Dim dia As frmAddCondition = frmAddCondition
         initDialog(dia)
+        dia.DataGridView1.Rows.Clear() ' the default instance keeps the columns of the last time
         dGCopyGrid(dg03_0, dia.DataGridView1)
         addFormulas(lblDatabase.Text, dia.cmb(1), dia.Label2(1), "")
         With dg05_0

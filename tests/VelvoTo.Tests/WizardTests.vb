@@ -199,6 +199,7 @@ Public Class WizardTests
                 f.dg05_0.Rows.Add("cat", "Category", locale.getMessage(3009), "Drinks")
                 d.Then(Of frmAddCondition)(Sub(x)
                                                Assert.True(x.cmb(2).Enabled)
+                                               Assert.Equal(f.dg03_0.RowCount, x.DataGridView1.RowCount)
                                                x.DataGridView1.CurrentCell = x.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "product.category").Cells(3)
                                                x.cmb(0).SelectedIndex = 0
                                                x.txt(0).Text = "'Drinks'"
