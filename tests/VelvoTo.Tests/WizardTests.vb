@@ -41,6 +41,17 @@ Public Class WizardTests
         Return f
     End Function
 
+    ''' <summary>The rows of the generated SQL (sliced by corte) as _cmd08_1 hands it to the preview.</summary>
+    Private Shared Function Preview(ByVal f As frmVelvoTo, ByVal corte As String) As DataTable
+        Dim v As New frmViewData
+        v.gCn_Type = "odbc"
+        v.gCn_Odbc = DirectCast(Field(f, "g_OdbcSource"), Odbc.OdbcConnection)
+        v.gSql = CStr(Run(f, "genSQL", corte, True))
+        v.sqlRefresh()
+        Assert.False(v.gErr)
+        Return DirectCast(v.DataGridView1.DataSource, DataTable)
+    End Function
+
     <Fact>
     Public Sub ThePreviewRunsTheGeneratedSqlOfTwoJoinedTablesACalculatedColumnAndACondition()
         Using f = Page3("sales", "product")
@@ -52,14 +63,7 @@ Public Class WizardTests
             Dim c = f.dg06_0.Rows.Add("False", "False", "category", locale.getMessage(3201), "'Drinks'", "", "", "False")
             f.dg06_0.Rows(c).Cells(6).Value = locale.getMessage(3034)
 
-            ' As _cmd08_1 hands the generated SQL to the preview.
-            Dim v As New frmViewData
-            v.gCn_Type = "odbc"
-            v.gCn_Odbc = DirectCast(Field(f, "g_OdbcSource"), Odbc.OdbcConnection)
-            v.gSql = CStr(Run(f, "genSQL", "", True))
-            v.sqlRefresh()
-            Assert.False(v.gErr)
-            Dim rows = DirectCast(v.DataGridView1.DataSource, DataTable)
+            Dim rows = Preview(f, "")
             Assert.Equal(18, rows.Rows.Count)
             For Each r As DataRow In rows.Rows
                 Assert.Equal("Drinks", r("category"))
@@ -235,13 +239,7 @@ Public Class WizardTests
             Next
             f.dg03_0.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value.ToString = "product.name").Cells(4).Value = "pname"
             f._lbl12Loc_1.Text = "pname"
-            Dim v As New frmViewData
-            v.gCn_Type = "odbc"
-            v.gCn_Odbc = DirectCast(Field(f, "g_OdbcSource"), Odbc.OdbcConnection)
-            v.gSql = CStr(Run(f, "genSQL", "Coffee", True))
-            v.sqlRefresh()
-            Assert.False(v.gErr)
-            Dim rows = DirectCast(v.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow)
+            Dim rows = Preview(f, "Coffee").Rows.Cast(Of DataRow)
             Assert.Equal(6, rows.Count)
             Assert.All(rows, Sub(r) Assert.Equal("Coffee", r("pname")))
             ' A prompt that is not defined stays as written, not the value of the condition before.
