@@ -100,22 +100,19 @@ namespace AxLorvoRoLocLib {
 		public virtual string LoadResString ( ref int id ) {
 			if (ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LoadResString", 
 				System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-				string ret = ocx.LoadResString(ref id);
-				return ret;
+			return ocx.LoadResString(ref id);
 		}
 
 		public virtual object LoadResData ( ref int id, ref int format ) {
 			if (ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LoadResData", 
 				System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-				object ret = ocx.LoadResData(ref id,ref format);
-				return ret;
+			return ocx.LoadResData(ref id,ref format);
 		}
 
 		public virtual object LoadResPicture ( ref int id, ref int format ) {
 			if (ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LoadResPicture", 
 				System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-				object ret = ocx.LoadResPicture(ref id,ref format);
-				return ret;
+			return ocx.LoadResPicture(ref id,ref format);
 		}
 
 		/// <summary>
@@ -125,22 +122,19 @@ namespace AxLorvoRoLocLib {
 		public virtual string setLocaleId ( ref string pLocaleId ) {
 			if (ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("setLocaleId", 
 				System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-				string ret = ocx.setLocaleId(ref pLocaleId);
-				return ret;
+			return ocx.setLocaleId(ref pLocaleId);
 		}
 
 		public virtual string initLocale () {
 			if (ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("initLocale", 
 				System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-				string ret = ocx.initLocale();
-				return ret;
+			return ocx.initLocale();
 		}
 
 		public virtual string testId ( ref int id ) {
 			if (ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("testId", 
 				System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-				string ret = ocx.testId(ref id);
-				return ret;
+			return ocx.testId(ref id);
 		}
 
 		/// <include file='doc\AxLorvoRoLocLib._LorvoRoLoc.uex' path='docs/doc[@for="AxLorvoRoLoc.CreateSink"]/*' />
