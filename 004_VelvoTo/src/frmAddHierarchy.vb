@@ -8,7 +8,7 @@ Option Explicit On
 Friend Class frmAddHierarchy
     Inherits System.Windows.Forms.Form
 
-    Public vOk As Boolean   ' True when the dialog was accepted (frmVelvoTo.7.vb _cmd10_6_Click)
+    Public vOk As Boolean   ' True when the dialog was accepted (frmVelvoTo.ButtonsPages9To11.vb _cmd10_6_Click)
 
     Private Sub cmd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd.Click
         ' cmd(0) accepts, cmd(1) cancels; the caller reads vOk after the dialog closes.

@@ -9,8 +9,8 @@ Option Explicit On
 Friend Class frmAddMember
     Inherits System.Windows.Forms.Form
 
-    Public gOk As Boolean   ' True when accepted (frmVelvoTo.7.vb _cmd11_0_Click, frmVelvoTo.8.vb _cmd11_1_Click)
-    Public gDimLevel As String   ' "Dimension:Level|" entries, e.g. "Time:Year|Measures:Sales|" (frmVelvoTo.7.vb/8.vb)
+    Public gOk As Boolean   ' True when accepted (frmVelvoTo.ButtonsPages9To11.vb _cmd11_0_Click, frmVelvoTo.ButtonsPages11To13.vb _cmd11_1_Click)
+    Public gDimLevel As String   ' "Dimension:Level|" entries, e.g. "Time:Year|Measures:Sales|" (frmVelvoTo.ButtonsPages9To11.vb, frmVelvoTo.ButtonsPages11To13.vb)
 
     Private Sub cmd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd.Click
         Dim Index As Short = cmd.GetIndex(eventSender)

@@ -9,8 +9,8 @@ Option Explicit On
 Friend Class frmAddPrompt
     Inherits System.Windows.Forms.Form
 
-    Public gOk As Boolean   ' True when accepted (frmVelvoTo.5.vb _cmd05_0_Click, frmVelvoTo.6.vb _cmd05_1_Click)
-    Public gPrompts As String   ' existing prompt names as "A|B|" from dGCreateList (frmVelvoTo.5.vb/6.vb)
+    Public gOk As Boolean   ' True when accepted (frmVelvoTo.ButtonsPages1To5.vb _cmd05_0_Click, frmVelvoTo.ButtonsPages5To9.vb _cmd05_1_Click)
+    Public gPrompts As String   ' existing prompt names as "A|B|" from dGCreateList (frmVelvoTo.ButtonsPages1To5.vb, frmVelvoTo.ButtonsPages5To9.vb)
 
     Private Sub cmd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd.Click
         Dim Index As Short = cmd.GetIndex(eventSender)
