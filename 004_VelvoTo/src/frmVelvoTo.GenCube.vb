@@ -24,7 +24,6 @@ Partial Friend Class frmVelvoTo
     'Parámetro de Salida: expresion del campo
     '*****************************************************************
     Private Function paintField(ByRef r As Integer) As String
-        Dim s As String
         Dim campo As String
         Dim d As String = ""
 
@@ -52,8 +51,7 @@ Partial Friend Class frmVelvoTo
         paintField = d
         Exit Function
 MyError:
-        s = "paintField: " & Err.Description & " (" & d & ")"
-        Call writeLog(s, False)
+        Call writeLog("paintField: " & Err.Description & " (" & d & ")", False)
         Err.Clear()
         Exit Function
 
@@ -86,7 +84,6 @@ MyError:
     Private Function genCube() As String
         Dim coma As Boolean
         Dim s As String
-        Dim msg As String
         Dim j As Integer
         Dim opc As Boolean
 
@@ -233,8 +230,7 @@ MyError:
         Exit Function
 MyError:
         ' On error the partial statement is logged and the function returns without a value.
-        msg = "genCube: " & Err.Description & " (" & s & ")"
-        Call writeLog(msg, False)
+        Call writeLog("genCube: " & Err.Description & " (" & s & ")", False)
         Err.Clear()
         Exit Function
 
@@ -261,7 +257,6 @@ MyError:
         Dim dimRow As Integer
         Dim orden As Integer
         Dim coma As Boolean = False
-        Dim msg As String
 
         With dg10_1
             For h = 0 To .RowCount - 1
@@ -394,8 +389,7 @@ MyError:
         End If
         Exit Function
 MyError:
-        msg = "genInsert: " & Err.Description & " (" & s & ")"
-        Call writeLog(msg, False)
+        Call writeLog("genInsert: " & Err.Description & " (" & s & ")", False)
         Err.Clear()
         Exit Function
 
@@ -414,8 +408,6 @@ MyError:
 
         Dim Da As OleDbDataAdapter
         Dim Db As OdbcDataAdapter
-
-        Dim s As String
 
         Cursor.Current = Cursors.WaitCursor
         Dim l_fCubo As New frmProcesoCubo
@@ -445,8 +437,7 @@ MyError:
                     cn.Close()
                     salir = True
                 Catch ex As OleDb.OleDbException
-                    s = ex.Message
-                    Call writeLog(s, withMsg)
+                    Call writeLog(ex.Message, withMsg)
                 End Try
             End If
         Else
@@ -485,8 +476,7 @@ MyError:
                         cn.Close()
                         salir = True
                     Catch ex As OleDb.OleDbException
-                        s = ex.Message
-                        Call writeLog(s, withMsg)
+                        Call writeLog(ex.Message, withMsg)
                         ' The first failure stops the loop. Cubes already built for earlier values
                         ' stay, and salir still reports success if any cube was built.
                         Exit For
@@ -508,7 +498,6 @@ MyError:
     'Parámetro de Salida: 
     '*****************************************************************
     Private Function genCorte() As String
-        Dim s As String
 
         On Error GoTo MyError
 
@@ -531,8 +520,7 @@ MyError:
         Exit Function
 MyError:
         ' The log entry is labelled genCut, not genCorte.
-        s = "genCut: " & Err.Description & " (" & genCorte & ")"
-        Call writeLog(s, False)
+        Call writeLog("genCut: " & Err.Description & " (" & genCorte & ")", False)
         Err.Clear()
         Exit Function
 
@@ -543,7 +531,6 @@ MyError:
     'Parámetro de Salida: 
     '*****************************************************************
     Private Function cubeInstruction(ByRef corte As String) As String
-        Dim s As String
         Dim d As String
         Dim cb As String
         Dim l_insert As String
@@ -585,8 +572,7 @@ MyError:
 
         Exit Function
 MyError:
-        s = "cubeInstruction: " & Err.Description & " (" & d & ")"
-        Call writeLog(s, False)
+        Call writeLog("cubeInstruction: " & Err.Description & " (" & d & ")", False)
         Err.Clear()
         Exit Function
 
