@@ -37,7 +37,7 @@ Friend Class frmSelectColumn
                     If Me.DataGridView1.CurrentRow Is Nothing OrElse .Index < 0 Then
                         MsgBox(locale.getMessage(4101), MsgBoxStyle.OkOnly, miscAcc.vProdName)
                     Else
-                        Me.gCol = New String(.Cells(1).Value.ToString.ToCharArray)
+                        Me.gCol = .Cells(1).Value.ToString
                         Me.gOk = True
                         ' Closed: a dialog shown with ShowDialog is not disposed, so gCol and gOk stay readable.
                         Me.Close()

@@ -306,9 +306,8 @@ L1:
                 encontrado = False
                 For i = 0 To dg07_0.RowCount - 1
                     ' Option Compare Text makes this comparison case-insensitive, so a field
-                    ' differing only in case counts as already added. CStr of the char array gives
-                    ' back the same text.
-                    If .Rows(rRow).Cells(4).Value.ToString = CStr(dg07_0.Rows(i).Cells(4).Value.ToString.ToCharArray) Then
+                    ' differing only in case counts as already added.
+                    If .Rows(rRow).Cells(4).Value.ToString = dg07_0.Rows(i).Cells(4).Value.ToString Then
                         encontrado = True
                         Exit For
                     End If
