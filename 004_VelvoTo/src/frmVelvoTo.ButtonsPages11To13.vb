@@ -14,7 +14,7 @@ Partial Friend Class frmVelvoTo
 		On Error GoTo fin
 		Dim ObjMember As New frmAddMember
 		Dim i As Integer
-		Dim digit As Integer
+		Dim curRow As Integer
 		Dim aMDG(), aDDG(), aUsed() As String
 		mensajes.initDialog(ObjMember)
 		With ObjMember
@@ -38,8 +38,8 @@ Partial Friend Class frmVelvoTo
 				Next i
 				For i = 0 To dg11_0.RowCount - 1
 					If dg11_0.CurrentRow.Index >= 0 Then
-						digit = dg11_0.CurrentRow.Index
-						If dg11_0.Rows(digit).Cells(0).Value.ToString <> dg11_0.Rows(i).Cells(0).Value.ToString Or dg11_0.Rows(digit).Cells(1).Value.ToString <> dg11_0.Rows(i).Cells(1).Value.ToString Then
+						curRow = dg11_0.CurrentRow.Index
+						If dg11_0.Rows(curRow).Cells(0).Value.ToString <> dg11_0.Rows(i).Cells(0).Value.ToString Or dg11_0.Rows(curRow).Cells(1).Value.ToString <> dg11_0.Rows(i).Cells(1).Value.ToString Then
 							ReDim aUsed(.ColumnCount - 1)
 							aUsed(0) = dg11_0.Rows(i).Cells(0).Value.ToString
 							aUsed(1) = dg11_0.Rows(i).Cells(1).Value.ToString
@@ -94,10 +94,10 @@ Partial Friend Class frmVelvoTo
 			miscAcc.dGReSizeGrid(.DataGridView1)
 			'busca el renglon seleccioando
 			With dg11_0.CurrentRow
-				digit = .Index
+				curRow = .Index
 				' The dialog opens only for an existing selected row, and its values are written
 				' back only when it reports OK.
-				If digit >= 0 Then
+				If curRow >= 0 Then
 					miscAcc.setListIndex(ObjMember.cmb(0), .Cells(0).Value.ToString)
 					ObjMember.txt(0).Text = .Cells(1).Value.ToString
 					ObjMember.txt(1).Text = .Cells(2).Value.ToString

@@ -18,7 +18,7 @@ Partial Friend Class frmVelvoTo
 	''' </summary>
 	Private Function outFile(ByRef corte As String) As String
 10:     On Error GoTo L1
-        Dim f, ext As String
+        Dim f, folder As String
 20:     Dim i As Integer
 30:     Dim corteAux As String
 40:     Dim j() As String
@@ -40,18 +40,18 @@ Partial Friend Class frmVelvoTo
 190:      Exit Function
 200:    End If
 210:    j = Split(lblArch.Text, "\")
-220:    ext = ""
+220:    folder = ""
 230:	  For i = 0 To UBound(j) - 1
-240:      ext = ext & j(i) & "\"
+240:      folder = folder & j(i) & "\"
 250:    Next i
 260:	  f = j(UBound(j))
 270:    If _opt12_0.Checked Then
 280:      On Error Resume Next
-290:      MkDir(ext & corteAux)
+290:      MkDir(folder & corteAux)
 300:      On Error GoTo 0
-310:      f = ext & corteAux & "\" & f
+310:      f = folder & corteAux & "\" & f
 320:    Else
-330:      f = ext & corteAux & ".cub"
+330:      f = folder & corteAux & ".cub"
 340:    End If
 350:    outFile = f
 360:    Exit Function

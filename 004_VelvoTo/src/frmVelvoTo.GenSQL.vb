@@ -19,7 +19,7 @@ Partial Friend Class frmVelvoTo
         Dim x As Boolean
         Dim ti1, ti2 As Integer
         Dim val1, val2 As String
-        Dim printDistinct As Boolean
+        Dim printGroupBy As Boolean
 
         val1 = ""
         val2 = ""
@@ -35,12 +35,12 @@ Partial Friend Class frmVelvoTo
             tmp = tmp & vbCrLf & genAccCube()
         End If
         With dg03_0
-            printDistinct = False
+            printGroupBy = False
             For i = 0 To .RowCount - 1
                 ' A row whose cell 6 is not the ungrouped label (message 3104) makes the query
                 ' grouped.
                 If .Rows(i).Cells(6).Value.ToString <> locale.getMessage(3104) Then 'If not  nagrupado
-                    printDistinct = True
+                    printGroupBy = True
                 End If
             Next i
         End With
@@ -341,7 +341,7 @@ Partial Friend Class frmVelvoTo
         End If
         'It is not working if in the SQL is present View expression
         '    ''group by
-        If printDistinct Then
+        If printGroupBy Then
             tmp = tmp & vbCrLf & "GROUP BY "
             With dg03_0
                 x = False

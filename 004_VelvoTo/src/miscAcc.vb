@@ -960,7 +960,7 @@ l0:
     ''' space-filled buffer is cut to the returned length, and blank names are skipped.
     ''' </summary>
     Public Sub GetDSNs(ByRef Box As ComboBox)
-        Dim connected As Integer = 0
+        Dim retCode As Integer = SQL_SUCCESS
         Dim DSN As String
         Dim TotDescLen, TotDSNLen As Short
         Dim DSNDesc As FixedLengthString = New FixedLengthString(1024)
@@ -971,12 +971,12 @@ l0:
 
         If SQLAllocEnv(henv) <> -1 Then
 
-            Do While connected = SQL_SUCCESS
+            Do While retCode = SQL_SUCCESS
 
                 DSNName.Value = Space(1024)
                 DSNDesc.Value = Space(1024)
 
-                connected = SQLDataSources(henv, SQL_FETCH_NEXT, DSNName.Value, 1024, TotDSNLen, DSNDesc.Value, 1024, TotDescLen)
+                retCode = SQLDataSources(henv, SQL_FETCH_NEXT, DSNName.Value, 1024, TotDSNLen, DSNDesc.Value, 1024, TotDescLen)
 
                 DSN = Left(DSNName.Value, TotDSNLen)
 
