@@ -44,7 +44,6 @@ Module locale
         Dim tempNumFor As String = New String(Chr(0), 255)
         Dim lLocale As Integer = 0
         Dim lFlags As Integer = 0
-        Dim tempNumStr As String  'Holds the string to be returned
         ' The input must use a period as the decimal separator whatever the regional settings are.
         ' The separator in the output comes from the locale.
         Dim number As String = "300243.24"
@@ -54,8 +53,7 @@ Module locale
         GetNumberFormat(lLocale, lFlags, number, lpFormat, tempNumFor, Len(tempNumFor))
         ' The buffer starts as all Chr(0), so the formatted text is everything before the first
         ' null character.
-        tempNumStr = Left(tempNumFor, InStr(1, tempNumFor, Chr(0)) - 1)
-        localeNumberFormat = tempNumStr
+        localeNumberFormat = Left(tempNumFor, InStr(1, tempNumFor, Chr(0)) - 1)
     End Function
 
     ''' <summary>
@@ -68,13 +66,11 @@ Module locale
         Dim tempNumFor As String = New String(Chr(0), 255)
         Dim lLocale As Integer = 0
         Dim lFlags As Integer = 0
-        Dim tempNumStr As String
         Dim number As String = "300243.32"
         Dim lpFormat As IntPtr = IntPtr.Zero
 
         GetCurrencyFormat(lLocale, lFlags, number, lpFormat, tempNumFor, Len(tempNumFor))
-        tempNumStr = Left(tempNumFor, InStr(1, tempNumFor, Chr(0)) - 1)
-        localeCurrencyFormat = tempNumStr
+        localeCurrencyFormat = Left(tempNumFor, InStr(1, tempNumFor, Chr(0)) - 1)
     End Function
 
     Sub localeUnloadDLL()

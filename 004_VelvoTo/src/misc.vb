@@ -359,30 +359,22 @@ L0:
     ''' Undoes setViewChars only for text that had no "{}" or "??" of its own.
     ''' </summary>
     Public Function getViewChars(ByRef str_Renamed As String) As String
-        Dim s As String
-        s = Replace(Replace(str_Renamed, "{}", ","), "??", "=")
-        getViewChars = s
+        getViewChars = Replace(Replace(str_Renamed, "{}", ","), "??", "=")
     End Function
 
     Public Function setViewChars(ByRef str_Renamed As String) As String
-        Dim s As String
-        s = Replace(Replace(str_Renamed, ",", "{}"), "=", "??")
-        setViewChars = s
+        setViewChars = Replace(Replace(str_Renamed, ",", "{}"), "=", "??")
     End Function
 
     Public Function getChartStreamChars(ByRef str_Renamed As String) As String
-        Dim s As String
-        s = Replace(str_Renamed, "|", "=")
-        getChartStreamChars = s
+        getChartStreamChars = Replace(str_Renamed, "|", "=")
     End Function
 
     ''' <summary>
     ''' Line breaks are removed and not restored, and getChartStreamChars brings back only "=".
     ''' </summary>
     Public Function setChartStreamChars(ByRef str_Renamed As String) As String
-        Dim s As String
-        s = Replace(Replace(Replace(str_Renamed, "=", "|"), vbCrLf, ""), vbCr, "")
-        setChartStreamChars = s
+        setChartStreamChars = Replace(Replace(Replace(str_Renamed, "=", "|"), vbCrLf, ""), vbCr, "")
     End Function
 
 

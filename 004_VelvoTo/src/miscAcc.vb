@@ -744,8 +744,7 @@ l0:
     ''' Numeric is tried first, so a name found in several lists counts as numeric.
     ''' </summary>
     Public Function elTipo(ByRef tipo As Object) As String
-        Dim tipo1 As Object = tipo
-        Select Case tipo1
+        Select Case tipo
 
             Case OleDb.OleDbType.BigInt, OleDb.OleDbType.Currency, OleDb.OleDbType.Decimal, OleDb.OleDbType.Double, OleDb.OleDbType.Integer, OleDb.OleDbType.Numeric, OleDb.OleDbType.Single, OleDb.OleDbType.SmallInt, OleDb.OleDbType.TinyInt, OleDb.OleDbType.UnsignedBigInt, OleDb.OleDbType.UnsignedInt, OleDb.OleDbType.UnsignedSmallInt, OleDb.OleDbType.UnsignedTinyInt, OleDb.OleDbType.VarNumeric
 
@@ -779,8 +778,7 @@ l0:
     ''' Like elTipo but without the .sch lists; only "VARCHAR2" is added as a character type.
     ''' </summary>
     Public Function elTipo2(ByRef tipo As Object) As String
-        Dim tipo1 = tipo
-        Select Case tipo1
+        Select Case tipo
             Case OleDb.OleDbType.BigInt, OleDb.OleDbType.Currency, OleDb.OleDbType.Decimal, OleDb.OleDbType.Double, OleDb.OleDbType.Integer, OleDb.OleDbType.Numeric, OleDb.OleDbType.Single, OleDb.OleDbType.SmallInt, OleDb.OleDbType.TinyInt, OleDb.OleDbType.UnsignedBigInt, OleDb.OleDbType.UnsignedInt, OleDb.OleDbType.UnsignedSmallInt, OleDb.OleDbType.UnsignedTinyInt, OleDb.OleDbType.VarNumeric
 
                 elTipo2 = locale.getMessage(3011)
@@ -888,9 +886,7 @@ l0:
     ''' gives "".
     ''' </summary>
     Public Function typeLevel(ByRef typ As String) As String
-        Dim typ1 = typ
-
-        Select Case typ1
+        Select Case typ
             Case locale.getMessage(3036)
                 typeLevel = " TYPE ALL"
 
